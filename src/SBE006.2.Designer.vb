@@ -1,0 +1,56 @@
+Partial Class SBE006
+    Inherits NCCommonLib.AbsInputForm
+
+    Friend WithEvents pnl06 As NC.Fx.Windows.Forms.FxPanel
+    Friend WithEvents btnClose As NC.Fx.Windows.Forms.FxButton
+    Friend WithEvents btnAdd As NC.Fx.Windows.Forms.FxButton
+    Friend WithEvents btnDelete As NC.Fx.Windows.Forms.FxButton
+    Friend WithEvents btnModify As NC.Fx.Windows.Forms.FxButton
+    Friend WithEvents pnl01 As NC.Fx.Windows.Forms.FxPanel
+    Friend WithEvents pnl04 As NC.Fx.Windows.Forms.FxPanel
+    Friend WithEvents pnl02 As NC.Fx.Windows.Forms.FxPanel
+    Friend WithEvents spd01 As NC.Fx.Windows.Forms.FxSpread.FxSpread
+    Friend WithEvents pnl03 As NC.Fx.Windows.Forms.FxPanel
+    Friend WithEvents txt01 As NC.Fx.Windows.Forms.FxTextBox
+    Friend WithEvents pnl05 As NC.Fx.Windows.Forms.FxPanel
+    Friend WithEvents btn07 As NC.Fx.Windows.Forms.FxButton
+    Friend WithEvents btn06 As NC.Fx.Windows.Forms.FxButton
+    Friend WithEvents btn05 As NC.Fx.Windows.Forms.FxButton
+    Friend WithEvents cmb12 As NC.Fx.Windows.Forms.FxComboBox
+    Friend WithEvents lbl22 As NC.Fx.Windows.Forms.FxLabel
+    Friend WithEvents btn04 As NC.Fx.Windows.Forms.FxButton
+    Friend WithEvents spd02 As NC.Fx.Windows.Forms.FxSpread.FxSpread
+    Friend WithEvents lbl23 As NC.Fx.Windows.Forms.FxLabel
+    Friend WithEvents lbl24 As NC.Fx.Windows.Forms.FxLabel
+    Friend WithEvents txt06 As NC.Fx.Windows.Forms.FxTextBox
+    Friend WithEvents txt05 As NC.Fx.Windows.Forms.FxTextBox
+    Friend WithEvents txt04 As NC.Fx.Windows.Forms.FxTextBox
+    Friend WithEvents lbl25 As NC.Fx.Windows.Forms.FxLabel
+    Friend WithEvents lbl11 As NC.Fx.Windows.Forms.FxLabel
+    Friend WithEvents lbl10 As NC.Fx.Windows.Forms.FxLabel
+    Friend WithEvents lbl09 As NC.Fx.Windows.Forms.FxLabel
+    Friend WithEvents lbl08 As NC.Fx.Windows.Forms.FxLabel
+    Friend WithEvents cmb02 As NC.Fx.Windows.Forms.FxComboBox
+    Friend WithEvents cmb01 As NC.Fx.Windows.Forms.FxComboBox
+    Friend WithEvents txt03 As NC.Fx.Windows.Forms.FxTextBox
+    Friend WithEvents lbl06 As NC.Fx.Windows.Forms.FxLabel
+    Friend WithEvents lbl05 As NC.Fx.Windows.Forms.FxLabel
+    Friend WithEvents lbl04 As NC.Fx.Windows.Forms.FxLabel
+    Friend WithEvents txt02 As NC.Fx.Windows.Forms.FxTextBox
+    Friend WithEvents dat01 As NC.Fx.Windows.Forms.FxDateBox
+    Friend WithEvents cmb10 As NC.Fx.Windows.Forms.FxComboBox
+    Friend WithEvents lbl02 As NC.Fx.Windows.Forms.FxLabel
+    Friend WithEvents cmb06 As NC.Fx.Windows.Forms.FxComboBox
+    Friend WithEvents cmb05 As NC.Fx.Windows.Forms.FxComboBox
+    Friend WithEvents cmb11 As NC.Fx.Windows.Forms.FxComboBox
+    Friend WithEvents cmb09 As NC.Fx.Windows.Forms.FxComboBox
+    Friend WithEvents cmb08 As NC.Fx.Windows.Forms.FxComboBox
+    Friend WithEvents cmb07 As NC.Fx.Windows.Forms.FxComboBox
+    Friend WithEvents cmb04 As NC.Fx.Windows.Forms.FxComboBox
+    Friend WithEvents cmb03 As NC.Fx.Windows.Forms.FxComboBox
+    Friend WithEvents lbl19 As NC.Fx.Windows.Forms.FxLabel
+    Friend WithEvents lbl18 As NC.Fx.Windows.Forms.FxLabel
+    Friend WithEvents lbl14 As NC.Fx.Windows.Forms.FxLabel
+    Friend WithEvents lbl13 As NC.Fx.Windows.Forms.FxLabel
+    Friend WithEvents lbl17 As NC.Fx.Windows.Forms.FxLabel
+End Class

@@ -1,0 +1,57 @@
+Partial Class SBE020
+    Inherits NCCommonLib.AbsInputForm
+
+    Friend WithEvents btnAddPBatter As NC.Fx.Windows.Forms.FxButton
+    Friend WithEvents btnDelPPitcher As NC.Fx.Windows.Forms.FxButton
+    Friend WithEvents btnAddPPitcher As NC.Fx.Windows.Forms.FxButton
+    Friend WithEvents spdPBatter As NC.Fx.Windows.Forms.FxSpread.FxSpread
+    Friend WithEvents spdPPitcher As NC.Fx.Windows.Forms.FxSpread.FxSpread
+    Friend WithEvents btnBatterClear As NC.Fx.Windows.Forms.FxButton
+    Friend WithEvents GrpBatter As NC.Fx.Windows.Forms.FxGroupBox
+    Friend WithEvents CMB_BatterOrder As NC.Fx.Windows.Forms.FxComboBox
+    Friend WithEvents CMB_POSI4 As NC.Fx.Windows.Forms.FxComboBox
+    Friend WithEvents FxLabel24 As NC.Fx.Windows.Forms.FxLabel
+    Friend WithEvents FxLabel25 As NC.Fx.Windows.Forms.FxLabel
+    Friend WithEvents CMB_POSI3 As NC.Fx.Windows.Forms.FxComboBox
+    Friend WithEvents CMB_POSI2 As NC.Fx.Windows.Forms.FxComboBox
+    Friend WithEvents CMB_POSI1 As NC.Fx.Windows.Forms.FxComboBox
+    Friend WithEvents btnBatter As NC.Fx.Windows.Forms.FxButton
+    Friend WithEvents FxRadioButton1 As NC.Fx.Windows.Forms.FxRadioButton
+    Friend WithEvents FxLabel26 As NC.Fx.Windows.Forms.FxLabel
+    Friend WithEvents Chk_Starting As System.Windows.Forms.CheckBox
+    Friend WithEvents txtBatterNM As NC.Fx.Windows.Forms.FxTextBox
+    Friend WithEvents FxLabel23 As NC.Fx.Windows.Forms.FxLabel
+    Friend WithEvents cmbInning2 As NC.Fx.Windows.Forms.FxComboBox
+    Friend WithEvents FxLabel5 As NC.Fx.Windows.Forms.FxLabel
+    Friend WithEvents FxLabel4 As NC.Fx.Windows.Forms.FxLabel
+    Friend WithEvents cmbBatter2 As NC.Fx.Windows.Forms.FxComboBox
+    Friend WithEvents lbl16 As NC.Fx.Windows.Forms.FxLabel
+    Friend WithEvents GrpPitcherRecord As System.Windows.Forms.GroupBox
+    Friend WithEvents btnPull3 As NC.Fx.Windows.Forms.FxButton
+    Friend WithEvents btnAdd3 As NC.Fx.Windows.Forms.FxButton
+    Friend WithEvents btnPull2 As NC.Fx.Windows.Forms.FxButton
+    Friend WithEvents btnAdd2 As NC.Fx.Windows.Forms.FxButton
+    Friend WithEvents btnPull1 As NC.Fx.Windows.Forms.FxButton
+    Friend WithEvents btnAdd1 As NC.Fx.Windows.Forms.FxButton
+    Friend WithEvents FxLabel17 As NC.Fx.Windows.Forms.FxLabel
+    Friend WithEvents FxLabel16 As NC.Fx.Windows.Forms.FxLabel
+    Friend WithEvents FxLabel15 As NC.Fx.Windows.Forms.FxLabel
+    Friend WithEvents txtBork As NC.Fx.Windows.Forms.FxTextBox
+    Friend WithEvents txtSelfGoal As NC.Fx.Windows.Forms.FxTextBox
+    Friend WithEvents txtGoal As NC.Fx.Windows.Forms.FxTextBox
+    Friend WithEvents FxLabel14 As NC.Fx.Windows.Forms.FxLabel
+    Friend WithEvents FxLabel13 As NC.Fx.Windows.Forms.FxLabel
+    Friend WithEvents FxLabel12 As NC.Fx.Windows.Forms.FxLabel
+    Friend WithEvents FxLabel8 As NC.Fx.Windows.Forms.FxLabel
+    Friend WithEvents FxLabel9 As NC.Fx.Windows.Forms.FxLabel
+    Friend WithEvents cmbPInning3 As NC.Fx.Windows.Forms.FxComboBox
+    Friend WithEvents FxLabel10 As NC.Fx.Windows.Forms.FxLabel
+    Friend WithEvents cmbPInning2 As NC.Fx.Windows.Forms.FxComboBox
+    Friend WithEvents btnPitcherRecord As NC.Fx.Windows.Forms.FxButton
+    Friend WithEvents btnBatterSearch As NC.Fx.Windows.Forms.FxButton
+    Friend WithEvents txtBatterNUM As NC.Fx.Windows.Forms.FxTextBox
+    Friend WithEvents txtPitcherNUM As NC.Fx.Windows.Forms.FxTextBox
+    Friend WithEvents btnPitcherSearch As NC.Fx.Windows.Forms.FxButton
+    Friend WithEvents FxLabel28 As NC.Fx.Windows.Forms.FxLabel
+    Friend WithEvents txtPitcherNM As NC.Fx.Windows.Forms.FxTextBox
+End Class

@@ -1,0 +1,53 @@
+Partial Class SBR017
+    Inherits NCCommonLib.AbsInputForm
+
+    Friend WithEvents pnl01 As NC.Fx.Windows.Forms.FxPanel
+    Friend WithEvents Body As NC.Fx.Windows.Forms.FxBody
+    Friend WithEvents pnl02 As NC.Fx.Windows.Forms.FxPanel
+    Friend WithEvents pnl05 As NC.Fx.Windows.Forms.FxPanel
+    Friend WithEvents btnAdd As NC.Fx.Windows.Forms.FxButton
+    Friend WithEvents btnClose As NC.Fx.Windows.Forms.FxButton
+    Friend WithEvents spd03 As NC.Fx.Windows.Forms.FxSpread.FxSpread
+    Friend WithEvents spd02 As NC.Fx.Windows.Forms.FxSpread.FxSpread
+    Friend WithEvents lbl04 As NC.Fx.Windows.Forms.FxLabel
+    Friend WithEvents lbl03 As NC.Fx.Windows.Forms.FxLabel
+    Friend WithEvents btn01 As NC.Fx.Windows.Forms.FxButton
+    Friend WithEvents btn02 As NC.Fx.Windows.Forms.FxButton
+    Friend WithEvents spd01 As NC.Fx.Windows.Forms.FxSpread.FxSpread
+    Friend WithEvents lbl02 As NC.Fx.Windows.Forms.FxLabel
+    Friend WithEvents btn03 As NC.Fx.Windows.Forms.FxButton
+    Friend WithEvents btn04 As NC.Fx.Windows.Forms.FxButton
+    Friend WithEvents pnl04 As NC.Fx.Windows.Forms.FxPanel
+    Friend WithEvents pnl03 As NC.Fx.Windows.Forms.FxPanel
+    Friend WithEvents pnl06 As NC.Fx.Windows.Forms.FxPanel
+    Friend WithEvents txt01 As NC.Fx.Windows.Forms.FxTextBox
+    Friend WithEvents lbl01 As NC.Fx.Windows.Forms.FxLabel
+    Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem8 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem9 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem10 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContextMenuStrip3 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem20 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem21 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem23 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem22 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem24 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem26 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem25 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem27 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContextMenuStrip2 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem12 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem13 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem14 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem15 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem16 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem17 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem18 As System.Windows.Forms.ToolStripMenuItem
+End Class

@@ -1,0 +1,29 @@
+Partial Public Class SBR017
+    Inherits NCCommonLib.AbsInputForm
+
+#Region "Methods"
+
+#Region "Spread Functions"
+    Private Sub RowRemoveButton_Click(ByVal spd As NC.Fx.Windows.Forms.FxSpread.FxSpread)
+
+        ' -1 means no row is selected, so the list stays unchanged.
+        If spd.Rows.SelectedIndex = -1 Then
+            Return
+        End If
+        ' Repainting is held off until the edited table is imported back.
+        spd.AutoRedraw = False
+
+        Dim dt As New DataTable
+        dt = spd.MappingProvider("NewRecordGame").ExportDataTable
+
+        dt.Rows.RemoveAt(spd.Rows.SelectedIndex - 1)
+        spd.MappingProvider("NewRecordGame").Import(dt)
+        spd.AutoRedraw = True
+
+    End Sub
+
+#End Region
+
+#End Region
+
+End Class

@@ -1,0 +1,6 @@
+Partial Class dsListWork
+
+    Partial Class dtSBR005DataTable
+
+    End Class
+End Class

@@ -10,7 +10,7 @@ Partial Public Class Dao_TDAJYUNHYO
     '------------------------------------------
     '機能：Ｔ打順表_SUB UPDATE処理
     '------------------------------------------
-    Friend Overloads Function UpdateSubK(ByVal senpatsuSDt As DataTable, ByVal hikaeSDt As DataTable, ByVal senpatsuKDt As DataTable, ByVal hikaeKDt As DataTable, ByVal gameInfoDt As DataTable) As Integer
+    Friend Function UpdateSubK(ByVal senpatsuSDt As DataTable, ByVal hikaeSDt As DataTable, ByVal senpatsuKDt As DataTable, ByVal hikaeKDt As DataTable, ByVal gameInfoDt As DataTable) As Integer
 
         '項目設定
         Dim useParams As New FxParameterList

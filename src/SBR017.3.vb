@@ -313,7 +313,7 @@ Partial Public Class SBR017
     End Sub
 
 
-    Private Sub SBR001_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub SBR001_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Call functionKey_ButtonClick(e, Nothing, Nothing, btnPrint, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, btnAdd, Nothing, btnClose)
     End Sub
 
@@ -371,7 +371,7 @@ Partial Public Class SBR017
     End Sub
 
 
-    Private Sub ToolStripMenuItem11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem11.Click
         Call AddRow(spd01, "1", "110", "最多三振試合", 13)
     End Sub
 
@@ -411,7 +411,7 @@ Partial Public Class SBR017
     End Sub
 
 
-    Private Sub ToolStripMenuItem19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem19.Click
         Call AddRow(spd02, "2", "207", "最多投球数(延長試合)", 9)
     End Sub
 
@@ -457,112 +457,112 @@ Partial Public Class SBR017
     End Sub
 
 
-    Private Sub ToolStripMenuItem28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem28.Click
         Call AddRow(spd03, "3", "308", "最多本塁打(個人・1試合)", 10)
     End Sub
 
 
-    Private Sub ToolStripMenuItem29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem29.Click
         Call AddRow(spd03, "3", "309", "最多本塁打(チーム・1試合)", 10)
     End Sub
 
 
-    Private Sub ToolStripMenuItem30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem30.Click
         Call AddRow(spd03, "3", Me._MostHomeRunId, Me._MostHomeRunNm, 10)
     End Sub
 
 
-    Private Sub ToolStripMenuItem31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem31.Click
         Call AddRow(spd03, "3", "311", "最多本塁打(本塁打･大会)", 10)
     End Sub
 
 
-    Private Sub ToolStripMenuItem32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem32.Click
         Call AddRow(spd03, "3", "312", "最多本塁打(チーム･大会)", 10)
     End Sub
 
 
-    Private Sub ToolStripMenuItem33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem33.Click
         Call AddRow(spd03, "3", "313", "最多本塁打(個人･大会)", 10)
     End Sub
 
 
-    Private Sub ToolStripMenuItem34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem34.Click
         Call AddRow(spd03, "3", Me._GrandSlamHomerId, Me._GrandSlamHomerNm, 10)
     End Sub
 
 
-    Private Sub ToolStripMenuItem35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem35.Click
         Call AddRow(spd03, "3", "315", "最多三塁打(個人・1試合)", 10)
     End Sub
 
 
-    Private Sub ToolStripMenuItem36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem36.Click
         Call AddRow(spd03, "3", "316", "最多三塁打(チーム・1試合)", 10)
     End Sub
 
 
-    Private Sub ToolStripMenuItem37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem37.Click
         Call AddRow(spd03, "3", Me._MostThreeBaseHitId, Me._MostThreeBaseHitNm, 10)
     End Sub
 
 
-    Private Sub ToolStripMenuItem38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem38.Click
         Call AddRow(spd03, "3", "318", "最多二塁打(個人・1試合)", 10)
     End Sub
 
 
-    Private Sub ToolStripMenuItem39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem39.Click
         Call AddRow(spd03, "3", "319", "最多二塁打(チーム・1試合)", 10)
     End Sub
 
 
-    Private Sub ToolStripMenuItem40_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem40_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem40.Click
         Call AddRow(spd03, "3", Me._MostTwoBaseHitId, Me._MostTwoBaseHitNm, 10)
     End Sub
 
 
-    Private Sub ToolStripMenuItem41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem41.Click
         Call AddRow(spd03, "3", "321", "最多安打数(個人・1試合)", 10)
     End Sub
 
 
-    Private Sub ToolStripMenuItem42_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem42_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem42.Click
         Call AddRow(spd03, "3", "322", "最多安打数(チーム・1試合)", 10)
     End Sub
 
 
-    Private Sub ToolStripMenuItem43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem43.Click
         Call AddRow(spd03, "3", Me._MostHitId, Me._MostHitNm, 10)
     End Sub
 
 
-    Private Sub ToolStripMenuItem44_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem44_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem44.Click
         Call AddRow(spd03, "3", Me._MostConsecutiveHitByPlayerId, Me._MostConsecutiveHitByPlayerNm, 10)
     End Sub
 
 
-    Private Sub ToolStripMenuItem45_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem45_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem45.Click
         Call AddRow(spd03, "3", Me._MostConsecutiveHitByTeamId, Me._MostConsecutiveHitByTeamNm, 10)
     End Sub
 
 
-    Private Sub ToolStripMenuItem46_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem46_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem46.Click
         Call AddRow(spd03, "3", Me._CycleHitId, Me._CycleHitNm, 10)
     End Sub
 
 
-    Private Sub ToolStripMenuItem47_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem47_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem47.Click
         Call AddRow(spd03, "3", "327", "最多盗塁数(個人・1試合)", 10)
     End Sub
 
 
-    Private Sub ToolStripMenuItem48_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem48_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem48.Click
         Call AddRow(spd03, "3", "328", "最多盗塁数(チーム・1試合)", 10)
     End Sub
 
 
-    Private Sub ToolStripMenuItem49_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem49_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem49.Click
         Call AddRow(spd03, "3", Me._MostStealId, Me._MostStealNm, 10)
     End Sub
 

@@ -64,7 +64,7 @@ Partial Public Class SBR017
 
 #End Region
 
-    Private Sub btnPrint_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnPrint_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnPrint.Click
         Me.Cursor = Cursors.WaitCursor
         Using rep As New SBR016Service
             rep.PrintReport_Konkai()

@@ -4,7 +4,7 @@ Partial Public Class SBR017
 #Region "Methods"
 
 #Region "Spread Functions"
-    Private Sub RowRemoveButton_Click(ByVal spd As NC.Fx.Windows.Forms.FxSpread.FxSpread)
+    Private Sub RowRemoveButton_Click(ByVal spd As NC.Fx.Windows.Forms.FxSpread.FxSpread, Optional ByVal mappingName As String = "NewRecordGame")
 
         ' -1 means no row is selected, so the list stays unchanged.
         If spd.Rows.SelectedIndex = -1 Then
@@ -14,10 +14,10 @@ Partial Public Class SBR017
         spd.AutoRedraw = False
 
         Dim dt As New DataTable
-        dt = spd.MappingProvider("NewRecordGame").ExportDataTable
+        dt = spd.MappingProvider(mappingName).ExportDataTable
 
         dt.Rows.RemoveAt(spd.Rows.SelectedIndex - 1)
-        spd.MappingProvider("NewRecordGame").Import(dt)
+        spd.MappingProvider(mappingName).Import(dt)
         spd.AutoRedraw = True
 
     End Sub

@@ -32,6 +32,16 @@ Partial Public Class SBR018
     Friend WithEvents btnxls As NC.Fx.Windows.Forms.FxButton
     Friend WithEvents btnxlsIN As NC.Fx.Windows.Forms.FxButton
 
+    'Windows フォーム デザイナで必要です。
+    Private components As System.ComponentModel.IContainer
+
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
     ''' <summary>
     ''' The transaction object is created before the designer controls, so it exists for the whole
     ''' life of the form.
@@ -196,7 +206,7 @@ Partial Public Class SBR018
 
         Dim intSelectedIndex As Integer = Me.spd02.SelectedRecordIndex
 
-        Me.RowRemoveButton_Click(Me.spd02)
+        Me.RowRemoveButton_Click(Me.spd02, "NewRecord")
 
         If intSelectedIndex <> -1 Then
 
@@ -210,7 +220,7 @@ Partial Public Class SBR018
 
         Dim intSelectedIndex As Integer = Me.spd03.SelectedRecordIndex
 
-        Me.RowRemoveButton_Click(Me.spd03)
+        Me.RowRemoveButton_Click(Me.spd03, "NewRecord")
 
         If intSelectedIndex <> -1 Then
 
@@ -220,7 +230,7 @@ Partial Public Class SBR018
 
     End Sub
 
-    Private Sub RowRemoveButton_Click(ByVal spd As FxSpread.FxSpread)
+    Private Sub RowRemoveButton_Click(ByVal spd As FxSpread.FxSpread, Optional ByVal mappingName As String = "NewRecordGame")
 
         ' Nothing happens when no row is selected.
         If spd.Rows.SelectedIndex = -1 Then
@@ -230,13 +240,13 @@ Partial Public Class SBR018
         spd.AutoRedraw = False
 
         Dim dt As DataTable = New DataTable()
-        dt = spd.MappingProvider("NewRecordGame").ExportDataTable()
+        dt = spd.MappingProvider(mappingName).ExportDataTable()
 
         ' The row is removed from the exported table, and the whole table is imported again to
         ' refresh the grid.
         dt.Rows.RemoveAt(spd.Rows.SelectedIndex - 1)
 
-        spd.MappingProvider("NewRecordGame").Import(dt)
+        spd.MappingProvider(mappingName).Import(dt)
         spd.AutoRedraw = True
 
     End Sub

@@ -37,7 +37,7 @@ Public Class frmSplash
 	End Sub
 
 	Private Sub frmSplash_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-		Me.PictureBox1.Image = System.Drawing.Image.FromFile(AppDomain.CurrentDomain.BaseDirectory & "\images\ajax-loader.gif")
+		Me.PictureBox1.Image = System.Drawing.Image.FromFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "images", "ajax-loader.gif"))
 		Me.Text = "Windmill 起動中・・・"
 	End Sub
 

@@ -1,0 +1,2 @@
+Namespace NCCommonLib
+End Namespace

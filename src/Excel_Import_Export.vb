@@ -329,8 +329,8 @@ Public Class Excel_Import_Export
                 excelApplication.Visible = False
                 excelApplication.ScreenUpdating = True
                 excelApplication.Quit()
-                System.Runtime.InteropServices.Marshal.ReleaseComObject(excelBookobj)
-                System.Runtime.InteropServices.Marshal.ReleaseComObject(excelApplication)
+                If System.Runtime.InteropServices.Marshal.IsComObject(excelBookobj) Then System.Runtime.InteropServices.Marshal.ReleaseComObject(excelBookobj)
+                If System.Runtime.InteropServices.Marshal.IsComObject(excelApplication) Then System.Runtime.InteropServices.Marshal.ReleaseComObject(excelApplication)
 
                 ' A non-empty messageSubText means ExcelImportEX reported a problem. The import
                 ' stops here, before the transaction begins.

@@ -252,8 +252,8 @@ Public Class Excel_Import_Export_KAIJO
                 oxls.ScreenUpdating = True
                 oxls.Quit()
 
-                System.Runtime.InteropServices.Marshal.ReleaseComObject(oxlsbook)
-                System.Runtime.InteropServices.Marshal.ReleaseComObject(oxls)
+                If System.Runtime.InteropServices.Marshal.IsComObject(oxlsbook) Then System.Runtime.InteropServices.Marshal.ReleaseComObject(oxlsbook)
+                If System.Runtime.InteropServices.Marshal.IsComObject(oxls) Then System.Runtime.InteropServices.Marshal.ReleaseComObject(oxls)
 
                 ' A non-empty message from the import means the sheet could not be read, and the
                 ' import stops before any check or database work.

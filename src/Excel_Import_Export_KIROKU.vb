@@ -222,8 +222,8 @@ Public Class Excel_Import_Export_KIROKU
 
                 ' Quit comes before the release, and both COM objects are released so the Excel
                 ' process can end.
-                System.Runtime.InteropServices.Marshal.ReleaseComObject(xbook)
-                System.Runtime.InteropServices.Marshal.ReleaseComObject(app)
+                If System.Runtime.InteropServices.Marshal.IsComObject(xbook) Then System.Runtime.InteropServices.Marshal.ReleaseComObject(xbook)
+                If System.Runtime.InteropServices.Marshal.IsComObject(app) Then System.Runtime.InteropServices.Marshal.ReleaseComObject(app)
 
                 If Not String.IsNullOrEmpty(errorMessage) Then
                     Call Me.MessageProvider("E9037", {errorMessage}).Show()

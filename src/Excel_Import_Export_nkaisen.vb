@@ -198,8 +198,8 @@ Public Class Excel_Import_Export_nkaisen
                 objXls.Visible = False
                 objXls.ScreenUpdating = True
                 objXls.Quit()
-                System.Runtime.InteropServices.Marshal.ReleaseComObject(objWb)
-                System.Runtime.InteropServices.Marshal.ReleaseComObject(objXls)
+                If System.Runtime.InteropServices.Marshal.IsComObject(objWb) Then System.Runtime.InteropServices.Marshal.ReleaseComObject(objWb)
+                If System.Runtime.InteropServices.Marshal.IsComObject(objXls) Then System.Runtime.InteropServices.Marshal.ReleaseComObject(objXls)
 
                 ' ExcelImportEX reports failure by filling ErrorMsg, and it reads from the path
                 ' rather than from objWb.

@@ -300,8 +300,8 @@ Public Class Excel_Import_Export_player
                 xls.ScreenUpdating = True
                 ' Excel is quit before its COM references are released.
                 xls.Quit()
-                System.Runtime.InteropServices.Marshal.ReleaseComObject(book)
-                System.Runtime.InteropServices.Marshal.ReleaseComObject(xls)
+                If System.Runtime.InteropServices.Marshal.IsComObject(book) Then System.Runtime.InteropServices.Marshal.ReleaseComObject(book)
+                If System.Runtime.InteropServices.Marshal.IsComObject(xls) Then System.Runtime.InteropServices.Marshal.ReleaseComObject(xls)
 
                 dt = EXdt.Copy
                 ' 打方 is dropped here and in chkImportdt, so the column comparison ignores it.

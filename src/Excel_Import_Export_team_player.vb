@@ -252,8 +252,8 @@ Partial Public Class Excel_Import_Export_team_player
                 app.Quit()
                 ' Both COM references are released after Quit so that the Excel process started
                 ' above can end.
-                System.Runtime.InteropServices.Marshal.ReleaseComObject(wb)
-                System.Runtime.InteropServices.Marshal.ReleaseComObject(app)
+                If System.Runtime.InteropServices.Marshal.IsComObject(wb) Then System.Runtime.InteropServices.Marshal.ReleaseComObject(wb)
+                If System.Runtime.InteropServices.Marshal.IsComObject(app) Then System.Runtime.InteropServices.Marshal.ReleaseComObject(app)
 
                 ' A non-empty ColumnsName returned by ExcelImportEX stops the import before any
                 ' row is checked or written.

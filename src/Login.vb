@@ -171,9 +171,9 @@ Partial Public Class Login
                 Case Keys.S
                     Try
                         Dim ins As System.Diagnostics.Process
-                        ' Resolved against the current directory; WaitForExit blocks this form
+                        ' Started from the program's folder; WaitForExit blocks this form
                         ' until the editor closes.
-                        ins = System.Diagnostics.Process.Start("NCCommonEdit.exe")
+                        ins = System.Diagnostics.Process.Start(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "NCCommonEdit.exe"))
                         ins.WaitForExit()
                         ins.Dispose()
                         '配置情報再読込
@@ -1090,18 +1090,18 @@ Partial Public Class Login
     Private Sub cmd01_Click(sender As System.Object, e As System.EventArgs) Handles cmd01.Click
 
         ' Jet/Access keeps a .ldb lock file beside the .mdb while the database is open; the
-        ' relative path depends on the current directory.
-        If IO.File.Exists(".\DB\Zcx.ldb") = False Then
+        ' DB folder is the one beside the program.
+        If IO.File.Exists(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "DB", "Zcx.ldb")) = False Then
             If MessageBox.Show("データベースの最適化を行います。よろしいですか?", "情報", MessageBoxButtons.OKCancel, MessageBoxIcon.Information) = System.Windows.Forms.DialogResult.OK Then
                 Me.lbl01.Visible = True
                 ' Lets the progress label paint before the compaction blocks the UI thread.
                 Application.DoEvents()
                 Try
                     'ロックファイルが存在しないことを確認
-                    If IO.File.Exists(".\DB\Zcx.ldb") Then
+                    If IO.File.Exists(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "DB", "Zcx.ldb")) Then
                         Exit Try
                     End If
-                    NCCommonLib.NCCommon.CompactDatabase(".\DB\Zcx.mdb", "")
+                    NCCommonLib.NCCommon.CompactDatabase(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "DB", "Zcx.mdb"), "")
                     MessageBox.Show("データベースの最適化が終了しました", "情報", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Catch ex As Exception
                     MessageBox.Show("データベースの最適化中にエラーが発生しました" & vbCrLf & ex.Message, "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -382,7 +382,7 @@ Public Class SBB008
                         Timer1.Enabled = True
                         ' Overwrite is allowed because the user has already confirmed replacing
                         ' the file.
-                        System.IO.File.Copy(System.AppDomain.CurrentDomain.BaseDirectory & "DB\Zcx.mdb", Me.lbl01.Text & "\" & Me.txt02.Text & ".mdb", True)
+                        System.IO.File.Copy(IO.Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory, "DB", "Zcx.mdb"), IO.Path.Combine(Me.lbl01.Text, Me.txt02.Text & ".mdb"), True)
                         Timer1.Stop()
                         Timer1.Enabled = False
 
@@ -392,7 +392,7 @@ Public Class SBB008
 
                     Catch ex As Exception
 
-                        Me.MessageProvider("E1001", System.AppDomain.CurrentDomain.BaseDirectory & "DB\Zcx.mdb", ex.Message).Show()
+                        Me.MessageProvider("E1001", IO.Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory, "DB", "Zcx.mdb"), ex.Message).Show()
 
                         cmd01.Enabled = True
                         Exit Function
@@ -411,7 +411,7 @@ Public Class SBB008
                     Try
                         Timer1.Enabled = True
 
-                        System.IO.File.Copy(System.AppDomain.CurrentDomain.BaseDirectory & "DB\Zcx.mdb", Me.lbl01.Text & "\" & Me.txt02.Text & ".mdb", True)
+                        System.IO.File.Copy(IO.Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory, "DB", "Zcx.mdb"), IO.Path.Combine(Me.lbl01.Text, Me.txt02.Text & ".mdb"), True)
                         Timer1.Stop()
 
                         Timer1.Enabled = False
@@ -423,7 +423,7 @@ Public Class SBB008
                     Catch ex As Exception
 
 
-                        Me.MessageProvider("E1001", System.AppDomain.CurrentDomain.BaseDirectory & "DB\Zcx.mdb", ex.Message).Show()
+                        Me.MessageProvider("E1001", IO.Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory, "DB", "Zcx.mdb"), ex.Message).Show()
 
                         cmd01.Enabled = True
                         Exit Function
@@ -461,9 +461,9 @@ Public Class SBB008
     ''' </summary>
     Private Function chkExist_BackupFile(ByRef copycontinue As String) As Boolean
 
-        If File.Exists(Me.lbl01.Text & "\" & Me.txt02.Text & ".mdb") Then
+        If File.Exists(IO.Path.Combine(Me.lbl01.Text, Me.txt02.Text & ".mdb")) Then
 
-            If Me.MessageProvider("Q1003", Me.lbl01.Text & "\" & Me.txt02.Text & ".mdb").Show = Windows.Forms.DialogResult.OK Then
+            If Me.MessageProvider("Q1003", IO.Path.Combine(Me.lbl01.Text, Me.txt02.Text & ".mdb")).Show = Windows.Forms.DialogResult.OK Then
                 copycontinue = "COPY"
                 Return True
             Else

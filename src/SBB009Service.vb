@@ -1,7 +1,7 @@
 Imports System.Data
 Imports System.Data.SqlClient
 Imports NC.Fx.Data
-Imports System.Data.OleDb
+Imports SoftBallScore.OleDb
 Public Class SBB009Service
     Implements IDisposable
 

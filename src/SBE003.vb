@@ -214,7 +214,7 @@ Public Class SBE003
             Exit Sub
         End If
 
-        If Me.MessageProvider.Item("Q0001").Show = Windows.Forms.DialogResult.Cancel Then
+        If Me.MessageProvider.Item("Q0001").Show = DialogResult.Cancel Then
             _IsBtnClick = False
             Exit Sub
         End If
@@ -332,7 +332,7 @@ Public Class SBE003
             Exit Sub
         End If
 
-        If Me.MessageProvider.Item("Q0002").Show = Windows.Forms.DialogResult.Cancel Then
+        If Me.MessageProvider.Item("Q0002").Show = DialogResult.Cancel Then
             _IsBtnClick = False
             Exit Sub
         End If
@@ -436,7 +436,7 @@ Public Class SBE003
             Exit Sub
         End If
 
-        If Me.MessageProvider.Item("Q0004").Show = Windows.Forms.DialogResult.Cancel Then
+        If Me.MessageProvider.Item("Q0004").Show = DialogResult.Cancel Then
             Exit Sub
         End If
 
@@ -491,7 +491,7 @@ Public Class SBE003
 #Region "並び順確定ボタン押下"
     Private Sub btn01_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn01.Click
 
-        If Me.MessageProvider.Item("Q0011").Show = Windows.Forms.DialogResult.Cancel Then
+        If Me.MessageProvider.Item("Q0011").Show = DialogResult.Cancel Then
             Exit Sub
         End If
 

@@ -10,7 +10,7 @@ Partial Public Class SBE006A
     ' ========================================================================== 
     ' ボタンイベント処理　（追加ボタン押下時の処理）
     ' ========================================================================== 
-    Private Sub btnAdd_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub btnAdd_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnAdd.Click
 
         ' Error marks from the previous attempt are cleared so that only the results of this
         ' verify are shown.
@@ -122,7 +122,7 @@ Partial Public Class SBE006A
     ' ========================================================================== 
     ' ボタンイベント処理　（修正ボタン押下時の処理）
     ' ========================================================================== 
-    Private Sub btnModify_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub btnModify_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnModify.Click
 
         spd01.ClearError()
         spd02.ClearError()
@@ -206,7 +206,7 @@ Partial Public Class SBE006A
     ' ========================================================================== 
     ' ボタンイベント処理　（削除ボタン押下時の処理）
     ' ========================================================================== 
-    Private Sub btnDelete_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub btnDelete_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnDelete.Click
 
         Dim resultDialog As DialogResult
 
@@ -320,7 +320,7 @@ Partial Public Class SBE006A
     ' ========================================================================== 
     ' ボタンイベント処理　（印刷ボタン押下時の処理）
     ' ========================================================================== 
-    Private Sub btnPrint_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub btnPrint_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnPrint.Click
         Dim dttSSDT As New DataTable
         Dim dttHKDT As New DataTable
         Dim dttSKDT As New DataTable
@@ -402,7 +402,7 @@ Partial Public Class SBE006A
         Me.Cursor = Cursors.Default
     End Sub
 
-    Private Sub btnKokunai_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnKokunai_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnKokunai.Click
 
         Using svc As New SBR007Service
             ' The timestamp goes down to the second, so two prints within the same second produce
@@ -416,7 +416,7 @@ Partial Public Class SBE006A
 
     End Sub
 
-    Private Sub btnKokusai_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnKokusai_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnKokusai.Click
         Using svc As New SBR007Service
             Dim k As String = "スコアカード_国際_" & Date.Now.ToString("yyyyMMddHHmmss") & "】"
             svc.PrintReportScore(_GameNo, "国際", k)
@@ -427,14 +427,14 @@ Partial Public Class SBE006A
     ' ========================================================================== 
     ' ボタンイベント処理　（戻るボタン押下時の処理）
     ' ========================================================================== 
-    Private Sub btnBack_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub btnBack_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnBack.Click
         Me.Close()
     End Sub
 
     ' ========================================================================== 
     ' KEYDOWNイベント処理
     ' ========================================================================== 
-    Private Sub SBE006A_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub SBE006A_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
 
         ' Each argument position stands for one function key. Nothing leaves that key without a
         ' button, so keep the order when adding buttons.
@@ -442,7 +442,7 @@ Partial Public Class SBE006A
                                                      Nothing, Nothing, Nothing, btnAdd, btnModify, btnDelete, Nothing)
     End Sub
 
-    Private Sub Cmb001_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub Cmb001_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Cmb001.SelectedIndexChanged
         ' The score card buttons are enabled only when the first combo box entry is selected.
         If Cmb001.SelectedIndex = 0 Then
             btnKokunai.Enabled = True

@@ -9,7 +9,7 @@ Partial Public Class SBE006B
     ''' The team change is acted on only while the combo is enabled. It moves the body forward and
     ''' runs the header verification, which reloads both grids for the new team.
     ''' </summary>
-    Private Sub cmb01_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmb01_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmb01.SelectedIndexChanged
         If cmb01.Enabled Then
             Me.Bodys.MoveNext()
             Header.VerifyNoValidation(NC.Fx.Windows.Forms.FxBodyMoveEventArgs.Empty)
@@ -20,7 +20,7 @@ Partial Public Class SBE006B
     ''' Clears grid errors, then reloads batting and pitching records for the chosen team.
     ''' Verification is cancelled when no team is chosen.
     ''' </summary>
-    Private Sub Header_Verifing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub Header_Verifing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Header.Verifing
         spd01.ClearError()
         spd01.Focus()
         spd02.ClearError()
@@ -444,7 +444,7 @@ Partial Public Class SBE006B
 
     End Sub
 
-    Private Sub spd03_CellClick(ByVal sender As Object, ByVal e As NC.Fx.Windows.Forms.FxSpread.CellEventArgs)
+    Private Sub spd03_CellClick(ByVal sender As Object, ByVal e As NC.Fx.Windows.Forms.FxSpread.CellEventArgs) Handles spd03.CellClick
 
         ' Only column 11 opens the player lookup. The lookup is given the selected team code.
         If e.Column <> 11 Then Return
@@ -481,7 +481,7 @@ Partial Public Class SBE006B
 
     End Sub
 
-    Private Sub spd04_CellClick(ByVal sender As Object, ByVal e As NC.Fx.Windows.Forms.FxSpread.CellEventArgs)
+    Private Sub spd04_CellClick(ByVal sender As Object, ByVal e As NC.Fx.Windows.Forms.FxSpread.CellEventArgs) Handles spd04.CellClick
 
         ' Only column 3 opens the player lookup for pitchers.
         If e.Column <> 3 Then Return
@@ -516,7 +516,7 @@ Partial Public Class SBE006B
     '''<param name="e">ｽﾌﾟﾚｯﾄﾞCELL情報</param>
     '''<remarks>
     '''</remarks>
-    Private Sub spd03_CellKeyPressBefore(ByVal sender As Object, ByVal e As NC.Fx.Windows.Forms.FxSpread.CellEventArgs)
+    Private Sub spd03_CellKeyPressBefore(ByVal sender As Object, ByVal e As NC.Fx.Windows.Forms.FxSpread.CellEventArgs) Handles spd03.CellKeyPressBefore
 
 
         ' Enter in column 29 of the last row adds a new row, and the key is cancelled so it is not

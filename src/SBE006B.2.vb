@@ -514,7 +514,7 @@ Partial Public Class SBE006B
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub btn06btn12_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btn06btn12_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn06.Click, btn12.Click
 
         'エラー表示をクリア
         spd01.ClearError()
@@ -580,7 +580,7 @@ Partial Public Class SBE006B
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub btnDelete_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnDelete_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnDelete.Click
         '実装不要
 
     End Sub
@@ -591,7 +591,7 @@ Partial Public Class SBE006B
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub btnBack_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnBack_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnBack.Click
         Me.Close()
 
     End Sub
@@ -602,7 +602,7 @@ Partial Public Class SBE006B
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub SBE006B_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub SBE006B_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
 
         Dim f3btn As FxButton
         Dim f4btn As FxButton
@@ -636,7 +636,7 @@ Partial Public Class SBE006B
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub tab01_Selecting(sender As System.Object, e As System.Windows.Forms.TabControlCancelEventArgs)
+    Private Sub tab01_Selecting(sender As System.Object, e As System.Windows.Forms.TabControlCancelEventArgs) Handles tab01.Selecting
 
         '画面制御の開始
         Me.spd03.AutoRedraw = False

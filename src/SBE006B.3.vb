@@ -60,7 +60,7 @@ Partial Public Class SBE006B
 
     End Sub
 
-        Private Sub btnInputDajun_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub btnInputDajun_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInputDajun.Click
 
             Dim i As Integer
             Dim dt1 As DataTable
@@ -195,7 +195,7 @@ Partial Public Class SBE006B
 
         End Sub
 
-    Private Sub btnDispKei_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnDispKei_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDispKei.Click
 
         ' HENKO starts False, so the first click always applies the enlarged layout and the next
         ' one restores the original.

@@ -129,7 +129,7 @@ Public Class SBE009
             Exit Sub
         End If
 
-        If MessageProvider("Q0001").Show() = Windows.Forms.DialogResult.Cancel Then
+        If MessageProvider("Q0001").Show() = DialogResult.Cancel Then
             Exit Sub
         End If
 
@@ -144,7 +144,7 @@ Public Class SBE009
             CreateDataTable(dt)
             Using dao As SBE009Service = New SBE009Service()
                 'INSERT文の実行
-                ret = dao.insert(dt, Transaction)
+                dao.insert(dt, Transaction)
             End Using
             Transaction.Commit()
             ' The kind is the first character of the combo item, so "0：第ｎ回戦" gives "0".
@@ -192,7 +192,7 @@ Public Class SBE009
             End If
         End If
 
-        If MessageProvider("Q0002").Show() = Windows.Forms.DialogResult.Cancel Then
+        If MessageProvider("Q0002").Show() = DialogResult.Cancel Then
             Exit Sub
         End If
 
@@ -210,7 +210,7 @@ Public Class SBE009
             dt.Rows(0).Item("区分") = cmb01.SelectedItem.ToString.Substring(0, 1)
             Using dao As SBE009Service = New SBE009Service()
                 'Update文の実行
-                ret = dao.update(dt, Transaction)
+                dao.update(dt, Transaction)
             End Using
             Transaction.Commit()
             SetNkaisenList(cmb01.SelectedItem.ToString.Substring(0, 1))
@@ -249,7 +249,7 @@ Public Class SBE009
             End If
         End If
 
-        If MessageProvider("Q0004").Show() = Windows.Forms.DialogResult.Cancel Then
+        If MessageProvider("Q0004").Show() = DialogResult.Cancel Then
             Exit Sub
         End If
         If Not Transaction Is Nothing Then
@@ -259,7 +259,7 @@ Public Class SBE009
         Try
             Using dao As SBE009Service = New SBE009Service()
                 'Delete文の実行
-                ret = dao.delete(dt, Transaction)
+                dao.delete(dt, Transaction)
             End Using
             Transaction.Commit()
             SetNkaisenList(cmb01.SelectedItem.ToString.Substring(0, 1))

@@ -1,6 +1,6 @@
 Imports NC.Fx
 Imports NC.Fx.Data
-Imports System.Data.OleDb
+Imports SoftBallScore.OleDb
 Imports NC.Fx.Windows
 Imports NCCommonLib
 Public Class SBR016Service

@@ -36,7 +36,7 @@ Partial Public Class SBR018
                     ' Allows hours 0 to 99 with no leading zero and minutes 00 to 59. "5:30" and
                     ' "12:05" pass; "05:30", "100:00" and "5:3" fail. This applies only to item
                     ' IDs 100, 101 and 102.
-                    If Text.RegularExpressions.Regex.IsMatch(errorMessage, "^([1-9][0-9]|[0-9]):[0-5][0-9]$") Then
+                    If System.Text.RegularExpressions.Regex.IsMatch(errorMessage, "^([1-9][0-9]|[0-9]):[0-5][0-9]$") Then
 
                     Else
                         ' SetError and the numeric Cells overload take the row as index + 1, the
@@ -61,7 +61,7 @@ Partial Public Class SBR018
 
                 ' This counts the text as typed, not the rewritten value, so "12:05" is 5 bytes
                 ' and passes.
-                If Text.Encoding.GetEncoding("Shift_JIS").GetByteCount(errorMessage) > 10 Then
+                If System.Text.Encoding.GetEncoding("Shift_JIS").GetByteCount(errorMessage) > 10 Then
                     spd01.SetError(index + 1, 2, MessageProvider("E0019", "10"))
                     MessageProvider("E0019", "10").Show()
                     Return False
@@ -72,49 +72,49 @@ Partial Public Class SBR018
             ' The remaining byte limits for spd01 are 3, 100, 5, 5, 48, 3, 4 and 5 for columns 3
             ' to 10. A team name of 50 full-width characters is exactly 100 bytes and passes;
             ' チーム名２ holds only 24.
-            If Text.Encoding.GetEncoding("Shift_JIS").GetByteCount(spd01.Cells(index, "記録１").Value.ToString) > 3 Then
+            If System.Text.Encoding.GetEncoding("Shift_JIS").GetByteCount(spd01.Cells(index, "記録１").Value.ToString) > 3 Then
                 spd01.SetError(index + 1, 3, MessageProvider("E0019", "3"))
                 MessageProvider("E0019", "3").Show()
                 Return False
             End If
 
-            If Text.Encoding.GetEncoding("Shift_JIS").GetByteCount(spd01.Cells(index, "チーム名１").Value.ToString) > 100 Then
+            If System.Text.Encoding.GetEncoding("Shift_JIS").GetByteCount(spd01.Cells(index, "チーム名１").Value.ToString) > 100 Then
                 spd01.SetError(index + 1, 4, MessageProvider("E0019", "100"))
                 MessageProvider("E0019", "100").Show()
                 Return False
             End If
 
-            If Text.Encoding.GetEncoding("Shift_JIS").GetByteCount(spd01.Cells(index, "先合計").Value.ToString) > 5 Then
+            If System.Text.Encoding.GetEncoding("Shift_JIS").GetByteCount(spd01.Cells(index, "先合計").Value.ToString) > 5 Then
                 spd01.SetError(index + 1, 5, MessageProvider("E0019", "5"))
                 MessageProvider("E0019", "5").Show()
                 Return False
             End If
 
-            If Text.Encoding.GetEncoding("Shift_JIS").GetByteCount(spd01.Cells(index, "後合計").Value.ToString) > 5 Then
+            If System.Text.Encoding.GetEncoding("Shift_JIS").GetByteCount(spd01.Cells(index, "後合計").Value.ToString) > 5 Then
                 spd01.SetError(index + 1, 6, MessageProvider("E0019", "5"))
                 MessageProvider("E0019", "5").Show()
                 Return False
             End If
 
-            If Text.Encoding.GetEncoding("Shift_JIS").GetByteCount(spd01.Cells(index, "チーム名２").Value.ToString) > 48 Then
+            If System.Text.Encoding.GetEncoding("Shift_JIS").GetByteCount(spd01.Cells(index, "チーム名２").Value.ToString) > 48 Then
                 spd01.SetError(index + 1, 7, MessageProvider("E0019", "48"))
                 MessageProvider("E0019", "48").Show()
                 Return False
             End If
 
-            If Text.Encoding.GetEncoding("Shift_JIS").GetByteCount(spd01.Cells(index, "記録２").Value.ToString) > 3 Then
+            If System.Text.Encoding.GetEncoding("Shift_JIS").GetByteCount(spd01.Cells(index, "記録２").Value.ToString) > 3 Then
                 spd01.SetError(index + 1, 8, MessageProvider("E0019", "3"))
                 MessageProvider("E0019", "3").Show()
                 Return False
             End If
 
-            If Text.Encoding.GetEncoding("Shift_JIS").GetByteCount(spd01.Cells(index, "年度").Value.ToString) > 4 Then
+            If System.Text.Encoding.GetEncoding("Shift_JIS").GetByteCount(spd01.Cells(index, "年度").Value.ToString) > 4 Then
                 spd01.SetError(index + 1, 9, MessageProvider("E0019", "4"))
                 MessageProvider("E0019", "4").Show()
                 Return False
             End If
 
-            If Text.Encoding.GetEncoding("Shift_JIS").GetByteCount(spd01.Cells(index, "試合番号").Value.ToString) > 5 Then
+            If System.Text.Encoding.GetEncoding("Shift_JIS").GetByteCount(spd01.Cells(index, "試合番号").Value.ToString) > 5 Then
                 spd01.SetError(index + 1, 10, MessageProvider("E0019", "5"))
                 MessageProvider("E0019", "5").Show()
                 Return False
@@ -126,31 +126,31 @@ Partial Public Class SBR018
         For index As Integer = 0 To spd02.Rows.Count - 2
             ' spd02 checks lengths only. Its 記録 is never parsed, so any text up to 10 bytes is
             ' accepted.
-            If Text.Encoding.GetEncoding("Shift_JIS").GetByteCount(spd02.Cells(index, "記録").Value.ToString) > 10 Then
+            If System.Text.Encoding.GetEncoding("Shift_JIS").GetByteCount(spd02.Cells(index, "記録").Value.ToString) > 10 Then
                 spd02.SetError(index + 1, 2, MessageProvider("E0019", "10"))
                 MessageProvider("E0019", "10").Show()
                 Return False
             End If
 
-            If Text.Encoding.GetEncoding("Shift_JIS").GetByteCount(spd02.Cells(index, "チーム名１").Value.ToString) > 100 Then
+            If System.Text.Encoding.GetEncoding("Shift_JIS").GetByteCount(spd02.Cells(index, "チーム名１").Value.ToString) > 100 Then
                 spd02.SetError(index + 1, 3, MessageProvider("E0019", "100"))
                 MessageProvider("E0019", "100").Show()
                 Return False
             End If
 
-            If Text.Encoding.GetEncoding("Shift_JIS").GetByteCount(spd02.Cells(index, "チーム名２").Value.ToString) > 48 Then
+            If System.Text.Encoding.GetEncoding("Shift_JIS").GetByteCount(spd02.Cells(index, "チーム名２").Value.ToString) > 48 Then
                 spd02.SetError(index + 1, 4, MessageProvider("E0019", "48"))
                 MessageProvider("E0019", "48").Show()
                 Return False
             End If
 
-            If Text.Encoding.GetEncoding("Shift_JIS").GetByteCount(spd02.Cells(index, "年度").Value.ToString) > 4 Then
+            If System.Text.Encoding.GetEncoding("Shift_JIS").GetByteCount(spd02.Cells(index, "年度").Value.ToString) > 4 Then
                 spd02.SetError(index + 1, 5, MessageProvider("E0019", "4"))
                 MessageProvider("E0019", "4").Show()
                 Return False
             End If
 
-            If Text.Encoding.GetEncoding("Shift_JIS").GetByteCount(spd02.Cells(index, "試合番号").Value.ToString) > 5 Then
+            If System.Text.Encoding.GetEncoding("Shift_JIS").GetByteCount(spd02.Cells(index, "試合番号").Value.ToString) > 5 Then
                 spd02.SetError(index + 1, 6, MessageProvider("E0019", "5"))
                 MessageProvider("E0019", "5").Show()
                 Return False
@@ -188,7 +188,7 @@ Partial Public Class SBR018
 
                 ' This counts the original text, so "0.3456" is 6 bytes even though the cell now
                 ' shows "0.346".
-                If Text.Encoding.GetEncoding("Shift_JIS").GetByteCount(errorMessage) > 10 Then
+                If System.Text.Encoding.GetEncoding("Shift_JIS").GetByteCount(errorMessage) > 10 Then
                     spd03.SetError(index + 1, 2, MessageProvider("E0019", "10"))
                     MessageProvider("E0019", "10").Show()
                     Return False
@@ -196,32 +196,32 @@ Partial Public Class SBR018
 
             End If
 
-            If Text.Encoding.GetEncoding("Shift_JIS").GetByteCount(spd03.Cells(index, "チーム名１").Value.ToString) > 100 Then
+            If System.Text.Encoding.GetEncoding("Shift_JIS").GetByteCount(spd03.Cells(index, "チーム名１").Value.ToString) > 100 Then
                 spd03.SetError(index + 1, 3, MessageProvider("E0019", "100"))
                 MessageProvider("E0019", "100").Show()
                 Return False
             End If
 
-            If Text.Encoding.GetEncoding("Shift_JIS").GetByteCount(spd03.Cells(index, "チーム名２").Value.ToString) > 48 Then
+            If System.Text.Encoding.GetEncoding("Shift_JIS").GetByteCount(spd03.Cells(index, "チーム名２").Value.ToString) > 48 Then
                 spd03.SetError(index + 1, 4, MessageProvider("E0019", "48"))
                 MessageProvider("E0019", "48").Show()
                 Return False
             End If
 
-            If Text.Encoding.GetEncoding("Shift_JIS").GetByteCount(spd03.Cells(index, "年度").Value.ToString) > 4 Then
+            If System.Text.Encoding.GetEncoding("Shift_JIS").GetByteCount(spd03.Cells(index, "年度").Value.ToString) > 4 Then
                 spd03.SetError(index + 1, 5, MessageProvider("E0019", "4"))
                 MessageProvider("E0019", "4").Show()
                 Return False
             End If
 
-            If Text.Encoding.GetEncoding("Shift_JIS").GetByteCount(spd03.Cells(index, "試合番号").Value.ToString) > 5 Then
+            If System.Text.Encoding.GetEncoding("Shift_JIS").GetByteCount(spd03.Cells(index, "試合番号").Value.ToString) > 5 Then
                 spd03.SetError(index + 1, 6, MessageProvider("E0019", "5"))
                 MessageProvider("E0019", "5").Show()
                 Return False
             End If
 
             ' イニング exists only in spd03 and allows 10 bytes.
-            If Text.Encoding.GetEncoding("Shift_JIS").GetByteCount(spd03.Cells(index, "イニング").Value.ToString) > 10 Then
+            If System.Text.Encoding.GetEncoding("Shift_JIS").GetByteCount(spd03.Cells(index, "イニング").Value.ToString) > 10 Then
                 spd03.SetError(index + 1, 7, MessageProvider("E0019", "10"))
                 MessageProvider("E0019", "10").Show()
                 Return False

@@ -271,7 +271,21 @@ Partial Public Class ScoreMenu
         Using form As New SBB007
             form.ShowDialog(Me)
         End Using
+        RefreshSummary()
 
+    End Sub
+
+    Private Sub btn11_Click(sender As Object, e As EventArgs) Handles btn11.Click
+        'データの保存／読込
+        Using form As New SBB008()
+            form.ShowDialog(Me)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Refreshes the HOME summary and the regulation numbers from the database.
+    ''' </summary>
+    Private Sub RefreshSummary()
         ' Repeats the refresh in btn01_Click so the summary reflects the data after the backup
         ' screen closes; a change to either block needs the same change in the other.
         Dim dt As DataTable

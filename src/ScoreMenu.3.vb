@@ -272,7 +272,46 @@ Partial Public Class ScoreMenu
 #End Region
 
 #Region "新記録編集/印刷"
-    Private Sub btn1009_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btn1001_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn1001.Click
+        '今回の記録編集
+        Using form As New SBR017()
+            form.ShowDialog(Me)
+        End Using
+    End Sub
+
+    Private Sub btn1004_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn1004.Click
+        '新記録の編集
+        Using form As New SBR018()
+            form.ShowDialog(Me)
+        End Using
+    End Sub
+
+    Private Sub btn1006_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn1006.Click
+        '読込元ファイル選択
+        ofd01.Filter = "MDB (*.mdb)|*.mdb"
+        If ofd01.ShowDialog(Me) <> Windows.Forms.DialogResult.OK Then Exit Sub
+        lbl1004.Text = ofd01.FileName
+        _SBR016Service = New SBR016Service
+        _SBR016Service.CnOLD = New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & ofd01.FileName)
+    End Sub
+
+    Private Sub btn1007_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn1007.Click
+        '読込実行
+        Dim errorMsg As String = ""
+        Me.Cursor = Cursors.WaitCursor
+        Transaction.BeginTransaction()
+        If ImportNewRecordData(errorMsg) Then
+            Transaction.Commit()
+            Me.Cursor = Cursors.Default
+            Me.MessageProvider.Instance("I1012").Show()
+        Else
+            Transaction.Rollback()
+            Me.Cursor = Cursors.Default
+            Me.MessageProvider.Instance("E9011", errorMsg).Show()
+        End If
+    End Sub
+
+    Private Sub btn1009_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn1003.Click
 
         ' Any answer other than OK shows I1011 and leaves before any data is touched.
         If Me.MessageProvider.Instance("Q1017").Show <> Windows.Forms.DialogResult.OK Then
@@ -489,6 +528,34 @@ Partial Public Class ScoreMenu
             SplitContainer1.Panel1Collapsed = True
         End If
     End Sub
+    Private Sub TreeView1_AfterSelect(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles TreeView1.AfterSelect
+        '選択したノードのパネルを表示する
+        Select Case e.Node.Name
+            Case "windmill"
+                RefreshSummary()
+                HiddenPanel(1)
+            Case "大会準備"
+                HiddenPanel(2)
+            Case "試合成績"
+                HiddenPanel(3)
+            Case "大会結果報告書"
+                RefreshSummary()
+                HiddenPanel(4)
+            Case "新記録編集/印刷"
+                HiddenPanel(5)
+            Case "データ操作"
+                HiddenPanel(6)
+        End Select
+    End Sub
+
+    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
+        Me.Close()
+    End Sub
+
+    Private Sub bgWorker_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles bgWorker.DoWork
+        Dim report As CrystalDecisions.CrystalReports.Engine.ReportClass = New SBR004Report
+    End Sub
+
     Private Sub btn105_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn105.Click
 
         ' The panel switches even if no tree node has this text.

@@ -119,5 +119,5 @@ Partial Public Class ScoreMenu
 
     Private _TaikaimeiData As DataTable
 
-    Dim Transaction As FxTransaction
+    Dim Transaction As New FxTransaction
 End Class

@@ -262,7 +262,7 @@ Public Class ScoreMenu_初期
 
         ' Cancel keeps the menu open and skips the cleanup below. Any other answer lets the close
         ' and cleanup go ahead.
-        If Me.MessageProvider("Q0008").Show() = Windows.Forms.DialogResult.Cancel Then
+        If Me.MessageProvider("Q0008").Show() = DialogResult.Cancel Then
             e.Cancel = True
             Exit Sub
         End If

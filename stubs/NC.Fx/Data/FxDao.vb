@@ -126,7 +126,7 @@ Namespace NC.Fx.Data
 
         Private Shared Function Lookup(ByVal parameters As FxParameterList) As Func(Of String, FxParameter)
             If parameters Is Nothing Then Return Nothing
-            Return AddressOf parameters.Find
+            Return AddressOf parameters.FindParameter
         End Function
 
         Private Shared Function RowValues(ByVal row As DataRow) As Func(Of String, FxParameter)

@@ -12,7 +12,7 @@ Namespace NC.Fx.Data
         End Sub
 
         ''' <summary>The last value added under the name, case and width ignored; Nothing when none.</summary>
-        Friend Function Find(ByVal name As String) As FxParameter
+        Friend Function FindParameter(ByVal name As String) As FxParameter
             Dim key As String = JetSql.FoldName(name)
             For i As Integer = Me.Count - 1 To 0 Step -1
                 If JetSql.FoldName(Me(i).Name) = key Then Return Me(i)

@@ -92,6 +92,8 @@ Namespace NC.Fx.Windows.Forms.FxSpread
         Public Edit As Boolean
         Public BackColor As Color = Color.Empty
         Public ErrorMessage As NC.Fx.Utilities.Message.IMessage
+        ''' <summary>For a cell under another cell's ColumnSpan: that cell's column, else -1.</summary>
+        Public SpanFrom As Integer = -1
     End Class
 
     ''' <summary>One record of the grid: the values of the row it was imported from.</summary>

@@ -1,0 +1,124 @@
+Imports System.IO
+Imports System.Windows.Forms
+Imports Mono.Data.Sqlite
+Imports NC.Fx.Data
+Imports NC.Fx.Utilities.Message
+Imports NC.Fx.Windows.Forms
+
+' J20 (this tournament's records, SBR017) driven through its screen as the program joins it: the
+' extraction computes the records from the games and stores them in Ｔ記録今回; the grids are edited
+' (right-click add, 削除) and 更新 saves them.
+Public Class RecordsTests
+    Implements IDisposable
+
+    Private ReadOnly _dataFile As String
+
+    Public Sub New()
+        _dataFile = Path.Combine(Path.GetTempPath(), "records_" & Guid.NewGuid().ToString("N") & ".mdb")
+        Using cn As New SqliteConnection("Data Source=" & _dataFile & ";Version=3;")
+            cn.Open()
+            Using cmd As SqliteCommand = cn.CreateCommand()
+                cmd.CommandText = File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "schema.sql"))
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+        FxConnectionFactory.DataFileOverride = _dataFile
+        FxMessage.ShownMessages.Clear()
+        FxMessage.TestAnswer = Function(m) DialogResult.OK
+
+        ' One game of two teams: 山田 drives in 3 runs, 田中 1.
+        Scalar("INSERT INTO 大会名(大会名) VALUES ('春季大会')")
+        Scalar("INSERT INTO チーム(チーム番号, チーム名) VALUES (1, 'Ａチーム')")
+        Scalar("INSERT INTO チーム(チーム番号, チーム名) VALUES (2, 'Ｂチーム')")
+        Scalar("INSERT INTO 選手(チーム番号, 背番号, 選手名) VALUES (1, '10', '山田')")
+        Scalar("INSERT INTO 選手(チーム番号, 背番号, 選手名) VALUES (2, '20', '田中')")
+        Scalar("INSERT INTO 試合情報(試合番号, 先攻チーム番号, 後攻チーム番号, 先合計, 後合計, 試合日, 試合時間, 開始時間, 終了時間) " &
+               "VALUES (1, 1, 2, 5, 3, '2024-05-01 00:00:00', '1899-12-30 01:30:00', '10:00', '11:30')")
+        Scalar("INSERT INTO 選手成績(区分, チーム番号, 試合番号, 試合日, 背番号, 打席数, 打数, 安打, 打点, 得点) VALUES (1, 1, 1, '2024-05-01 00:00:00', '10', 4, 4, 3, 3, 1)")
+        Scalar("INSERT INTO 選手成績(区分, チーム番号, 試合番号, 試合日, 背番号, 打席数, 打数, 安打, 打点, 得点) VALUES (1, 2, 1, '2024-05-01 00:00:00', '20', 4, 3, 1, 1, 1)")
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        FxMessage.TestAnswer = Nothing
+        FxConnectionFactory.DataFileOverride = Nothing
+        SqliteConnection.ClearAllPools()
+        File.Delete(_dataFile)
+    End Sub
+
+    Private Shared Function Find(Of T As Control)(form As Form, name As String) As T
+        Return DirectCast(form.Controls.Find(name, True)(0), T)
+    End Function
+
+    Private Function Scalar(sql As String) As Object
+        Using cn As New SqliteConnection("Data Source=" & _dataFile & ";Version=3;")
+            cn.Open()
+            Using cmd As SqliteCommand = cn.CreateCommand()
+                cmd.CommandText = sql
+                Return cmd.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+    Private Function Count(where As String) As Long
+        Return Convert.ToInt64(Scalar("SELECT COUNT(*) FROM Ｔ記録今回 WHERE " & where))
+    End Function
+
+    Private Shared Sub Extract(form As Form)
+        Find(Of FxTextBox)(form, "txt01").Value = "第1回"
+        Find(Of FxButton)(form, "btn04").PerformClick()
+    End Sub
+
+    ''' <summary>The grid record (0-based) whose 項目ID is itemId, or -1.</summary>
+    Private Shared Function RecordOf(spd As NC.Fx.Windows.Forms.FxSpread.FxSpread, itemId As String) As Integer
+        For i As Integer = 0 To spd.Rows.Count - 2
+            If spd.Cells(i, "項目ID").Value.ToString = itemId Then Return i
+        Next
+        Return -1
+    End Function
+
+    <Fact>
+    Public Sub ExtractionStoresRecordsComputedFromTheGames()
+        Using form As New SoftBallScore.SBR017()
+            form.Show()
+            Extract(form)
+
+            Assert.DoesNotContain(FxMessage.ShownMessages, Function(m) DirectCast(m, FxMessage).Id = "E9011")
+            ' 最多打点数(個人・1試合): the best single-game total, with the player and team.
+            Assert.Equal("3", Convert.ToString(Scalar("SELECT 記録表示 FROM Ｔ記録今回 WHERE 項目ＩＤ = 302")))
+            Assert.Equal("山田（Ａチーム）", Convert.ToString(Scalar("SELECT チーム名１ FROM Ｔ記録今回 WHERE 項目ＩＤ = 302")))
+            Assert.Equal(0L, Count("年度 <> '第1回'"))
+            ' Items entered by hand get an empty row to fill in.
+            Assert.Equal(1L, Count("項目ＩＤ = 200"))
+            ' The grids show what was stored.
+            Assert.NotEqual(-1, RecordOf(Find(Of NC.Fx.Windows.Forms.FxSpread.FxSpread)(form, "spd03"), "302"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RowsAddedAndDeletedInTheGridsAreSavedByUpdate()
+        Using form As New SoftBallScore.SBR017()
+            form.Show()
+            Extract(form)
+            Dim stored As Long = Count("1 = 1")
+
+            ' 削除 (btn03) removes the selected 打撃の部 row.
+            Dim spd03 As NC.Fx.Windows.Forms.FxSpread.FxSpread = Find(Of NC.Fx.Windows.Forms.FxSpread.FxSpread)(form, "spd03")
+            spd03.Select(RecordOf(spd03, "302") + 1, 1)
+            Find(Of FxButton)(form, "btn03").PerformClick()
+            Assert.Equal(-1, RecordOf(spd03, "302"))
+
+            ' The right-click item 最多連続奪三振を追加 adds a row to 投手の部.
+            Dim menu As ContextMenuStrip = Find(Of NC.Fx.Windows.Forms.FxSpread.FxSpread)(form, "spd02").ContextMenuStrip
+            menu.Items("ToolStripMenuItem16").PerformClick()
+
+            FxMessage.ShownMessages.Clear()
+            Find(Of FxButton)(form, "btnAdd").PerformClick()
+
+            Assert.Contains(FxMessage.ShownMessages, Function(m) DirectCast(m, FxMessage).Id = "I0001")
+            Assert.Equal(0L, Count("項目ＩＤ = 302"))
+            Assert.Equal(2L, Count("項目ＩＤ = 204"))
+            Assert.Equal(stored, Count("1 = 1"))
+        End Using
+    End Sub
+
+End Class

@@ -3240,7 +3240,7 @@ Public Class Dao_Import
 
         Dim params As New FxParameterList
         With params
-            .Add("teamNo", DbType.Int16, teamNo)
+            .Add("チーム番号", DbType.Int16, teamNo)
         End With
 
         ' Merges 選手 rows that share both チーム番号 and 背番号 into one row per pair. As with teams, each

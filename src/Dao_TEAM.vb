@@ -142,7 +142,7 @@ Public Class Dao_TEAM
             .Add("teamNo", System.Data.DbType.Int16, teamNo)
             .Add("teamNm", System.Data.DbType.String, teamNm)
             .Add("todofuken", System.Data.DbType.String, NullHenkan(todofuken))
-            .Add("teamNmEng", System.Data.DbType.String, teamNm_ENG)
+            .Add("teamNm_ENG", System.Data.DbType.String, teamNm_ENG)
         End With
 
         Dim sql As New Text.StringBuilder

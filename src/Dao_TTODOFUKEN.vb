@@ -237,7 +237,7 @@ Public Class Dao_TTODOFUKEN
         'パラメータリストの作成
         Dim params As New FxParameterList
         With params
-            .Add("都県番号", DbType.String, todofuken)
+            .Add("都道府県", DbType.String, todofuken)
             .Add("表示順", DbType.Int16, order)
             .Add("書換禁止", DbType.Int16, update)
         End With

@@ -125,7 +125,7 @@ Public Class Dao_nkaisen
         Dim prmList As New FxParameterList
 
         With prmList
-            .Add("ｎ回戦", DbType.Int16, nkaiNo)
+            .Add("ｎ回番号", DbType.Int16, nkaiNo)
             .Add("区分", DbType.String, kbn)
         End With
 

@@ -33,7 +33,7 @@ Namespace NCCommonLib
             lblReport.TextAlign = ContentAlignment.MiddleLeft
 
             grdFormula.Dock = DockStyle.Top
-            grdFormula.Height = 120
+            grdFormula.Height = 96
             grdFormula.ReadOnly = True
             grdFormula.AllowUserToAddRows = False
             grdFormula.RowHeadersVisible = False

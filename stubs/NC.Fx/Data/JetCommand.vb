@@ -178,6 +178,7 @@ Namespace NC.Fx.Data
                     End If
                 End If
             Next
+            If seen Is GetType(String) AndAlso Not If(declared, "").ToUpperInvariant().Contains("TEXT") AndAlso AllStoredDates(rows, i) Then Return GetType(DateTime)
             If mixed Then Return GetType(String)
             If seen Is Nothing Then
                 Dim d As String = If(declared, "").ToUpperInvariant()
@@ -191,12 +192,24 @@ Namespace NC.Fx.Data
             Return seen
         End Function
 
+        Private Shared ReadOnly StoredDate As New Text.RegularExpressions.Regex("^\d{4}-\d\d-\d\d \d\d:\d\d:\d\d$")
+
+        ''' <summary>Every value of a computed column is a date in the stored form (MIN/MAX of a Date/Time column, CDate).</summary>
+        Private Shared Function AllStoredDates(ByVal rows As List(Of Object()), ByVal i As Integer) As Boolean
+            For Each vals As Object() In rows
+                Dim s As String = TryCast(vals(i), String)
+                If vals(i) IsNot DBNull.Value AndAlso (s Is Nothing OrElse Not StoredDate.IsMatch(s)) Then Return False
+            Next
+            Return True
+        End Function
+
         Private Shared Function ConvertTo(ByVal v As Object, ByVal type As Type) As Object
             If v Is DBNull.Value Then Return v
             If type Is GetType(String) AndAlso Not TypeOf v Is String Then
                 If TypeOf v Is DateTime Then Return JetSql.FormatStoredDate(DirectCast(v, DateTime))
                 Return Convert.ToString(v, CultureInfo.InvariantCulture)
             End If
+            If type Is GetType(DateTime) AndAlso TypeOf v Is String Then Return DateTime.ParseExact(DirectCast(v, String), "yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture)
             If type Is GetType(Integer) Then Return Convert.ToInt32(v)
             If type Is GetType(Double) Then Return Convert.ToDouble(v, CultureInfo.InvariantCulture)
             Return v

@@ -223,7 +223,7 @@ Namespace NC.Fx.Windows.Forms.FxSpread
             End Get
             Set(value As Integer)
                 _recordCount = Math.Max(0, value)
-                If _dirty Then Return
+                If _dirty OrElse _grid.Columns.Count = 0 Then Return
                 _busy += 1
                 Try
                     While RecordTotal < _recordCount
@@ -312,7 +312,6 @@ Namespace NC.Fx.Windows.Forms.FxSpread
             End Get
             Set(value As Boolean)
                 _readOnly = value
-                _grid.ReadOnly = value
                 If Not _dirty Then
                     For Each r As DataGridViewRow In _grid.Rows
                         For Each c As DataGridViewCell In r.Cells
@@ -533,6 +532,15 @@ Namespace NC.Fx.Windows.Forms.FxSpread
 
         ''' <summary>Zebra stripes and record numbers after the records change.</summary>
         Private Sub Restyle()
+            _busy += 1
+            Try
+                RestyleRecords()
+            Finally
+                _busy -= 1
+            End Try
+        End Sub
+
+        Private Sub RestyleRecords()
             For k As Integer = 0 To RecordTotal - 1
                 Dim back As Color = If(_zebraMode AndAlso k Mod 2 = 1, _zebraColor, Color.Empty)
                 For tr As Integer = 0 To _recordRows - 1
@@ -565,9 +573,11 @@ Namespace NC.Fx.Windows.Forms.FxSpread
         End Function
 
         Private Sub AddRecord(rec As Record, index As Integer)
+            If _grid.Columns.Count = 0 Then Return
             Dim at As Integer = RowOf(index)
             For tr As Integer = 0 To _recordRows - 1
-                Dim row As DataGridViewRow = NewRow(_grid, _titleRows + tr, at + tr, _settingCells, False, _rows(_titleRows + tr).Height)
+                Dim height As Integer = If(_titleRows + tr < _rows.ElementCount, _rows(_titleRows + tr).Height, 23)
+                Dim row As DataGridViewRow = NewRow(_grid, _titleRows + tr, at + tr, _settingCells, False, height)
                 If tr = 0 Then row.Tag = If(rec, New Record)
                 _grid.Rows.Insert(at + tr, row)
             Next
@@ -618,6 +628,7 @@ Namespace NC.Fx.Windows.Forms.FxSpread
                 For Each dr As DataRow In table.Rows
                     If dr.RowState = DataRowState.Deleted Then Continue For
                     AddRecord(New Record With {.Values = dr.ItemArray}, k)
+                    If RecordTotal <= k Then Exit For
                     For Each mc As MappingCell In MappedCells()
                         Dim idx As Integer = table.Columns.IndexOf(ColumnFor(mc, rule))
                         If idx < 0 Then Continue For

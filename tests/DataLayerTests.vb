@@ -1,0 +1,176 @@
+Imports System.Data
+Imports NC.Fx.Data
+
+' The Jet rules the data layer keeps on SQLite, each seen through the program's own Dao that relies on
+' it, on a fresh data file made from the shipped schema.
+Public Class DataLayerTests
+    Implements IDisposable
+
+    Private ReadOnly _db As New TestDatabase()
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        _db.Dispose()
+    End Sub
+
+    ' TOP 1 ... ORDER BY 試合番号 DESC keeps every row tied with the newest game (Jet's TOP), in each
+    ' UNION ALL branch, with 項目ID found as the column 項目ＩＤ and the result carrying 記録.
+    <Fact>
+    Public Sub FillByKbnTop1_KeepsRowsTiedAtTheNewestGame()
+        _db.Execute("INSERT INTO Ｔ記録今回 (区分, 項目ＩＤ, 記録表示, 試合番号) VALUES " &
+                    "(1, 100, 'a', 5), (1, 100, 'b', 5), (1, 100, 'c', 3), (2, 200, 'd', 4)")
+
+        Dim dt As DataTable
+        Using dao As New Dao_TKIROKU_KONKAI()
+            dt = DirectCast(TestDatabase.CallFriend(dao, "FillByKbnTop1"), DataTable)
+        End Using
+
+        Dim records = dt.Select("項目ＩＤ = 100", "記録").Select(Function(r) r("記録").ToString()).ToArray()
+        Assert.Equal(New String() {"a", "b"}, records)
+        Assert.Single(dt.Select("項目ＩＤ = 200"))
+        Assert.Equal(3, dt.Rows.Count)
+    End Sub
+
+    ' 防御率 = 自責点 / (回数 + ｎ/3) * 7: '/' divides as reals, IsNull(...)=Yes holds for Null (Jet's True
+    ' is -1), and the double-quoted "　" is a text value.
+    <Fact>
+    Public Sub ExcelTransfer_Pitcher_ComputesEraAsJetDoes()
+        _db.Execute("INSERT INTO 選手成績 (区分, チーム番号, 試合番号, 背番号, 打点, 補殺, 刺殺) VALUES " &
+                    "(2, 1, 1, '1', 2, 5, 1), (2, 1, 2, '1', 2, 3, NULL), (2, 1, 3, '1', 1, 0, NULL)")
+
+        Dim dt As DataTable
+        Using dao As New Dao_Export()
+            dt = DirectCast(TestDatabase.CallFriend(dao, "ExcelTransfer_Pitcher"), DataTable)
+        End Using
+
+        Assert.Equal(2.625, CDbl(dt.Rows(0)("防御率")), 6)
+        Assert.Equal(14.0 / 3.0, CDbl(dt.Rows(1)("防御率")), 6)
+        Assert.Equal("　", dt.Rows(2)("防御率").ToString())
+    End Sub
+
+    ' '&' joins with Null as empty text, '+' adds numbers, '/' gives the batting average as a real.
+    <Fact>
+    Public Sub ExcelTransfer_Batter_JoinsPositionsAndDividesAsJetDoes()
+        _db.Execute("INSERT INTO 選手成績 (区分, チーム番号, 試合番号, 背番号, 位置１, 位置２, 位置３, 打数, 安打, 四球, 死球) VALUES " &
+                    "(1, 1, 1, '1', '投', NULL, '一', 9, 3, 1, 2)")
+
+        Dim dt As DataTable
+        Using dao As New Dao_Export()
+            dt = DirectCast(TestDatabase.CallFriend(dao, "ExcelTransfer_Batter"), DataTable)
+        End Using
+
+        Dim row As DataRow = dt.Rows(0)
+        Assert.Equal("投一", row("位置"))
+        Assert.Equal(6, CInt(row("出塁")))
+        Assert.Equal(1.0 / 3.0, CDbl(row("打撃率")), 6)
+    End Sub
+
+    ' DELETE * FROM T打順表 (half-width T) removes the row of Ｔ打順表, the date text bound as DbType.Date
+    ' matching the date stored by the program in its one form.
+    <Fact>
+    Public Sub DeleteBattingOrder_FindsTableByOtherWidthAndDateText()
+        _db.Execute("INSERT INTO Ｔ打順表 (試合番号, 日付) VALUES (7, '2015-07-11 00:00:00'), (7, '2015-07-12 00:00:00')")
+
+        Dim deleted As Integer
+        Using dao As New Dao_TDAJYUNHYO()
+            deleted = CInt(TestDatabase.CallFriend(dao, "Delete", 7, "2015/07/11"))
+        End Using
+
+        Assert.Equal(1, deleted)
+        Assert.Equal(New DateTime(2015, 7, 12), _db.Scalar("SELECT 日付 FROM Ｔ打順表"))
+    End Sub
+
+    ' 試合日 written as text "2015/07/11" and later matched with a DateTime value: Jet keeps one Date value,
+    ' so the flag update finds the row.
+    <Fact>
+    Public Sub UpdateTotalRecordOutputFlg_MatchesDateWrittenAsText()
+        Dim rows As New DataTable()
+        Using probe As New Dao_DBModify()
+            rows = DirectCast(TestDatabase.CallFriend(probe, "Check_Column_Senshu_SEISEKI"), DataTable)
+        End Using
+        Dim source As New DataTable()
+        For Each col As DataColumn In rows.Columns
+            source.Columns.Add(col.ColumnName, GetType(String))
+        Next
+        Dim dr As DataRow = source.NewRow()
+        dr("試合番号") = "1"
+        dr("チーム番号") = "2"
+        dr("区分") = "1"
+        dr("背番号") = "10"
+        dr("試合日") = "2015/07/11"
+        source.Rows.Add(dr)
+        Using dao As New Dao_SENSHU_SEISEKI()
+            TestDatabase.CallFriend(dao, "Insert", dr)
+        End Using
+
+        Dim keys As New DataTable()
+        keys.Columns.Add("試合番号", GetType(Integer))
+        keys.Columns.Add("試合日", GetType(DateTime))
+        keys.Columns.Add("チーム番号", GetType(Integer))
+        keys.Columns.Add("区分", GetType(Integer))
+        keys.Columns.Add("背番号", GetType(String))
+        keys.Rows.Add(1, New DateTime(2015, 7, 11), 2, 1, "10")
+        Dim updated As Integer
+        Using dao As New Dao_SENSHU_SEISEKI()
+            updated = CInt(TestDatabase.CallFriend(dao, "UpdateTotalRecordOutputFlg", keys))
+        End Using
+
+        Assert.Equal(1, updated)
+        Assert.Equal("1", _db.Scalar("SELECT 通算成績取込み済 FROM 選手成績"))
+    End Sub
+
+    ' A Dao made with a transaction writes inside it: Rollback undoes the write; Rollback with no
+    ' Begin does nothing.
+    <Fact>
+    Public Sub Transaction_RollbackUndoesTheDaosWrites()
+        _db.Execute("INSERT INTO 会場 (会場番号, 会場名) VALUES (1, '球場')")
+        Dim tran As New FxTransaction()
+        tran.Rollback()
+        tran.BeginTransaction()
+        Using dao As New Dao_KAIJYO(tran)
+            TestDatabase.CallFriend(dao, "DeleteAll")
+        End Using
+        tran.Rollback()
+        Assert.Equal(1L, _db.Scalar("SELECT COUNT(*) FROM 会場"))
+    End Sub
+
+    ' UPDATE a INNER JOIN b ON ... SET a.x = b.y (no Dao issues one yet) updates the joined rows only.
+    <Fact>
+    Public Sub UpdateWithInnerJoin_SetsFromTheJoinedTable()
+        _db.Execute("INSERT INTO チーム (チーム番号, チーム名) VALUES (1, '赤'), (2, '青');" &
+                    "INSERT INTO 選手 (チーム番号, 背番号) VALUES (1, '1'), (2, '2'), (3, '3')")
+        Using dao As New SqlDao()
+            Assert.Equal(2, dao.Update("UPDATE 選手 INNER JOIN チーム ON 選手.チーム番号 = チーム.チーム番号 SET 選手.仮名 = チーム.チーム名 WHERE チーム.チーム番号 > 0"))
+        End Using
+        Assert.Equal("赤,青,", _db.Scalar("SELECT group_concat(ifnull(仮名, ''), ',') FROM (SELECT 仮名 FROM 選手 ORDER BY 背番号)"))
+    End Sub
+
+    ' Login's upgrade steps (column checks and additions, table creation, ALTER COLUMN, backfills,
+    ' Table_Verify) run on the shipped schema at every start without an error and leave it as it was.
+    <Fact>
+    Public Sub LoginUpgradeSteps_RunCleanlyOnEveryStart()
+        Dim before As Object = _db.Scalar("SELECT group_concat(sql, ';') FROM sqlite_master")
+        Dim steps As String() = {"Check_Sokuho_Column_Add", "Check_TKiroku_Column_Add", "Check_Senshu_Column_Add",
+            "Check_Senshu_SEISEKI_Column_Add", "Check_Tn_Column_Add", "Check_Team_Column_Add", "Check_kaijo_Column_Add",
+            "Check_sinpan_Column_Add", "create_Sensyu_Seiseki_Rireki", "create_real_table", "Modify_Table_Taikaimei",
+            "Modify_Table_KaijyoMei", "Table_Verify", "Modify_Sensyu_Seiseki_Rireki"}
+        NC.Fx.Utilities.Message.FxMessage.ShownMessages.Clear()
+        Using login As New Login()
+            For run As Integer = 1 To 2
+                For Each name As String In steps
+                    TestDatabase.CallFriend(login, name)
+                Next
+            Next
+        End Using
+        Assert.Empty(NC.Fx.Utilities.Message.FxMessage.ShownMessages)
+        Assert.Equal(before, _db.Scalar("SELECT group_concat(sql, ';') FROM sqlite_master"))
+        Assert.Equal(125L, _db.Scalar("SELECT COUNT(*) FROM リアルタイム成績種別"))
+    End Sub
+
+    Private Class SqlDao
+        Inherits FxDao
+        Public Function Update(sql As String) As Integer
+            Return DoUpdate(sql)
+        End Function
+    End Class
+
+End Class

@@ -41,10 +41,14 @@ Partial Public Class SBE006B
         '合計欄
         btn06btn12_Click(Me, EventArgs.Empty)
 
+        ' Bound while disabled so that only the user's choice of team moves on to the records.
         With cmb01
+            .Enabled = False
             .DisplayMember = "NAME"
             .ValueMember = "VALUE"
             .DataSource = dtTeam
+            .SelectedIndex = -1
+            .Enabled = True
         End With
     End Sub
 

@@ -85,6 +85,7 @@ Public Class GameTests
             EnterScores(form, {"2", "0"}, {"1", "1"})
             Find(Of FxButton)(form, "btnAdd").PerformClick()
 
+            Assert.Equal(2L, Convert.ToInt64(_db.Scalar("SELECT 後合計 FROM 試合情報 WHERE 試合番号 = 2")))
             Assert.Equal(0L, Convert.ToInt64(_db.Scalar("SELECT 先攻勝ち FROM 試合情報 WHERE 試合番号 = 2")))
             Assert.Equal(0L, Convert.ToInt64(_db.Scalar("SELECT 後攻勝ち FROM 試合情報 WHERE 試合番号 = 2")))
         End Using

@@ -55,7 +55,7 @@ Public Class ReportTests
             Sub(p)
                 reportName = p._cr.Name
                 printOrder = p._cr.FormulaFields("印刷順")
-                rows = p.ShownTables().Single().Rows.Cast(Of DataRow).Select(Function(r) r("審判・記録員名") & "/" & r("区分")).ToArray()
+                rows = p.ShownTables().Single().Rows.Cast(Of DataRow).Select(Function(r) r("審判・記録員名").ToString() & "/" & r("区分").ToString()).ToArray()
             End Sub
 
         Using f As New SoftBallScore.SBE003()

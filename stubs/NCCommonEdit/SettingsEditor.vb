@@ -27,7 +27,6 @@ Public Class SettingsEditor
         Me.Text = "設定の編集 - " & Path.GetFileName(settingsPath)
         Me.ClientSize = New Size(560, 480)
         Me.StartPosition = FormStartPosition.CenterScreen
-        Me.KeyPreview = True
 
         With grdSettings
             .Dock = DockStyle.Fill
@@ -79,10 +78,17 @@ Public Class SettingsEditor
         Me.Close()
     End Sub
 
-    Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
-        MyBase.OnKeyDown(e)
-        If e.KeyCode = Keys.F9 Then btnSave.PerformClick()
-        If e.KeyCode = Keys.F12 Then btnClose.PerformClick()
-    End Sub
+    ''' <summary>F9 saves and F12 closes, also while a value is being edited.</summary>
+    Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
+        Select Case keyData
+            Case Keys.F9
+                btnSave.PerformClick()
+                Return True
+            Case Keys.F12
+                btnClose.PerformClick()
+                Return True
+        End Select
+        Return MyBase.ProcessCmdKey(msg, keyData)
+    End Function
 
 End Class

@@ -19,7 +19,7 @@ Namespace NC.Fx.Data
             If jet.NoOp Then Return table
             Using cmd As SqliteCommand = Prepare(cn, tx, jet, values)
                 Using rd As SqliteDataReader = cmd.ExecuteReader()
-                    Load(rd, table, jet)
+                    Load(rd, table, jet, JetSchema.Of(cn))
                 End Using
             End Using
             Return table
@@ -97,7 +97,7 @@ Namespace NC.Fx.Data
         End Function
 
         ''' <summary>Reads the rows into the table; columns typed as Jet types them, the hidden ones of the rewrite dropped.</summary>
-        Public Shared Sub Load(ByVal rd As SqliteDataReader, ByVal table As DataTable, ByVal jet As JetSql.Result)
+        Public Shared Sub Load(ByVal rd As SqliteDataReader, ByVal table As DataTable, ByVal jet As JetSql.Result, Optional ByVal schema As JetSchema = Nothing)
             Dim count As Integer = rd.FieldCount
             Dim declared(count - 1) As String
             For i As Integer = 0 To count - 1
@@ -106,6 +106,9 @@ Namespace NC.Fx.Data
                 Catch ex As Exception
                     declared(i) = ""
                 End Try
+                ' A computed column has no declared type: it takes the type of the file's column of that name,
+                ' so an empty result is typed as one with rows (Jet types the expression, not the values).
+                If String.IsNullOrEmpty(declared(i)) AndAlso schema IsNot Nothing Then declared(i) = schema.DeclaredType(rd.GetName(i))
             Next
             Dim rows As New List(Of Object())
             While rd.Read()

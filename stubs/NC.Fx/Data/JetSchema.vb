@@ -11,6 +11,7 @@ Namespace NC.Fx.Data
         Private ReadOnly _columns As New Dictionary(Of String, Dictionary(Of String, String))(StringComparer.Ordinal) ' table → fold → name
         Private ReadOnly _dateColumns As New Dictionary(Of String, HashSet(Of String))(StringComparer.Ordinal)      ' table → folds
         Private ReadOnly _allColumns As New Dictionary(Of String, String)(StringComparer.Ordinal)       ' fold → name (first seen)
+        Private ReadOnly _columnTypes As New Dictionary(Of String, String)(StringComparer.Ordinal)      ' fold → declared type (first seen)
 
         Private Shared ReadOnly Cache As New Dictionary(Of String, KeyValuePair(Of Long, JetSchema))(StringComparer.Ordinal)
 
@@ -54,6 +55,7 @@ Namespace NC.Fx.Data
                             Dim fold As String = JetSql.FoldName(col)
                             cols(fold) = col
                             If Not _allColumns.ContainsKey(fold) Then _allColumns(fold) = col
+                            If Not _columnTypes.ContainsKey(fold) Then _columnTypes(fold) = type
                             If type.Contains("DATE") OrElse type.Contains("TIME") Then dates.Add(fold)
                         End While
                     End Using
@@ -90,6 +92,13 @@ Namespace NC.Fx.Data
             Next
             If _allColumns.TryGetValue(fold, found) Then Return Differs(name, found)
             Return Nothing
+        End Function
+
+        ''' <summary>The declared type of a column of that name in the file ("" when none).</summary>
+        Public Function DeclaredType(ByVal name As String) As String
+            Dim type As String = ""
+            _columnTypes.TryGetValue(JetSql.FoldName(name), type)
+            Return type
         End Function
 
         Private Shared Function Differs(ByVal name As String, ByVal found As String) As String

@@ -116,6 +116,13 @@ Namespace NC.Fx.Windows.Forms
         End Sub
 
         Private _leaveFailed As Boolean
+        ' Only a control the user was in is checked on leaving (a closing form validates every control).
+        Private _entered As Boolean
+
+        Protected Overrides Sub OnEnter(e As System.EventArgs)
+            _entered = True
+            MyBase.OnEnter(e)
+        End Sub
 
         ''' <summary>
         ''' Leaving the control raises Verifing. A cancelled check keeps the focus here when the user
@@ -124,7 +131,7 @@ Namespace NC.Fx.Windows.Forms
         Protected Overrides Sub OnValidating(e As System.ComponentModel.CancelEventArgs)
             MyBase.OnValidating(e)
             _leaveFailed = False
-            If e.Cancel OrElse FxInput.FocusMovedByFramework Then Return
+            If e.Cancel OrElse FxInput.FocusMovedByFramework OrElse Not _entered Then Return
             ClearError()
             RaiseEvent Verifing(Me, e)
             _leaveFailed = e.Cancel
@@ -133,7 +140,8 @@ Namespace NC.Fx.Windows.Forms
 
         Protected Overrides Sub OnValidated(e As System.EventArgs)
             MyBase.OnValidated(e)
-            If Not _leaveFailed AndAlso Not FxInput.FocusMovedByFramework Then RaiseEvent Verified(Me, System.EventArgs.Empty)
+            If Not _leaveFailed AndAlso Not FxInput.FocusMovedByFramework AndAlso _entered Then RaiseEvent Verified(Me, System.EventArgs.Empty)
+            _entered = False
         End Sub
     End Class
 
@@ -322,6 +330,13 @@ Namespace NC.Fx.Windows.Forms
         End Sub
 
         Private _leaveFailed As Boolean
+        ' Only a control the user was in is checked on leaving (a closing form validates every control).
+        Private _entered As Boolean
+
+        Protected Overrides Sub OnEnter(e As System.EventArgs)
+            _entered = True
+            MyBase.OnEnter(e)
+        End Sub
 
         ''' <summary>
         ''' Leaving the control raises Verifing. A cancelled check keeps the focus here when the user
@@ -330,7 +345,7 @@ Namespace NC.Fx.Windows.Forms
         Protected Overrides Sub OnValidating(e As System.ComponentModel.CancelEventArgs)
             MyBase.OnValidating(e)
             _leaveFailed = False
-            If e.Cancel OrElse FxInput.FocusMovedByFramework Then Return
+            If e.Cancel OrElse FxInput.FocusMovedByFramework OrElse Not _entered Then Return
             ClearError()
             RaiseEvent Verifing(Me, e)
             _leaveFailed = e.Cancel
@@ -339,7 +354,8 @@ Namespace NC.Fx.Windows.Forms
 
         Protected Overrides Sub OnValidated(e As System.EventArgs)
             MyBase.OnValidated(e)
-            If Not _leaveFailed AndAlso Not FxInput.FocusMovedByFramework Then RaiseEvent Verified(Me, System.EventArgs.Empty)
+            If Not _leaveFailed AndAlso Not FxInput.FocusMovedByFramework AndAlso _entered Then RaiseEvent Verified(Me, System.EventArgs.Empty)
+            _entered = False
         End Sub
     End Class
 
@@ -387,6 +403,13 @@ Namespace NC.Fx.Windows.Forms
         End Function
 
         Private _leaveFailed As Boolean
+        ' Only a control the user was in is checked on leaving (a closing form validates every control).
+        Private _entered As Boolean
+
+        Protected Overrides Sub OnEnter(e As System.EventArgs)
+            _entered = True
+            MyBase.OnEnter(e)
+        End Sub
 
         ''' <summary>
         ''' Leaving the control raises Verifing. A cancelled check keeps the focus here when the user
@@ -395,7 +418,7 @@ Namespace NC.Fx.Windows.Forms
         Protected Overrides Sub OnValidating(e As System.ComponentModel.CancelEventArgs)
             MyBase.OnValidating(e)
             _leaveFailed = False
-            If e.Cancel OrElse FxInput.FocusMovedByFramework Then Return
+            If e.Cancel OrElse FxInput.FocusMovedByFramework OrElse Not _entered Then Return
             ClearError()
             RaiseEvent Verifing(Me, e)
             _leaveFailed = e.Cancel
@@ -404,7 +427,8 @@ Namespace NC.Fx.Windows.Forms
 
         Protected Overrides Sub OnValidated(e As System.EventArgs)
             MyBase.OnValidated(e)
-            If Not _leaveFailed AndAlso Not FxInput.FocusMovedByFramework Then RaiseEvent Verified(Me, System.EventArgs.Empty)
+            If Not _leaveFailed AndAlso Not FxInput.FocusMovedByFramework AndAlso _entered Then RaiseEvent Verified(Me, System.EventArgs.Empty)
+            _entered = False
         End Sub
     End Class
 

@@ -160,10 +160,11 @@ Namespace NC.Fx.Windows.Forms.FxSpread
     End Class
 
     ''' <summary>
-    ''' The program's mapping rules (MappingRules.xml beside the program): for a mapping name, and
-    ''' optionally a form and grid, which table column each cell's MappingName stands for.
-    '''   &lt;MappingRules&gt;&lt;Rule Name="KaijyoList" Form="SBE002" Grid="spd01"&gt;
-    '''     &lt;Map Cell="KAIJYO_NM" Column="会場名"/&gt; ... &lt;/Rule&gt;&lt;/MappingRules&gt;
+    ''' The program's grid mapping rules, kept in the mapping file of the forms (Mapping.xml beside the
+    ''' program, see FormMappingProvider): for a mapping name, and optionally a form and grid, which
+    ''' table column each cell's MappingName stands for.
+    '''   &lt;Mappings&gt; ... &lt;GridMapping Form="SBE002" Grid="spd01" Name="KaijyoList"&gt;
+    '''     &lt;Item Cell="KAIJYO_NM" Column="会場名"/&gt; ... &lt;/GridMapping&gt; &lt;/Mappings&gt;
     ''' A cell whose MappingName has no rule binds to the column of that same name.
     ''' </summary>
     Friend NotInheritable Class MappingRules
@@ -191,13 +192,13 @@ Namespace NC.Fx.Windows.Forms.FxSpread
         Private Shared Sub Load()
             If _rules IsNot Nothing Then Return
             _rules = New List(Of KeyValuePair(Of String(), Dictionary(Of String, String)))
-            Dim path As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "MappingRules.xml")
+            Dim path As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, FormMappingProvider.FileName)
             If Not File.Exists(path) Then Return
             Dim doc As New XmlDocument
             doc.Load(path)
-            For Each ruleNode As XmlElement In doc.SelectNodes("/MappingRules/Rule")
+            For Each ruleNode As XmlElement In doc.SelectNodes("/Mappings/GridMapping")
                 Dim map As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
-                For Each m As XmlElement In ruleNode.SelectNodes("Map")
+                For Each m As XmlElement In ruleNode.SelectNodes("Item")
                     map(m.GetAttribute("Cell")) = m.GetAttribute("Column")
                 Next
                 Dim key As String() = {ruleNode.GetAttribute("Name"), ruleNode.GetAttribute("Form"), ruleNode.GetAttribute("Grid")}

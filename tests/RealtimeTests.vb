@@ -201,7 +201,7 @@ Public Class RealtimeTests
             Click(form, "btnBatterRecord")
             Click(form, "btnPre")
         End Using
-        Console.WriteLine("MSG:" & String.Join("|", FxMessage.ShownMessages.Select(Function(m) m.Text)))
+        Assert.False(Shown("E0000"))
         Assert.NotNull(tables)
         Assert.Contains(tables, Function(t) t.Rows.Cast(Of DataRow).Any(Function(r) r.Table.Columns.Contains("選手名") AndAlso r("選手名").ToString() = "山田" AndAlso r("成績1_1").ToString() = "左安"))
     End Sub

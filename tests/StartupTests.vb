@@ -23,8 +23,8 @@ Public Class StartupTests
     <Fact>
     Public Sub Login_RunsItsUpgradeStepsAndLoadsTheTeamList()
         _db.Execute("INSERT INTO チーム (チーム番号, チーム名) VALUES (1, '赤組'), (2, '白組');" &
-                    "INSERT INTO 大会名 (大会名) VALUES ('春季大会')")
-        Assert.Equal(0L, _db.Scalar("SELECT COUNT(*) FROM リアルタイム成績種別"))
+                    "INSERT INTO 大会名 (大会名) VALUES ('春季大会');" &
+                    "DROP TABLE リアルタイム成績種別")
         Using login As New Login()
             login.Show()
             Application.DoEvents()
@@ -42,8 +42,11 @@ Public Class StartupTests
         Using login As New Login()
             login.Show()
             Application.DoEvents()
+            login.rbt01.Checked = False
+            login.rbt02.Checked = False
             login.btn01.PerformClick()
             login.rbt02.Checked = True
+            login.cmb01.SelectedIndex = -1
             login.btn01.PerformClick()
             Assert.Equal({"E0104", "E0068"}, ShownIds())
             Assert.True(login.Visible)

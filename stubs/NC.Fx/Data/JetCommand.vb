@@ -19,7 +19,7 @@ Namespace NC.Fx.Data
             If jet.NoOp Then Return table
             Using cmd As SqliteCommand = Prepare(cn, tx, jet, values)
                 Using rd As SqliteDataReader = cmd.ExecuteReader()
-                    Load(rd, table, jet, JetSchema.Of(cn))
+                    Load(rd, table, jet, JetSchema.Of(cn), values)
                 End Using
             End Using
             Return table
@@ -97,19 +97,21 @@ Namespace NC.Fx.Data
         End Function
 
         ''' <summary>Reads the rows into the table; columns typed as Jet types them, the hidden ones of the rewrite dropped.</summary>
-        Public Shared Sub Load(ByVal rd As SqliteDataReader, ByVal table As DataTable, ByVal jet As JetSql.Result, Optional ByVal schema As JetSchema = Nothing)
+        Public Shared Sub Load(ByVal rd As SqliteDataReader, ByVal table As DataTable, ByVal jet As JetSql.Result, Optional ByVal schema As JetSchema = Nothing, Optional ByVal values As Func(Of String, FxParameter) = Nothing)
             Dim count As Integer = rd.FieldCount
-            Dim declared(count - 1) As String
+            Dim declared(count - 1) As Type
+            Dim named(count - 1) As String
             For i As Integer = 0 To count - 1
                 Try
-                    declared(i) = rd.GetDataTypeName(i)
+                    declared(i) = JetTypes.DeclaredType(rd.GetDataTypeName(i))
                 Catch ex As Exception
-                    declared(i) = ""
+                    declared(i) = Nothing
                 End Try
-                ' A computed column has no declared type: it takes the type of the file's column of that name,
-                ' so an empty result is typed as one with rows (Jet types the expression, not the values).
-                If String.IsNullOrEmpty(declared(i)) AndAlso schema IsNot Nothing Then declared(i) = schema.DeclaredType(rd.GetName(i))
+                ' A computed column Jet's type of which the statement doesn't tell: with no rows it takes the
+                ' type of the file's column of that name.
+                If declared(i) Is Nothing AndAlso schema IsNot Nothing Then named(i) = schema.DeclaredType(rd.GetName(i))
             Next
+            Dim hints() As Type = ColumnHints(rd, jet, values)
             Dim rows As New List(Of Object())
             While rd.Read()
                 Dim vals(count - 1) As Object
@@ -130,7 +132,7 @@ Namespace NC.Fx.Data
                     unique = name & n.ToString(CultureInfo.InvariantCulture)
                     n += 1
                 End While
-                table.Columns.Add(unique, ColumnType(rows, i, declared(i)))
+                table.Columns.Add(unique, ColumnType(rows, i, hints(i), declared(i), named(i)))
                 keep.Add(i)
             Next
             table.BeginLoadData()
@@ -145,6 +147,50 @@ Namespace NC.Fx.Data
             table.AcceptChanges()
         End Sub
 
+        ''' <summary>
+        ''' Per reader column, the type the statement's select list gives it (JetTypes): by position when the
+        ''' list has no *, else by name; a parameter's column takes the type of the caller's value.
+        ''' </summary>
+        Private Shared Function ColumnHints(ByVal rd As SqliteDataReader, ByVal jet As JetSql.Result, ByVal values As Func(Of String, FxParameter)) As Type()
+            Dim result(rd.FieldCount - 1) As Type
+            If jet Is Nothing OrElse jet.Columns Is Nothing Then Return result
+            Dim visible As New List(Of Integer)
+            For i As Integer = 0 To rd.FieldCount - 1
+                If Not rd.GetName(i).StartsWith("__jet_", StringComparison.Ordinal) Then visible.Add(i)
+            Next
+            Dim byPosition As Boolean = visible.Count = jet.Columns.Count AndAlso Not jet.Columns.Exists(Function(h) h.FromStar)
+            For k As Integer = 0 To visible.Count - 1
+                Dim hint As JetTypes.Hint = Nothing
+                If byPosition Then
+                    hint = jet.Columns(k)
+                Else
+                    Dim fold As String = JetSql.FoldName(rd.GetName(visible(k)))
+                    Dim found As List(Of JetTypes.Hint) = jet.Columns.FindAll(Function(h) h.Name = fold)
+                    If found.Count > 0 AndAlso found.TrueForAll(Function(h) h.Type Is found(0).Type AndAlso h.Param = found(0).Param) Then hint = found(0)
+                End If
+                If hint Is Nothing Then Continue For
+                If hint.Param IsNot Nothing Then
+                    Dim p As FxParameter = If(values Is Nothing, Nothing, values(hint.Param))
+                    If p IsNot Nothing Then result(visible(k)) = ParameterType(p.DbType)
+                Else
+                    result(visible(k)) = hint.Type
+                End If
+            Next
+            Return result
+        End Function
+
+        ''' <summary>The type Jet gives a parameter's column: that of the parameter's declared type.</summary>
+        Private Shared Function ParameterType(ByVal type As DbType) As Type
+            Select Case type
+                Case DbType.Int16, DbType.Byte, DbType.SByte : Return GetType(Short)
+                Case DbType.Int32, DbType.Int64, DbType.UInt16, DbType.UInt32, DbType.UInt64 : Return GetType(Integer)
+                Case DbType.Double, DbType.Single, DbType.Decimal, DbType.Currency : Return GetType(Double)
+                Case DbType.Date, DbType.DateTime, DbType.DateTime2 : Return GetType(DateTime)
+                Case DbType.String, DbType.AnsiString, DbType.StringFixedLength, DbType.AnsiStringFixedLength : Return GetType(String)
+            End Select
+            Return Nothing
+        End Function
+
         Private Shared Function ReadValue(ByVal rd As SqliteDataReader, ByVal i As Integer) As Object
             If rd.IsDBNull(i) Then Return DBNull.Value
             Try
@@ -156,8 +202,13 @@ Namespace NC.Fx.Data
             End Try
         End Function
 
-        ''' <summary>Jet's type for a result column: the declared type, else the type every value has.</summary>
-        Private Shared Function ColumnType(ByVal rows As List(Of Object()), ByVal i As Integer, ByVal declared As String) As Type
+        ''' <summary>
+        ''' Jet's type for a result column: the select list's, else the declared one, else the type every value
+        ''' has; a type some value doesn't fit (text in a number column, a number past Int16) gives way to the next.
+        ''' </summary>
+        Private Shared Function ColumnType(ByVal rows As List(Of Object()), ByVal i As Integer, ByVal hint As Type, ByVal declared As Type, ByVal named As String) As Type
+            If hint IsNot Nothing AndAlso AllFit(rows, i, hint) Then Return hint
+            If declared IsNot Nothing AndAlso AllFit(rows, i, declared) Then Return declared
             Dim seen As Type = Nothing
             Dim mixed As Boolean = False
             Dim allInt32 As Boolean = True
@@ -181,15 +232,9 @@ Namespace NC.Fx.Data
                     End If
                 End If
             Next
-            If seen Is GetType(String) AndAlso Not If(declared, "").ToUpperInvariant().Contains("TEXT") AndAlso AllStoredDates(rows, i) Then Return GetType(DateTime)
+            If seen Is GetType(String) AndAlso declared IsNot GetType(String) AndAlso AllStoredDates(rows, i) Then Return GetType(DateTime)
             If mixed Then Return GetType(String)
-            If seen Is Nothing Then
-                Dim d As String = If(declared, "").ToUpperInvariant()
-                If d.Contains("INT") OrElse d.Contains("COUNTER") Then Return GetType(Integer)
-                If d.Contains("REAL") OrElse d.Contains("DOUB") OrElse d.Contains("FLOA") OrElse d.Contains("NUM") Then Return GetType(Double)
-                If d.Contains("DATE") OrElse d.Contains("TIME") Then Return GetType(DateTime)
-                Return GetType(String)
-            End If
+            If seen Is Nothing Then Return If(JetTypes.DeclaredType(named), GetType(String))
             If seen Is GetType(Long) Then Return If(allInt32, GetType(Integer), GetType(Long))
             If seen Is GetType(Byte()) Then Return GetType(Byte())
             Return seen
@@ -206,14 +251,34 @@ Namespace NC.Fx.Data
             Return True
         End Function
 
+        ''' <summary>Every value of the column converts to the type.</summary>
+        Private Shared Function AllFit(ByVal rows As List(Of Object()), ByVal i As Integer, ByVal type As Type) As Boolean
+            For Each vals As Object() In rows
+                Try
+                    ConvertTo(vals(i), type)
+                Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is InvalidCastException OrElse TypeOf ex Is OverflowException
+                    Return False
+                End Try
+            Next
+            Return True
+        End Function
+
         Private Shared Function ConvertTo(ByVal v As Object, ByVal type As Type) As Object
             If v Is DBNull.Value Then Return v
             If type Is GetType(String) AndAlso Not TypeOf v Is String Then
                 If TypeOf v Is DateTime Then Return JetSql.FormatStoredDate(DirectCast(v, DateTime))
                 Return Convert.ToString(v, CultureInfo.InvariantCulture)
             End If
-            If type Is GetType(DateTime) AndAlso TypeOf v Is String Then Return DateTime.ParseExact(DirectCast(v, String), "yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture)
-            If type Is GetType(Integer) Then Return Convert.ToInt32(v)
+            If type Is GetType(DateTime) AndAlso TypeOf v Is String Then
+                Dim d As DateTime
+                If JetSql.TryParseDate(DirectCast(v, String), d) Then Return d
+                Throw New FormatException(DirectCast(v, String))
+            End If
+            If TypeOf v Is Byte() AndAlso type IsNot GetType(Byte()) Then Throw New InvalidCastException()
+            If type Is GetType(Short) Then Return Convert.ToInt16(v, CultureInfo.InvariantCulture)
+            If type Is GetType(Integer) Then Return Convert.ToInt32(v, CultureInfo.InvariantCulture)
+            If type Is GetType(Byte) Then Return Convert.ToByte(v, CultureInfo.InvariantCulture)
+            If type Is GetType(Single) Then Return Convert.ToSingle(v, CultureInfo.InvariantCulture)
             If type Is GetType(Double) Then Return Convert.ToDouble(v, CultureInfo.InvariantCulture)
             Return v
         End Function

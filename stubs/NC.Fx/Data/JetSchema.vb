@@ -12,6 +12,8 @@ Namespace NC.Fx.Data
         Private ReadOnly _dateColumns As New Dictionary(Of String, HashSet(Of String))(StringComparer.Ordinal)      ' table → folds
         Private ReadOnly _allColumns As New Dictionary(Of String, String)(StringComparer.Ordinal)       ' fold → name (first seen)
         Private ReadOnly _columnTypes As New Dictionary(Of String, String)(StringComparer.Ordinal)      ' fold → declared type (first seen)
+        Private ReadOnly _tableColumnTypes As New Dictionary(Of String, Dictionary(Of String, String))(StringComparer.Ordinal) ' table → fold → declared type
+        Private ReadOnly _columnOrder As New Dictionary(Of String, List(Of String))(StringComparer.Ordinal)  ' table → names in order
 
         Private Shared ReadOnly Cache As New Dictionary(Of String, KeyValuePair(Of Long, JetSchema))(StringComparer.Ordinal)
 
@@ -46,6 +48,8 @@ Namespace NC.Fx.Data
                 _tables(JetSql.FoldName(table)) = table
                 Dim cols As New Dictionary(Of String, String)(StringComparer.Ordinal)
                 Dim dates As New HashSet(Of String)(StringComparer.Ordinal)
+                Dim types As New Dictionary(Of String, String)(StringComparer.Ordinal)
+                Dim order As New List(Of String)
                 Using cmd As SqliteCommand = cn.CreateCommand()
                     cmd.CommandText = "PRAGMA table_info(" & JetSql.Quote(table) & ")"
                     Using rd As SqliteDataReader = cmd.ExecuteReader()
@@ -54,6 +58,8 @@ Namespace NC.Fx.Data
                             Dim type As String = If(rd.IsDBNull(2), "", rd.GetString(2)).ToUpperInvariant()
                             Dim fold As String = JetSql.FoldName(col)
                             cols(fold) = col
+                            types(fold) = type
+                            order.Add(col)
                             If Not _allColumns.ContainsKey(fold) Then _allColumns(fold) = col
                             If Not _columnTypes.ContainsKey(fold) Then _columnTypes(fold) = type
                             If type.Contains("DATE") OrElse type.Contains("TIME") Then dates.Add(fold)
@@ -62,6 +68,8 @@ Namespace NC.Fx.Data
                 End Using
                 _columns(table) = cols
                 _dateColumns(table) = dates
+                _tableColumnTypes(table) = types
+                _columnOrder(table) = order
             Next
         End Sub
 
@@ -99,6 +107,21 @@ Namespace NC.Fx.Data
             Dim type As String = ""
             _columnTypes.TryGetValue(JetSql.FoldName(name), type)
             Return type
+        End Function
+
+        ''' <summary>The declared type of the table's column (any spelling); Nothing when the table has no such column.</summary>
+        Public Function ColumnTypeOf(ByVal table As String, ByVal column As String) As String
+            Dim types As Dictionary(Of String, String) = Nothing
+            Dim type As String = Nothing
+            If table IsNot Nothing AndAlso _tableColumnTypes.TryGetValue(table, types) Then types.TryGetValue(JetSql.FoldName(column), type)
+            Return type
+        End Function
+
+        ''' <summary>The table's column names in their order (empty when no such table).</summary>
+        Public Function ColumnsOf(ByVal table As String) As IList(Of String)
+            Dim order As List(Of String) = Nothing
+            If table IsNot Nothing AndAlso _columnOrder.TryGetValue(table, order) Then Return order
+            Return New List(Of String)
         End Function
 
         Private Shared Function Differs(ByVal name As String, ByVal found As String) As String

@@ -25,6 +25,8 @@ Namespace NC.Fx.Data
             Public ReadOnly CallerNames As New Dictionary(Of String, String)(StringComparer.Ordinal)
             ''' <summary>The tables the statement names (schema spelling).</summary>
             Public ReadOnly Tables As New HashSet(Of String)(StringComparer.Ordinal)
+            ''' <summary>A SELECT's output columns as Jet types them, read from its select list (Nothing for other statements).</summary>
+            Public Columns As List(Of JetTypes.Hint)
         End Class
 
         Friend Enum TK
@@ -302,6 +304,7 @@ Namespace NC.Fx.Data
                 Return r
             End If
             If IsWord(root(0), "ALTER") OrElse IsWord(root(0), "CREATE") OrElse IsWord(root(0), "DROP") Then r.ChangesSchema = True
+            r.Columns = JetTypes.OfSelect(root, schema)
             If Not RewriteStatement(root, schema, r) Then Return r
             CollectTables(root, schema, r.Tables)
             RewriteLevel(root, schema, r)

@@ -1,0 +1,292 @@
+Imports System.Windows.Forms
+Imports NC.Fx.Utilities.Message
+Imports NC.Fx.Windows.Forms
+Imports NC.Fx.Windows.Forms.FxSpread
+
+' J5 (tournament, SBE001), J6 (venues, SBE002), J7 (officials, SBE003), J10 (prefectures, SBE008) and
+' J11 (rounds, SBE009) driven through their screens as the program joins them, then the screens' refusals.
+Public Class PrepScreensTests
+    Implements IDisposable
+
+    Private ReadOnly _db As New TestDatabase()
+
+    Public Sub New()
+        FxMessage.ShownMessages.Clear()
+        FxMessage.TestAnswer = Function(m) DialogResult.OK
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        FxMessage.TestAnswer = Nothing
+        Mono.Data.Sqlite.SqliteConnection.ClearAllPools()
+        _db.Dispose()
+    End Sub
+
+    Private Shared Function Find(Of T As Control)(form As Form, name As String) As T
+        Return DirectCast(form.Controls.Find(name, True)(0), T)
+    End Function
+
+    Private Shared Sub Click(form As Form, name As String)
+        Find(Of FxButton)(form, name).PerformClick()
+    End Sub
+
+    ''' <summary>Presses a function key on the screen as its KeyDown handler receives it.</summary>
+    Private Shared Sub Press(form As Form, key As Keys)
+        TestDatabase.CallFriend(form, form.Name & "_KeyDown", form, New KeyEventArgs(key))
+    End Sub
+
+    Private Shared Sub SetText(form As Form, name As String, value As String)
+        Find(Of FxTextBox)(form, name).Value = value
+    End Sub
+
+    ''' <summary>The grid's listed values of one column, record by record.</summary>
+    Private Shared Function Listed(form As Form, column As Integer) As String()
+        Dim spd As FxSpread = Find(Of FxSpread)(form, "spd01")
+        Dim values As New List(Of String)
+        For r As Integer = 1 To spd.Rows.Count - 1
+            values.Add(spd.Cells(r, column).Text)
+        Next
+        Return values.ToArray()
+    End Function
+
+    Private Shared Sub SelectRow(form As Form, row As Integer)
+        Find(Of FxSpread)(form, "spd01").Select(row, 1)
+    End Sub
+
+    Private Shared Function ShownIds() As String()
+        Return FxMessage.ShownMessages.Select(Function(m) DirectCast(m, FxMessage).Id).ToArray()
+    End Function
+
+    Private Function Rows(sql As String) As String()
+        Dim result As New List(Of String)
+        Using cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & _db.DataFile & ";Version=3;")
+            cn.Open()
+            Using cmd = cn.CreateCommand()
+                cmd.CommandText = sql
+                Using r = cmd.ExecuteReader()
+                    While r.Read()
+                        result.Add(String.Join("/", Enumerable.Range(0, r.FieldCount).Select(Function(i) r(i).ToString())))
+                    End While
+                End Using
+            End Using
+        End Using
+        Return result.ToArray()
+    End Function
+
+    Private Shared Sub FillTournament(form As Form, name As String)
+        SetText(form, "txt20", "2024")
+        SetText(form, "txt01", name)
+        Find(Of FxComboBox)(form, "cmb01").SelectedIndex = 0
+        SetText(form, "txt03", "10")
+        TestDatabase.CallFriend(form, "btn01_Click", form, EventArgs.Empty)
+    End Sub
+
+    <Fact>
+    Public Sub TournamentRegisteredInSBE001ShowsOnTheMenu()
+        Dim registered As EventHandler =
+            Sub(s, e)
+                For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                    If TypeOf f Is SoftBallScore.SBE001 AndAlso f.Visible Then
+                        FillTournament(f, "春季大会")
+                        Click(f, "btnAdd")
+                        f.Close()
+                    End If
+                Next
+            End Sub
+        AddHandler Application.Idle, registered
+        Try
+            Using menu As New SoftBallScore.ScoreMenu()
+                TestDatabase.CallFriend(menu, "btn01_Click", menu, EventArgs.Empty)
+                Assert.Equal("春季大会", menu.lblTaikaimei.Text)
+                Assert.Equal("10", menu.lblkiteisiaisu.Text)
+                Assert.Equal("24", menu.lblkiteidasekisu.Text)
+                Assert.Equal("23", menu.lblkiteiininng.Text)
+            End Using
+        Finally
+            RemoveHandler Application.Idle, registered
+        End Try
+        Assert.Equal({"Q0001", "I0001"}, ShownIds())
+    End Sub
+
+    <Fact>
+    Public Sub TournamentIsUpdatedByF10AndASecondRegistrationIsRefused()
+        Using f As New SoftBallScore.SBE001()
+            f.Show()
+            FillTournament(f, "春季大会")
+            Press(f, Keys.F9)
+        End Using
+        FxMessage.ShownMessages.Clear()
+        Using f As New SoftBallScore.SBE001()
+            f.Show()
+            Assert.Equal("春季大会", Find(Of FxTextBox)(f, "txt01").Value)
+            Assert.False(Find(Of FxButton)(f, "btnAdd").Enabled)
+            SetText(f, "txt01", "秋季大会")
+            Press(f, Keys.F10)
+            TestDatabase.CallFriend(f, "btnAdd_Click", f, EventArgs.Empty)
+        End Using
+        Assert.Equal({"秋季大会/10/24"}, Rows("SELECT 大会名, 試合数, 規定打席 FROM 大会名"))
+        Assert.Equal({"Q0002", "I0001", "E9101"}, ShownIds())
+    End Sub
+
+    <Fact>
+    Public Sub VenuesAreAddedListedUpdatedAndDeleted()
+        Using f As New SoftBallScore.SBE002()
+            f.Show()
+            SetText(f, "txt01", "県営球場")
+            SetText(f, "txt02", "Prefectural Stadium")
+            Click(f, "btnAdd")
+            SetText(f, "txt01", "市民球場")
+            Press(f, Keys.F9)
+            Assert.Equal({"市民球場", "県営球場"}, Listed(f, 1))
+
+            SelectRow(f, 2)
+            Assert.Equal("県営球場", Find(Of FxTextBox)(f, "txt01").Value)
+            Assert.Equal("Prefectural Stadium", Find(Of FxTextBox)(f, "txt02").Value)
+            SetText(f, "txt01", "県営第二球場")
+            Press(f, Keys.F10)
+            Assert.Equal({"市民球場", "県営第二球場"}, Listed(f, 1))
+
+            FxMessage.TestAnswer = Function(m) If(DirectCast(m, FxMessage).Id = "Q0004", DialogResult.Cancel, DialogResult.OK)
+            SelectRow(f, 1)
+            Press(f, Keys.F11)
+            Assert.Equal(2, Listed(f, 1).Length)
+            FxMessage.TestAnswer = Function(m) DialogResult.OK
+            SelectRow(f, 1)
+            Press(f, Keys.F11)
+            Assert.Equal({"県営第二球場"}, Listed(f, 1))
+        End Using
+        Assert.Equal({"県営第二球場/1/Prefectural Stadium"}, Rows("SELECT 会場名, 表示順, 会場名英語表記 FROM 会場"))
+        Assert.Equal(2, ShownIds().Count(Function(id) id = "Q0004"))
+    End Sub
+
+    <Fact>
+    Public Sub OfficialsOfEachKindAreAddedListedUpdatedAndDeleted()
+        Using f As New SoftBallScore.SBE003()
+            f.Show()
+            Find(Of FxComboBox)(f, "cmb01").SelectedIndex = 0
+            Dim add = Sub(kind As Integer, name As String, kana As String)
+                          Find(Of FxComboBox)(f, "cmb02").SelectedIndex = kind - 1
+                          SetText(f, "txt01", name)
+                          SetText(f, "txt02", kana)
+                          Press(f, Keys.F9)
+                      End Sub
+            add(1, "鈴木", "ｽｽﾞｷ")
+            add(2, "佐藤", "ｻﾄｳ")
+            add(3, "高橋", "ﾀｶﾊｼ")
+            Assert.Equal({"鈴木", "佐藤", "高橋"}, Listed(f, 1))
+            Assert.Equal({"審判員", "記録員", "放送員"}, Listed(f, 2))
+
+            SelectRow(f, 2)
+            Assert.Equal("ｻﾄｳ", Find(Of FxTextBox)(f, "txt02").Value)
+            Assert.Equal(1, Find(Of FxComboBox)(f, "cmb02").SelectedIndex)
+            SetText(f, "txt01", "佐藤一郎")
+            Press(f, Keys.F10)
+            Assert.Equal({"鈴木", "佐藤一郎", "高橋"}, Listed(f, 1))
+
+            SelectRow(f, 3)
+            Press(f, Keys.F11)
+            Assert.Equal({"鈴木", "佐藤一郎"}, Listed(f, 1))
+        End Using
+        Assert.Equal({"1/鈴木/ｽｽﾞｷ", "2/佐藤一郎/ｻﾄｳ"}, Rows("SELECT 区分, 審判・記録員名, 仮名 FROM 審判記録員 ORDER BY 区分"))
+    End Sub
+
+    <Fact>
+    Public Sub PrefecturesAreAddedListedUpdatedAndDeleted()
+        Using f As New SoftBallScore.SBE008()
+            f.Show()
+            SetText(f, "txt01", "2")
+            SetText(f, "txt02", "大阪府")
+            Press(f, Keys.F9)
+            SetText(f, "txt01", "1")
+            SetText(f, "txt02", "東京都")
+            Click(f, "btnAdd")
+            Assert.Equal({"東京都", "大阪府"}, Listed(f, 2))
+
+            SelectRow(f, 2)
+            Assert.Equal("2", Find(Of FxTextBox)(f, "txt01").Value)
+            SetText(f, "txt02", "京都府")
+            Press(f, Keys.F10)
+            Assert.Equal({"東京都", "京都府"}, Listed(f, 2))
+
+            SelectRow(f, 1)
+            Press(f, Keys.F11)
+            Assert.Equal({"京都府"}, Listed(f, 2))
+        End Using
+        Assert.Equal({"京都府/2"}, Rows("SELECT 都道府県, 表示順 FROM Ｔ都道府県"))
+    End Sub
+
+    <Fact>
+    Public Sub RoundsAreAddedListedUpdatedAndDeleted()
+        Using f As New SoftBallScore.SBE009()
+            f.Show()
+            Find(Of FxComboBox)(f, "cmb01").SelectedIndex = 0
+            SetText(f, "txt01", "1")
+            SetText(f, "txt02", "１回戦")
+            SetText(f, "txt03", "1st Round")
+            Press(f, Keys.F9)
+            SetText(f, "txt01", "2")
+            SetText(f, "txt02", "準決勝")
+            SetText(f, "txt03", "Semifinal")
+            Click(f, "btnAdd")
+            Assert.Equal({"１回戦", "準決勝"}, Listed(f, 2))
+            Assert.Equal({"1st Round", "Semifinal"}, Listed(f, 5))
+
+            SelectRow(f, 2)
+            Assert.Equal("Semifinal", Find(Of FxTextBox)(f, "txt03").Value)
+            SetText(f, "txt02", "決勝")
+            SetText(f, "txt03", "Final")
+            Press(f, Keys.F10)
+            Assert.Equal({"１回戦", "決勝"}, Listed(f, 2))
+
+            SelectRow(f, 1)
+            Press(f, Keys.F11)
+            Assert.Equal({"決勝"}, Listed(f, 2))
+        End Using
+        Assert.Equal({"決勝/2/0/Final"}, Rows("SELECT ｎ回戦, 表示順, 区分, 英語表記 FROM Ｔｎ回戦"))
+    End Sub
+
+    <Fact>
+    Public Sub EmptyVenueNameIsRefusedWithItsMessageAndErrorColour()
+        Using f As New SoftBallScore.SBE002()
+            f.Show()
+            Press(f, Keys.F9)
+            Dim txt01 As FxTextBox = Find(Of FxTextBox)(f, "txt01")
+            Assert.Equal(FxErrorMarker.ErrorBackColor, txt01.BackColor)
+            Assert.Equal("会場名を入力してください。", ToolTipOf(txt01))
+        End Using
+        Assert.Empty(Rows("SELECT * FROM 会場"))
+        Assert.Empty(ShownIds())
+    End Sub
+
+    <Fact>
+    Public Sub EmptyBattingBaseIsRefusedWithItsMessageAndErrorColour()
+        Using f As New SoftBallScore.SBE001()
+            f.Show()
+            FillTournament(f, "春季大会")
+            SetText(f, "txt09", "")
+            Press(f, Keys.F9)
+            Dim txt09 As FxTextBox = Find(Of FxTextBox)(f, "txt09")
+            Assert.Equal(FxErrorMarker.ErrorBackColor, txt09.BackColor)
+            Assert.Equal("1以上の値を入力してください。", ToolTipOf(txt09))
+        End Using
+        Assert.Empty(Rows("SELECT * FROM 大会名"))
+    End Sub
+
+    <Fact>
+    Public Sub RoundKindNotChosenIsRefusedWithItsMessageAndErrorColour()
+        Using f As New SoftBallScore.SBE009()
+            f.Show()
+            Dim cmb01 As FxComboBox = Find(Of FxComboBox)(f, "cmb01")
+            Assert.False(f.Header.Verify())
+            Assert.Equal(FxErrorMarker.ErrorBackColor, cmb01.BackColor)
+            Assert.Equal("一覧から選択してください。", ToolTipOf(cmb01))
+            Assert.False(Find(Of FxButton)(f, "btnAdd").Enabled)
+        End Using
+    End Sub
+
+    ''' <summary>The message the error marking shows on the control (its tooltip).</summary>
+    Private Shared Function ToolTipOf(ctl As Control) As String
+        Dim tip = GetType(FxErrorMarker).GetField("_tip", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
+        Return DirectCast(tip.GetValue(Nothing), ToolTip).GetToolTip(ctl)
+    End Function
+
+End Class

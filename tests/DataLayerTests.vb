@@ -166,6 +166,46 @@ Public Class DataLayerTests
         Assert.Equal(125L, _db.Scalar("SELECT COUNT(*) FROM リアルタイム成績種別"))
     End Sub
 
+    ' 記録６号 (SBR014) merges its query into the typed dsListWork.dtSBR014: 区分/チーム番号 (Jet Integer
+    ' columns) and CINT(SUM(...)) come as Int16, SUM(...) as Double, with rows and without alike.
+    <Fact>
+    Public Sub Kiroku6gouMergesIntoTheReportsTypedTable_EmptyOrNot()
+        For Each rows As Boolean In {False, True}
+            If rows Then
+                _db.Execute("INSERT INTO チーム (チーム番号, チーム名) VALUES (1, '赤');" &
+                            "INSERT INTO 選手成績 (区分, チーム番号, 試合番号, 背番号, 打席数, 打数, 安打) VALUES (1, 1, 1, '7', 4, 3, 2), (1, 1, 2, '7', 4, 4, 1)")
+            End If
+            Dim dt As DataTable
+            Using dao As New Dao_report()
+                dt = DirectCast(TestDatabase.CallFriend(dao, "GetKiroku6gou_2", 0), DataTable)
+            End Using
+            Dim ds As New SoftBallScore.dsListWork()
+            ds.dtSBR014.Merge(dt)
+            Assert.Equal(If(rows, 1, 0), ds.dtSBR014.Rows.Count)
+            If rows Then Assert.Equal(8S, ds.dtSBR014.Rows(0)("打席数計"))
+            Assert.Equal(GetType(Short), dt.Columns("打席数計").DataType)
+            Assert.Equal(GetType(Double), dt.Columns("試合数計").DataType)
+        Next
+    End Sub
+
+    ' 新記録の抽出 (SBR017) merges the results of many queries into one table: 項目ＩＤ written as a number
+    ' (100) or read through a sub-query without a name is an Int16 in both, and an empty result is typed
+    ' like a full one.
+    <Fact>
+    Public Sub NewRecordResultsMergeWhetherEmptyOrNot()
+        _db.Execute("INSERT INTO チーム (チーム番号, チーム名) VALUES (1, '赤'), (2, '青');" &
+                    "INSERT INTO 試合情報 (試合番号, 先攻チーム番号, 後攻チーム番号, 試合時間, 先７, 第　回戦) VALUES (1, 1, 2, '1899-12-30 01:30:00', '1', '１回戦')")
+        Dim result As DataTable
+        Using dao As New Dao_NewRecord()
+            result = DirectCast(TestDatabase.CallFriend(dao, "Record_This_Time_2Team_Saitan_Shiai_Jikan"), DataTable)
+            result.Merge(DirectCast(TestDatabase.CallFriend(dao, "Record_This_Time_2Team_Saita_Anda"), DataTable))
+        End Using
+        Assert.Equal(1, result.Rows.Count)
+        Assert.Equal(GetType(Short), result.Columns("項目ＩＤ").DataType)
+        Assert.Equal(100S, result.Rows(0)("項目ＩＤ"))
+        Assert.Equal("1:30", result.Rows(0)("記録"))
+    End Sub
+
     Private Class SqlDao
         Inherits FxDao
         Public Function Update(sql As String) As Integer

@@ -48,8 +48,13 @@ Public Class PrepScreensTests
         Return values.ToArray()
     End Function
 
+    ''' <summary>Clicks a record of the grid as the mouse does: the record is selected and CellClick raised.</summary>
     Private Shared Sub SelectRow(form As Form, row As Integer)
-        Find(Of FxSpread)(form, "spd01").Select(row, 1)
+        Dim spd As FxSpread = Find(Of FxSpread)(form, "spd01")
+        spd.Select(row, 1)
+        Dim grid As DataGridView = spd.Controls.OfType(Of DataGridView)().First()
+        Dim onClick = GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        onClick.Invoke(grid, {New DataGridViewCellEventArgs(1, row)})
     End Sub
 
     Private Shared Function ShownIds() As String()
@@ -114,6 +119,7 @@ Public Class PrepScreensTests
             FillTournament(f, "春季大会")
             Press(f, Keys.F9)
         End Using
+        Assert.Equal(New String() {}, ShownIds())
         FxMessage.ShownMessages.Clear()
         Using f As New SoftBallScore.SBE001()
             f.Show()

@@ -118,7 +118,7 @@ Public Class SBE009
         dtAdd = New DataTable()
         Using dao As SBE009Service = New SBE009Service()
             dtAdd = dao.GetnkaisenList(Integer.Parse(txt01.Value), _
-                                       txt02.Text)
+                                       txt02.Text, cmb01.SelectedItem.ToString.Substring(0, 1))
         End Using
 
         ' Any existing row returned for this display order and name blocks the insert with E0047.

@@ -148,4 +148,34 @@ Public Class GameTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub BattingOrderIsSavedAndReloadedForUpdate()
+        _db.Execute("INSERT INTO 試合情報(試合番号, 試合日, 先攻チーム番号, 後攻チーム番号) VALUES (6, '2024-05-01 00:00:00', 1, 2)")
+        _db.Execute("INSERT INTO 選手(チーム番号, 背番号, 選手名) VALUES (1, '7', '佐藤')")
+        Using form As New SoftBallScore.SBE006A(6)
+            form.Show()
+            Dim spd01 = Find(Of NC.Fx.Windows.Forms.FxSpread.FxSpread)(form, "spd01")
+            spd01.Cells(0, "BACK_NO").Value = "18"
+            spd01.Cells(0, "PLAYER_NM").Value = "山田"
+            ' 読込 puts the team's other players among the reserves.
+            Find(Of FxButton)(form, "btn02").PerformClick()
+            Find(Of FxButton)(form, "btnAdd").PerformClick()
+        End Using
+        Assert.False(Shown("E9011"))
+        Assert.Equal("山田", Convert.ToString(_db.Scalar("SELECT 先氏名１ FROM Ｔ打順表 WHERE 試合番号 = 6")))
+        Assert.Equal("佐藤", Convert.ToString(_db.Scalar("SELECT 先氏名１１ FROM Ｔ打順表 WHERE 試合番号 = 6")))
+
+        ' Opened again, the screen shows the stored order, and 更新 keeps it.
+        Using form As New SoftBallScore.SBE006A(6)
+            form.Show()
+            Dim spd01 = Find(Of NC.Fx.Windows.Forms.FxSpread.FxSpread)(form, "spd01")
+            Assert.Equal("山田", spd01.Cells(0, "PLAYER_NM").Value.ToString())
+            Assert.True(Find(Of FxButton)(form, "btnModify").Enabled)
+            Find(Of FxButton)(form, "btnModify").PerformClick()
+        End Using
+        Assert.False(Shown("E9012"))
+        Assert.Equal("山田", Convert.ToString(_db.Scalar("SELECT 先氏名１ FROM Ｔ打順表 WHERE 試合番号 = 6")))
+        Assert.Equal("佐藤", Convert.ToString(_db.Scalar("SELECT 先氏名１１ FROM Ｔ打順表 WHERE 試合番号 = 6")))
+    End Sub
+
 End Class

@@ -87,4 +87,28 @@ Public Class MenuTests
         Assert.Equal(2L, _db.Scalar("SELECT COUNT(*) FROM Ｔ記録新 WHERE 項目ＩＤ = 200"))
     End Sub
 
+    ' 読込実行 reads this tournament's records of another data file (picked with 読込元ファイル選択, which sets
+    ' the file's connection) into the new records; a file of the old format, without 記録１, is refused.
+    <Fact>
+    Public Sub RecordsOfAnotherDataFileAreReadIntoTheNewRecords()
+        Using other As New TestDatabase(), oldFormat As New TestDatabase()
+            other.Execute("INSERT INTO Ｔ記録今回 (区分, 項目ＩＤ, 項目, 記録表示, 試合番号, 記録１) VALUES (1, 310, '最多安打', '6', 3, '6')")
+            oldFormat.Execute("DROP TABLE Ｔ記録今回;" &
+                              "CREATE TABLE Ｔ記録今回 (区分, 項目ＩＤ, 項目, 記録表示, 試合番号, チーム名１, チーム名２, 先合計, 後合計, イニング, 年度, 記録２)")
+            NC.Fx.Data.FxConnectionFactory.DataFileOverride = _db.DataFile
+            For Each file As TestDatabase In {other, oldFormat}
+                Using menu As ScoreMenu = OpenMenu()
+                    menu.TreeView1.SelectedNode = FindNode(menu.TreeView1.Nodes, "新記録編集/印刷")
+                    Application.DoEvents()
+                    Dim service As New SBR016Service()
+                    service.CnOLD = New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & file.DataFile)
+                    GetType(ScoreMenu).GetField("_SBR016Service", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(menu, service)
+                    menu.btn1007.PerformClick()
+                End Using
+            Next
+        End Using
+        Assert.Equal({"I1012", "E9011"}, FxMessage.ShownMessages.Select(Function(m) DirectCast(m, FxMessage).Id).ToArray())
+        Assert.Equal("6", _db.Scalar("SELECT group_concat(記録表示) FROM Ｔ記録新 WHERE 項目ＩＤ = 310"))
+    End Sub
+
 End Class

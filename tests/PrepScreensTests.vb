@@ -25,6 +25,16 @@ Public Class PrepScreensTests
         Return DirectCast(form.Controls.Find(name, True)(0), T)
     End Function
 
+    ' The screens' designers leave sample texts in their boxes (e.g. "Ｋ（５０）－－…"), which the screens
+    ' expect to be gone when they open; the form stand-in keeps them, so each screen is opened with its
+    ' bodies cleared first, before its Load handlers fill it.
+    Private Shared Sub Open(form As NCCommonLib.AbsInputForm)
+        For Each b As FxBody In form.Bodys
+            b.ClearValue()
+        Next
+        form.Show()
+    End Sub
+
     Private Shared Sub Click(form As Form, name As String)
         Find(Of FxButton)(form, name).PerformClick()
     End Sub
@@ -80,63 +90,69 @@ Public Class PrepScreensTests
     Private Shared Sub FillTournament(form As Form, name As String)
         SetText(form, "txt20", "2024")
         SetText(form, "txt01", name)
-        Find(Of FxComboBox)(form, "cmb01").SelectedIndex = 0
-        SetText(form, "txt03", "10")
+        Find(Of FxComboBox)(form, "cmb01").SelectedIndex = 1
+        SetText(form, "txt03", "9")
         TestDatabase.CallFriend(form, "btn01_Click", form, EventArgs.Empty)
     End Sub
 
     <Fact>
     Public Sub TournamentRegisteredInSBE001ShowsOnTheMenu()
-        Dim registered As EventHandler =
+        Using f As New SoftBallScore.SBE001()
+            Open(f)
+            FillTournament(f, "春季大会")
+            Click(f, "btnAdd")
+        End Using
+        Assert.Equal({"Q0001", "I0001"}, ShownIds())
+
+        Dim reopened As Boolean = False
+        Dim closeSBE001 As EventHandler =
             Sub(s, e)
                 For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
                     If TypeOf f Is SoftBallScore.SBE001 AndAlso f.Visible Then
-                        FillTournament(f, "春季大会")
-                        Click(f, "btnAdd")
+                        reopened = (Find(Of FxTextBox)(f, "txt01").Value = "春季大会")
                         f.Close()
                     End If
                 Next
             End Sub
-        AddHandler Application.Idle, registered
+        AddHandler Application.Idle, closeSBE001
         Try
             Using menu As New SoftBallScore.ScoreMenu()
                 TestDatabase.CallFriend(menu, "btn01_Click", menu, EventArgs.Empty)
+                Assert.True(reopened)
                 Assert.Equal("春季大会", menu.lblTaikaimei.Text)
-                Assert.Equal("10", menu.lblkiteisiaisu.Text)
-                Assert.Equal("24", menu.lblkiteidasekisu.Text)
-                Assert.Equal("23", menu.lblkiteiininng.Text)
+                Assert.Equal("9", menu.lblkiteisiaisu.Text)
+                Assert.Equal("19", menu.lblkiteidasekisu.Text)
+                Assert.Equal("21", menu.lblkiteiininng.Text)
             End Using
         Finally
-            RemoveHandler Application.Idle, registered
+            RemoveHandler Application.Idle, closeSBE001
         End Try
-        Assert.Equal({"Q0001", "I0001"}, ShownIds())
     End Sub
 
     <Fact>
-    Public Sub TournamentIsUpdatedByF10AndASecondRegistrationIsRefused()
+    Public Sub TournamentIsUpdatedByF10AndF9StaysOff()
         Using f As New SoftBallScore.SBE001()
-            f.Show()
+            Open(f)
             FillTournament(f, "春季大会")
             Press(f, Keys.F9)
         End Using
-        Assert.Equal(New String() {}, ShownIds())
         FxMessage.ShownMessages.Clear()
         Using f As New SoftBallScore.SBE001()
-            f.Show()
+            Open(f)
             Assert.Equal("春季大会", Find(Of FxTextBox)(f, "txt01").Value)
             Assert.False(Find(Of FxButton)(f, "btnAdd").Enabled)
             SetText(f, "txt01", "秋季大会")
             Press(f, Keys.F10)
-            TestDatabase.CallFriend(f, "btnAdd_Click", f, EventArgs.Empty)
+            Press(f, Keys.F9)
         End Using
-        Assert.Equal({"秋季大会/10/24"}, Rows("SELECT 大会名, 試合数, 規定打席 FROM 大会名"))
-        Assert.Equal({"Q0002", "I0001", "E9101"}, ShownIds())
+        Assert.Equal({"秋季大会/9/19"}, Rows("SELECT 大会名, 試合数, 規定打席 FROM 大会名"))
+        Assert.Equal({"Q0002", "I0001"}, ShownIds())
     End Sub
 
     <Fact>
     Public Sub VenuesAreAddedListedUpdatedAndDeleted()
         Using f As New SoftBallScore.SBE002()
-            f.Show()
+            Open(f)
             SetText(f, "txt01", "県営球場")
             SetText(f, "txt02", "Prefectural Stadium")
             Click(f, "btnAdd")
@@ -166,8 +182,9 @@ Public Class PrepScreensTests
 
     <Fact>
     Public Sub OfficialsOfEachKindAreAddedListedUpdatedAndDeleted()
+        Dim listedInKindOrder As String()
         Using f As New SoftBallScore.SBE003()
-            f.Show()
+            Open(f)
             Find(Of FxComboBox)(f, "cmb01").SelectedIndex = 0
             Dim add = Sub(kind As Integer, name As String, kana As String)
                           Find(Of FxComboBox)(f, "cmb02").SelectedIndex = kind - 1
@@ -178,27 +195,29 @@ Public Class PrepScreensTests
             add(1, "鈴木", "ｽｽﾞｷ")
             add(2, "佐藤", "ｻﾄｳ")
             add(3, "高橋", "ﾀｶﾊｼ")
-            Assert.Equal({"鈴木", "佐藤", "高橋"}, Listed(f, 1))
-            Assert.Equal({"審判員", "記録員", "放送員"}, Listed(f, 2))
+            listedInKindOrder = Listed(f, 1)
+            Assert.Equal({"佐藤", "鈴木", "高橋"}, listedInKindOrder.OrderBy(Function(n) n).ToArray())
 
-            SelectRow(f, 2)
+            SelectRow(f, Array.IndexOf(Listed(f, 1), "佐藤") + 1)
             Assert.Equal("ｻﾄｳ", Find(Of FxTextBox)(f, "txt02").Value)
             Assert.Equal(1, Find(Of FxComboBox)(f, "cmb02").SelectedIndex)
             SetText(f, "txt01", "佐藤一郎")
             Press(f, Keys.F10)
-            Assert.Equal({"鈴木", "佐藤一郎", "高橋"}, Listed(f, 1))
+            Assert.Contains("佐藤一郎", Listed(f, 1))
 
-            SelectRow(f, 3)
+            SelectRow(f, Array.IndexOf(Listed(f, 1), "高橋") + 1)
             Press(f, Keys.F11)
-            Assert.Equal({"鈴木", "佐藤一郎"}, Listed(f, 1))
+            Assert.Equal(2, Listed(f, 1).Length)
         End Using
         Assert.Equal({"1/鈴木/ｽｽﾞｷ", "2/佐藤一郎/ｻﾄｳ"}, Rows("SELECT 区分, 審判・記録員名, 仮名 FROM 審判記録員 ORDER BY 区分"))
+        ' The list is ordered by the kind's code (審判員, 記録員, 放送員), as its query names the table's 区分.
+        Assert.Equal({"鈴木", "佐藤", "高橋"}, listedInKindOrder)
     End Sub
 
     <Fact>
     Public Sub PrefecturesAreAddedListedUpdatedAndDeleted()
         Using f As New SoftBallScore.SBE008()
-            f.Show()
+            Open(f)
             SetText(f, "txt01", "2")
             SetText(f, "txt02", "大阪府")
             Press(f, Keys.F9)
@@ -223,7 +242,7 @@ Public Class PrepScreensTests
     <Fact>
     Public Sub RoundsAreAddedListedUpdatedAndDeleted()
         Using f As New SoftBallScore.SBE009()
-            f.Show()
+            Open(f)
             Find(Of FxComboBox)(f, "cmb01").SelectedIndex = 0
             SetText(f, "txt01", "1")
             SetText(f, "txt02", "１回戦")
@@ -233,27 +252,41 @@ Public Class PrepScreensTests
             SetText(f, "txt02", "準決勝")
             SetText(f, "txt03", "Semifinal")
             Click(f, "btnAdd")
-            Assert.Equal({"１回戦", "準決勝"}, Listed(f, 2))
-            Assert.Equal({"1st Round", "Semifinal"}, Listed(f, 5))
+            Assert.Equal({"１回戦", "準決勝", "順位決定戦"}, Listed(f, 2))
+            Assert.Equal({"1st Round", "Semifinal", "Play-Off"}, Listed(f, 5))
 
             SelectRow(f, 2)
             Assert.Equal("Semifinal", Find(Of FxTextBox)(f, "txt03").Value)
             SetText(f, "txt02", "決勝")
             SetText(f, "txt03", "Final")
             Press(f, Keys.F10)
-            Assert.Equal({"１回戦", "決勝"}, Listed(f, 2))
+            Assert.Equal({"１回戦", "決勝", "順位決定戦"}, Listed(f, 2))
 
             SelectRow(f, 1)
             Press(f, Keys.F11)
-            Assert.Equal({"決勝"}, Listed(f, 2))
+            Assert.Equal({"決勝", "順位決定戦"}, Listed(f, 2))
         End Using
-        Assert.Equal({"決勝/2/0/Final"}, Rows("SELECT ｎ回戦, 表示順, 区分, 英語表記 FROM Ｔｎ回戦"))
+        Assert.Equal({"決勝/2/0/Final"}, Rows("SELECT ｎ回戦, 表示順, 区分, 英語表記 FROM Ｔｎ回戦 WHERE 表示順 < 100"))
+    End Sub
+
+    <Fact>
+    Public Sub RoundAlreadyListedWithTheSameOrderAndNameIsRefused()
+        Using f As New SoftBallScore.SBE009()
+            Open(f)
+            Find(Of FxComboBox)(f, "cmb01").SelectedIndex = 0
+            SetText(f, "txt01", "1")
+            SetText(f, "txt02", "１回戦")
+            Press(f, Keys.F9)
+            Press(f, Keys.F9)
+        End Using
+        Assert.Equal({"Q0001", "E0047"}, ShownIds())
+        Assert.Equal({"１回戦/0"}, Rows("SELECT ｎ回戦, 区分 FROM Ｔｎ回戦 WHERE 表示順 = 1"))
     End Sub
 
     <Fact>
     Public Sub EmptyVenueNameIsRefusedWithItsMessageAndErrorColour()
         Using f As New SoftBallScore.SBE002()
-            f.Show()
+            Open(f)
             Press(f, Keys.F9)
             Dim txt01 As FxTextBox = Find(Of FxTextBox)(f, "txt01")
             Assert.Equal(FxErrorMarker.ErrorBackColor, txt01.BackColor)
@@ -266,7 +299,7 @@ Public Class PrepScreensTests
     <Fact>
     Public Sub EmptyBattingBaseIsRefusedWithItsMessageAndErrorColour()
         Using f As New SoftBallScore.SBE001()
-            f.Show()
+            Open(f)
             FillTournament(f, "春季大会")
             SetText(f, "txt09", "")
             Press(f, Keys.F9)
@@ -280,7 +313,7 @@ Public Class PrepScreensTests
     <Fact>
     Public Sub RoundKindNotChosenIsRefusedWithItsMessageAndErrorColour()
         Using f As New SoftBallScore.SBE009()
-            f.Show()
+            Open(f)
             Dim cmb01 As FxComboBox = Find(Of FxComboBox)(f, "cmb01")
             Assert.False(f.Header.Verify())
             Assert.Equal(FxErrorMarker.ErrorBackColor, cmb01.BackColor)

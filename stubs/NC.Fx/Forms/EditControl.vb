@@ -67,6 +67,8 @@ Namespace NC.Fx.Windows.Forms.EditControl
             If ch = " "c OrElse ch = ChrW(&H3000) Then
                 If Not allowSpace Then Return False
             End If
+            ' A time box (PermitType Time) takes its colon even where its mode takes digits only.
+            If ch = ":"c AndAlso (permit And PermitTypeArgs.Time) <> 0 Then Return True
             If Not AcceptsMode(ch, mode) Then Return False
             Return AcceptsPermit(ch, permit)
         End Function

@@ -85,6 +85,18 @@ Namespace NC.Fx.Windows.Forms
             End Set
         End Property
 
+        ' The designers size a box with a width sample such as "Ｋ（３０）－－…Ｋ"; it is no value.
+        Private Shared ReadOnly WidthSample As New System.Text.RegularExpressions.Regex("^Ｋ（[０-９]+）－*Ｋ$")
+
+        Public Overrides Property Text As String
+            Get
+                Return MyBase.Text
+            End Get
+            Set(value As String)
+                MyBase.Text = If(value IsNot Nothing AndAlso WidthSample.IsMatch(value), "", value)
+            End Set
+        End Property
+
         Public Sub SetError(message As NC.Fx.Utilities.Message.IMessage)
             FxErrorMarker.SetError(Me, message)
         End Sub

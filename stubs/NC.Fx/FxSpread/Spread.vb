@@ -660,16 +660,19 @@ Namespace NC.Fx.Windows.Forms.FxSpread
                 dt = _schema.Clone()
             Else
                 dt = New DataTable
-                For Each mc As MappingCell In MappedCells()
-                    Dim name As String = ColumnFor(mc, rule)
-                    If Not dt.Columns.Contains(name) Then dt.Columns.Add(name, GetType(String))
-                Next
             End If
+            Dim imported As Integer = dt.Columns.Count
+            For Each mc As MappingCell In MappedCells()
+                Dim name As String = ColumnFor(mc, rule)
+                If Not dt.Columns.Contains(name) Then dt.Columns.Add(name, GetType(String))
+            Next
             For k As Integer = 0 To RecordTotal - 1
                 Dim row As DataRow = dt.NewRow()
                 Dim rec As Record = TryCast(_grid.Rows(RowOf(k)).Tag, Record)
-                If rec IsNot Nothing AndAlso rec.Values IsNot Nothing AndAlso rec.Values.Length = dt.Columns.Count Then
-                    row.ItemArray = rec.Values
+                If rec IsNot Nothing AndAlso rec.Values IsNot Nothing AndAlso rec.Values.Length = imported Then
+                    For i As Integer = 0 To imported - 1
+                        row(i) = rec.Values(i)
+                    Next
                 End If
                 For Each mc As MappingCell In MappedCells()
                     Dim name As String = ColumnFor(mc, rule)

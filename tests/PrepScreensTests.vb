@@ -25,16 +25,6 @@ Public Class PrepScreensTests
         Return DirectCast(form.Controls.Find(name, True)(0), T)
     End Function
 
-    ' The screens' designers leave sample texts in their boxes (e.g. "Ｋ（５０）－－…"), which the screens
-    ' expect to be gone when they open; the form stand-in keeps them, so each screen is opened with its
-    ' bodies cleared first, before its Load handlers fill it.
-    Private Shared Sub Open(form As NCCommonLib.AbsInputForm)
-        For Each b As FxBody In form.Bodys
-            b.ClearValue()
-        Next
-        form.Show()
-    End Sub
-
     Private Shared Sub Click(form As Form, name As String)
         Find(Of FxButton)(form, name).PerformClick()
     End Sub
@@ -98,7 +88,7 @@ Public Class PrepScreensTests
     <Fact>
     Public Sub TournamentRegisteredInSBE001ShowsOnTheMenu()
         Using f As New SoftBallScore.SBE001()
-            Open(f)
+            f.Show()
             FillTournament(f, "春季大会")
             Click(f, "btnAdd")
         End Using
@@ -132,13 +122,13 @@ Public Class PrepScreensTests
     <Fact>
     Public Sub TournamentIsUpdatedByF10AndF9StaysOff()
         Using f As New SoftBallScore.SBE001()
-            Open(f)
+            f.Show()
             FillTournament(f, "春季大会")
             Press(f, Keys.F9)
         End Using
         FxMessage.ShownMessages.Clear()
         Using f As New SoftBallScore.SBE001()
-            Open(f)
+            f.Show()
             Assert.Equal("春季大会", Find(Of FxTextBox)(f, "txt01").Value)
             Assert.False(Find(Of FxButton)(f, "btnAdd").Enabled)
             SetText(f, "txt01", "秋季大会")
@@ -152,7 +142,7 @@ Public Class PrepScreensTests
     <Fact>
     Public Sub VenuesAreAddedListedUpdatedAndDeleted()
         Using f As New SoftBallScore.SBE002()
-            Open(f)
+            f.Show()
             SetText(f, "txt01", "県営球場")
             SetText(f, "txt02", "Prefectural Stadium")
             Click(f, "btnAdd")
@@ -184,7 +174,7 @@ Public Class PrepScreensTests
     Public Sub OfficialsOfEachKindAreAddedListedUpdatedAndDeleted()
         Dim listedInKindOrder As String()
         Using f As New SoftBallScore.SBE003()
-            Open(f)
+            f.Show()
             Find(Of FxComboBox)(f, "cmb01").SelectedIndex = 0
             Dim add = Sub(kind As Integer, name As String, kana As String)
                           Find(Of FxComboBox)(f, "cmb02").SelectedIndex = kind - 1
@@ -217,7 +207,7 @@ Public Class PrepScreensTests
     <Fact>
     Public Sub PrefecturesAreAddedListedUpdatedAndDeleted()
         Using f As New SoftBallScore.SBE008()
-            Open(f)
+            f.Show()
             SetText(f, "txt01", "2")
             SetText(f, "txt02", "大阪府")
             Press(f, Keys.F9)
@@ -242,7 +232,7 @@ Public Class PrepScreensTests
     <Fact>
     Public Sub RoundsAreAddedListedUpdatedAndDeleted()
         Using f As New SoftBallScore.SBE009()
-            Open(f)
+            f.Show()
             Find(Of FxComboBox)(f, "cmb01").SelectedIndex = 0
             SetText(f, "txt01", "1")
             SetText(f, "txt02", "１回戦")
@@ -272,7 +262,7 @@ Public Class PrepScreensTests
     <Fact>
     Public Sub RoundAlreadyListedWithTheSameOrderAndNameIsRefused()
         Using f As New SoftBallScore.SBE009()
-            Open(f)
+            f.Show()
             Find(Of FxComboBox)(f, "cmb01").SelectedIndex = 0
             SetText(f, "txt01", "1")
             SetText(f, "txt02", "１回戦")
@@ -286,7 +276,7 @@ Public Class PrepScreensTests
     <Fact>
     Public Sub EmptyVenueNameIsRefusedWithItsMessageAndErrorColour()
         Using f As New SoftBallScore.SBE002()
-            Open(f)
+            f.Show()
             Press(f, Keys.F9)
             Dim txt01 As FxTextBox = Find(Of FxTextBox)(f, "txt01")
             Assert.Equal(FxErrorMarker.ErrorBackColor, txt01.BackColor)
@@ -299,7 +289,7 @@ Public Class PrepScreensTests
     <Fact>
     Public Sub EmptyBattingBaseIsRefusedWithItsMessageAndErrorColour()
         Using f As New SoftBallScore.SBE001()
-            Open(f)
+            f.Show()
             FillTournament(f, "春季大会")
             SetText(f, "txt09", "")
             Press(f, Keys.F9)
@@ -313,7 +303,7 @@ Public Class PrepScreensTests
     <Fact>
     Public Sub RoundKindNotChosenIsRefusedWithItsMessageAndErrorColour()
         Using f As New SoftBallScore.SBE009()
-            Open(f)
+            f.Show()
             Dim cmb01 As FxComboBox = Find(Of FxComboBox)(f, "cmb01")
             Assert.False(f.Header.Verify())
             Assert.Equal(FxErrorMarker.ErrorBackColor, cmb01.BackColor)

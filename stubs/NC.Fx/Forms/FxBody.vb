@@ -82,14 +82,12 @@ Namespace NC.Fx.Windows.Forms
         Friend Property Owner As FxForm
 
         ''' <summary>
-        ''' Checks the body: raises its Verifing, then every Fx control's Verifing in tab order; False
+        ''' Checks the body: every Fx control's Verifing in tab order, then the body's Verifing; False
         ''' (focus on the first failing control) when any cancels; else raises Verified(e) and returns
         ''' False when a handler cancelled it.
         ''' </summary>
         Public Function Verify(Optional e As FxBodyMoveEventArgs = Nothing) As Boolean
-            Dim start As New System.ComponentModel.CancelEventArgs()
-            RaiseEvent Verifing(Me, start)
-            If start.Cancel Then Return False
+            ' The controls' own checks come first; the body's check sees only values that passed them.
             For Each c In FxControls()
                 Dim ctl = DirectCast(c, Control)
                 If Not ctl.Enabled Then Continue For
@@ -104,6 +102,9 @@ Namespace NC.Fx.Windows.Forms
                     Return False
                 End If
             Next
+            Dim start As New System.ComponentModel.CancelEventArgs()
+            RaiseEvent Verifing(Me, start)
+            If start.Cancel Then Return False
             Return RaiseVerified(e)
         End Function
 

@@ -189,8 +189,8 @@ Public Class DataLayerTests
     End Sub
 
     ' 新記録の抽出 (SBR017) merges the results of many queries into one table: 項目ＩＤ written as a number
-    ' (100) or read through a sub-query without a name is an Int16 in both, and an empty result is typed
-    ' like a full one.
+    ' (100), directly or through a sub-query without a name, is a Long in both, and an empty result is
+    ' typed like a full one.
     <Fact>
     Public Sub NewRecordResultsMergeWhetherEmptyOrNot()
         _db.Execute("INSERT INTO チーム (チーム番号, チーム名) VALUES (1, '赤'), (2, '青');" &
@@ -201,8 +201,8 @@ Public Class DataLayerTests
             result.Merge(DirectCast(TestDatabase.CallFriend(dao, "Record_This_Time_2Team_Saita_Anda"), DataTable))
         End Using
         Assert.Equal(1, result.Rows.Count)
-        Assert.Equal(GetType(Short), result.Columns("項目ＩＤ").DataType)
-        Assert.Equal(100S, result.Rows(0)("項目ＩＤ"))
+        Assert.Equal(GetType(Integer), result.Columns("項目ＩＤ").DataType)
+        Assert.Equal(100, result.Rows(0)("項目ＩＤ"))
         Assert.Equal("1:30", result.Rows(0)("記録"))
     End Sub
 

@@ -37,16 +37,20 @@ Public Class ExcelTests
 
     ''' <summary>Clicks the button; when a modal form of type TDialog opens, act runs on it and the form is closed.</summary>
     Private Shared Sub ClickWithDialog(Of TDialog As Form)(button As Button, act As Action(Of TDialog))
+        ClickWithDialog(button, Function(f) TypeOf f Is TDialog, Sub(f) act(DirectCast(f, TDialog)))
+    End Sub
+
+    Private Shared Sub ClickWithDialog(button As Button, isDialog As Func(Of Form, Boolean), act As Action(Of Form))
         Dim seen As Boolean = False
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick,
             Sub()
                 For Each f As Form In Application.OpenForms
-                    If TypeOf f Is TDialog AndAlso f.Visible AndAlso Not seen Then
+                    If f.Visible AndAlso isDialog(f) AndAlso Not seen Then
                         seen = True
                         timer.Stop()
                         Try
-                            act(DirectCast(f, TDialog))
+                            act(f)
                         Finally
                             If f.Visible Then f.Close()
                         End Try
@@ -58,8 +62,13 @@ Public Class ExcelTests
         button.PerformClick()
         timer.Stop()
         timer.Dispose()
-        Assert.True(seen, GetType(TDialog).Name & " was not shown")
+        Assert.True(seen, "the dialog was not shown")
     End Sub
+
+    ''' <summary>All controls of a form, nested ones included.</summary>
+    Private Shared Function AllControls(parent As Control) As IEnumerable(Of Control)
+        Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(AllControls(c)))
+    End Function
 
     ''' <summary>Exports through the screen's Excel dialog: the folder and the file name box are filled, then 出力.</summary>
     Private Function Export(Of TDialog As Form)(button As Button, fileName As String) As String
@@ -113,11 +122,11 @@ Public Class ExcelTests
         Using form As New SBE002()
             form.Show()
             Dim file As String = Export(Of Excel_Import_Export_KAIJO)(form.btnCSVOutput, "会場.xlsx")
-            EditBook(file, "会場", "会場名", "改名球場", New Dictionary(Of String, Object) From {{"会場名", "新球場"}, {"表示順", 3}})
+            EditBook(file, "会場", "会場名", "改名球場", New Dictionary(Of String, Object) From {{"会場番号", 9}, {"会場名", "新球場"}, {"表示順", 3}})
             Import(Of Excel_Import_Export_KAIJO)(form.btnCSVInput, file)
             Assert.Equal({"Q2001", "I1003", "Q2002", "I1004"}, Ids())
             Assert.Equal("改名球場,第二球場,新球場", _db.Scalar("SELECT group_concat(会場名) FROM (SELECT 会場名 FROM 会場 ORDER BY 表示順)"))
-            Assert.Contains("改名球場", GridColumn(Find(Of FxSpread)(form, "spd01"), 1))
+            Assert.Equal("改名球場,第二球場,新球場", GridColumn(Find(Of FxSpread)(form, "spd01"), 1))
         End Using
     End Sub
 
@@ -132,13 +141,14 @@ Public Class ExcelTests
             Dim file As String = Export(Of Excel_Import_Export)(form.btnCSVOutput, "審判記録員.xlsx")
             EditBook(file, "審判記録員", "審判・記録員名", "山田改", New Dictionary(Of String, Object) From {{"審判・記録員名", "鈴木"}, {"表示順", 7}})
             Import(Of Excel_Import_Export)(form.btnCSVInput, file)
-            Assert.Equal("1:山田改:ヤマダ,2:佐藤:,2:鈴木:", _db.Scalar("SELECT group_concat(区分 || ':' || [審判・記録員名] || ':' || ifnull(仮名, ''), ',') FROM (SELECT * FROM 審判記録員 ORDER BY 表示順)"))
+            Dim umpires As String = "SELECT group_concat(区分 || ':' || [審判・記録員名] || ':' || ifnull(仮名, ''), ',') FROM (SELECT * FROM 審判記録員 ORDER BY 表示順)"
+            Assert.Equal("1:山田改:ヤマダ,2:佐藤:,2:鈴木:", _db.Scalar(umpires))
 
             FxMessage.ShownMessages.Clear()
             EditBook(file, "審判記録員", "区分", "4", New Dictionary(Of String, Object))
             Import(Of Excel_Import_Export)(form.btnCSVInput, file)
             Assert.Equal({"Q2002", "E9101", "E9036"}, Ids())
-            Assert.Equal(3L, _db.Scalar("SELECT COUNT(*) FROM 審判記録員 WHERE [審判・記録員名] = '山田改' OR 区分 <> 4"))
+            Assert.Equal("1:山田改:ヤマダ,2:佐藤:,2:鈴木:", _db.Scalar(umpires))
         End Using
         Using form As New SBE008()
             form.Show()
@@ -158,7 +168,7 @@ Public Class ExcelTests
             Dim file As String = Export(Of Excel_Import_Export_nkaisen)(form.btnCSVOutput, "Ｔｎ回戦.xlsx")
             EditBook(file, "Ｔｎ回戦", "ｎ回戦", "第１回戦", New Dictionary(Of String, Object) From {{"ｎ回戦", "決勝"}, {"表示順", 3}})
             Import(Of Excel_Import_Export_nkaisen)(form.btnCSVInput, file)
-            Assert.Equal("第１回戦,２回戦,決勝", _db.Scalar("SELECT group_concat(ｎ回戦) FROM (SELECT ｎ回戦 FROM Ｔｎ回戦 WHERE 区分 = '0' ORDER BY 表示順)"))
+            Assert.Equal("第１回戦,２回戦,決勝,順位決定戦", _db.Scalar("SELECT group_concat(ｎ回戦) FROM (SELECT ｎ回戦 FROM Ｔｎ回戦 WHERE 区分 = '0' ORDER BY 表示順)"))
         End Using
     End Sub
 
@@ -180,6 +190,29 @@ Public Class ExcelTests
             Assert.Equal({"Q2002", "E0107", "E9036"}, Ids())
             Assert.Equal(3L, _db.Scalar("SELECT COUNT(*) FROM 選手"))
         End Using
+    End Sub
+
+    ' New records (SBR018): 新記録Excel出力 saves the book through the save dialog, 新記録Excel読込 reads it back
+    ' (Excel_Import_Export_KIROKU) into the three grids, and 登録 stores them.
+    <Fact>
+    Public Sub NewRecordsRoundTripThroughSBR018()
+        _db.Execute("INSERT INTO Ｔ記録新 (区分, 項目ＩＤ, 項目, 記録表示, 試合番号, 年度, チーム名１, チーム名２, 先合計, 後合計) VALUES " &
+                    "(1, 103, '最多得点', '12', 3, '2023', '赤組', '白組', 12, '3'), (3, 310, '最多安打', '5', 7, '2023', '青組', '黄組', 4, '2')")
+        Dim file As String = Path.Combine(_folder, "新記録.xlsx")
+        Using form As New SBR018()
+            form.Show()
+            ClickWithDialog(form.btnxls, Function(f) TypeOf f IsNot SBR018,
+                Sub(d)
+                    Dim controls As List(Of Control) = AllControls(d).ToList()
+                    controls.OfType(Of ComboBox)().First(Function(c) c.Text.StartsWith("【新記録_")).Text = file
+                    controls.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Save").PerformClick()
+                End Sub)
+            EditBook(file, "Ｔ記録新", "先攻チーム", "赤組改", New Dictionary(Of String, Object) From {{"項目ＩＤ", 311}, {"項目名", "最多二塁打"}, {"記録表示", "2"}})
+            Import(Of Excel_Import_Export_KIROKU)(form.btnxlsIN, file)
+            form.btnAdd.PerformClick()
+            Assert.Equal({"Q0009", "Q2004", "Q0002", "I0001"}, Ids())
+        End Using
+        Assert.Equal("103:最多得点:赤組改,310:最多安打:青組,311:最多二塁打:青組", _db.Scalar("SELECT group_concat(項目ＩＤ || ':' || 項目 || ':' || チーム名１) FROM (SELECT * FROM Ｔ記録新 ORDER BY 項目ＩＤ)"))
     End Sub
 
     ' The team screen (SBE004) exports the teams; its import removes columns named "" and cannot run as written.

@@ -254,10 +254,10 @@ Namespace NC.Fx.Data
                         Return GetType(String)
                     Case JetSql.TK.Num
                         If t.Text.Contains(".") OrElse t.Upper.Contains("E") Then Return GetType(Double)
-                        ' a whole number is an Integer when it fits, else a Long (as in the expression service)
+                        ' a whole number is a Long (the program writes CInt(n) where it wants an Integer)
                         Dim n As Long
                         If Not Long.TryParse(t.Text, NumberStyles.None, CultureInfo.InvariantCulture, n) OrElse n > Integer.MaxValue Then Return GetType(Double)
-                        Return If(n <= Short.MaxValue, GetType(Short), GetType(Integer))
+                        Return GetType(Integer)
                     Case JetSql.TK.Ident
                         If Not t.Quoted AndAlso t.Upper = "NULL" Then Return GetType(NullType)
                         Return ColumnType(Nothing, t.Name, schema, scope)

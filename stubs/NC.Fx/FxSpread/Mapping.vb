@@ -130,8 +130,8 @@ Namespace NC.Fx.Windows.Forms.FxSpread
             End Get
         End Property
 
-        ''' <summary>mapping name → table column, from the program's mapping rules for this name.</summary>
-        Private ReadOnly Property Rule As Dictionary(Of String, String)
+        ''' <summary>The program's mapping rule for this name (mapping name → table column).</summary>
+        Private ReadOnly Property Rule As GridRule
             Get
                 Return MappingRules.Find(_owner.FindFormName(), _owner.Name, _name)
             End Get
@@ -160,19 +160,29 @@ Namespace NC.Fx.Windows.Forms.FxSpread
     End Class
 
     ''' <summary>
+    ''' One grid mapping rule: the table column of each cell's MappingName, and the columns in the
+    ''' order of the items, which is the order of the exported table's first columns.
+    ''' </summary>
+    Friend Class GridRule
+        Public ReadOnly Map As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
+        Public ReadOnly Columns As New List(Of String)
+    End Class
+
+    ''' <summary>
     ''' The program's grid mapping rules, kept in the mapping file of the forms (Mapping.xml beside the
     ''' program, see FormMappingProvider): for a mapping name, and optionally a form and grid, which
     ''' table column each cell's MappingName stands for.
     '''   &lt;Mappings&gt; ... &lt;GridMapping Form="SBE002" Grid="spd01" Name="KaijyoList"&gt;
     '''     &lt;Item Cell="KAIJYO_NM" Column="会場名"/&gt; ... &lt;/GridMapping&gt; &lt;/Mappings&gt;
-    ''' A cell whose MappingName has no rule binds to the column of that same name.
+    ''' A cell whose MappingName has no rule binds to the column of that same name. An item without
+    ''' a Cell only places its column in the exported table.
     ''' </summary>
     Friend NotInheritable Class MappingRules
-        Private Shared _rules As List(Of KeyValuePair(Of String(), Dictionary(Of String, String)))
+        Private Shared _rules As List(Of KeyValuePair(Of String(), GridRule))
 
-        Public Shared Function Find(form As String, grid As String, name As String) As Dictionary(Of String, String)
+        Public Shared Function Find(form As String, grid As String, name As String) As GridRule
             Load()
-            Dim best As Dictionary(Of String, String) = Nothing
+            Dim best As GridRule = Nothing
             Dim bestScore As Integer = -1
             For Each r In _rules
                 Dim key As String() = r.Key
@@ -185,24 +195,25 @@ Namespace NC.Fx.Windows.Forms.FxSpread
                     bestScore = score
                 End If
             Next
-            If best Is Nothing Then Return New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
+            If best Is Nothing Then Return New GridRule
             Return best
         End Function
 
         Private Shared Sub Load()
             If _rules IsNot Nothing Then Return
-            _rules = New List(Of KeyValuePair(Of String(), Dictionary(Of String, String)))
+            _rules = New List(Of KeyValuePair(Of String(), GridRule))
             Dim path As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, FormMappingProvider.FileName)
             If Not File.Exists(path) Then Return
             Dim doc As New XmlDocument
             doc.Load(path)
             For Each ruleNode As XmlElement In doc.SelectNodes("/Mappings/GridMapping")
-                Dim map As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
+                Dim map As New GridRule
                 For Each m As XmlElement In ruleNode.SelectNodes("Item")
-                    map(m.GetAttribute("Cell")) = m.GetAttribute("Column")
+                    If m.GetAttribute("Cell") <> "" Then map.Map(m.GetAttribute("Cell")) = m.GetAttribute("Column")
+                    map.Columns.Add(m.GetAttribute("Column"))
                 Next
                 Dim key As String() = {ruleNode.GetAttribute("Name"), ruleNode.GetAttribute("Form"), ruleNode.GetAttribute("Grid")}
-                _rules.Add(New KeyValuePair(Of String(), Dictionary(Of String, String))(key, map))
+                _rules.Add(New KeyValuePair(Of String(), GridRule)(key, map))
             Next
         End Sub
     End Class

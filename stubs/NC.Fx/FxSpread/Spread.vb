@@ -608,13 +608,13 @@ Namespace NC.Fx.Windows.Forms.FxSpread
             Next
         End Function
 
-        Private Shared Function ColumnFor(mc As MappingCell, rule As Dictionary(Of String, String)) As String
+        Private Shared Function ColumnFor(mc As MappingCell, rule As GridRule) As String
             Dim col As String = Nothing
-            If rule.TryGetValue(mc.MappingName, col) AndAlso Not String.IsNullOrEmpty(col) Then Return col
+            If rule.Map.TryGetValue(mc.MappingName, col) AndAlso Not String.IsNullOrEmpty(col) Then Return col
             Return mc.MappingName
         End Function
 
-        Friend Sub ImportTable(table As DataTable, rule As Dictionary(Of String, String))
+        Friend Sub ImportTable(table As DataTable, rule As GridRule)
             EnsureLayout()
             _busy += 1
             Try
@@ -652,7 +652,11 @@ Namespace NC.Fx.Windows.Forms.FxSpread
             Return v
         End Function
 
-        Friend Function ExportTable(rule As Dictionary(Of String, String)) As DataTable
+        ''' <summary>
+        ''' The records as a table: the rule's columns first, in the rule's order, then the other
+        ''' columns of the imported table, then the other mapped cells' columns.
+        ''' </summary>
+        Friend Function ExportTable(rule As GridRule) As DataTable
             EnsureLayout()
             If _grid.IsCurrentCellInEditMode Then _grid.EndEdit()
             Dim dt As DataTable
@@ -662,16 +666,31 @@ Namespace NC.Fx.Windows.Forms.FxSpread
                 dt = New DataTable
             End If
             Dim imported As Integer = dt.Columns.Count
+            ' The mapping's columns (the rule's and the cells') give their values back as text (a
+            ' check box's as a Boolean), whatever the imported column held: callers add rows of
+            ' texts by position and test LEN() of them.
+            Dim mapped As New List(Of String)(rule.Columns)
             For Each mc As MappingCell In MappedCells()
-                Dim name As String = ColumnFor(mc, rule)
+                mapped.Add(ColumnFor(mc, rule))
+            Next
+            For Each name As String In mapped
                 If Not dt.Columns.Contains(name) Then dt.Columns.Add(name, GetType(String))
+                Dim col As DataColumn = dt.Columns(name)
+                If col.DataType IsNot GetType(String) AndAlso col.DataType IsNot GetType(Boolean) AndAlso col.Expression = "" Then col.DataType = GetType(String)
+            Next
+            Dim importedColumns As DataColumn() = dt.Columns.Cast(Of DataColumn)().Take(imported).ToArray()
+            Dim ordinal As Integer = 0
+            For Each name As String In rule.Columns
+                If dt.Columns(name).Ordinal < ordinal Then Continue For
+                dt.Columns(name).SetOrdinal(ordinal)
+                ordinal += 1
             Next
             For k As Integer = 0 To RecordTotal - 1
                 Dim row As DataRow = dt.NewRow()
                 Dim rec As Record = TryCast(_grid.Rows(RowOf(k)).Tag, Record)
                 If rec IsNot Nothing AndAlso rec.Values IsNot Nothing AndAlso rec.Values.Length = imported Then
                     For i As Integer = 0 To imported - 1
-                        row(i) = rec.Values(i)
+                        row(importedColumns(i)) = rec.Values(i)
                     Next
                 End If
                 For Each mc As MappingCell In MappedCells()

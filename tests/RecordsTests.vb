@@ -64,7 +64,7 @@ Public Class RecordsTests
     End Function
 
     Private Shared Sub Extract(form As Form)
-        Find(Of FxTextBox)(form, "txt01").Value = "第1回"
+        Find(Of FxTextBox)(form, "txt01").Value = "2024"
         Find(Of FxButton)(form, "btn04").PerformClick()
     End Sub
 
@@ -86,7 +86,7 @@ Public Class RecordsTests
             ' 最多打点数(個人・1試合): the best single-game total, with the player and team.
             Assert.Equal("3", Convert.ToString(Scalar("SELECT 記録表示 FROM Ｔ記録今回 WHERE 項目ＩＤ = 302")))
             Assert.Equal("山田（Ａチーム）", Convert.ToString(Scalar("SELECT チーム名１ FROM Ｔ記録今回 WHERE 項目ＩＤ = 302")))
-            Assert.Equal(0L, Count("年度 <> '第1回'"))
+            Assert.Equal(0L, Count("年度 <> '2024'"))
             ' Items entered by hand get an empty row to fill in.
             Assert.Equal(1L, Count("項目ＩＤ = 200"))
             ' The grids show what was stored.

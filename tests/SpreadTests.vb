@@ -37,7 +37,7 @@ Public Class SpreadTests
             Assert.Equal(2, spd.Rows.SelectedIndex)
 
             Dim back As DataTable = spd.MappingProvider("KaijyoList").ExportDataTable
-            Assert.Equal(New Object() {10, 12, 11}, back.Rows.Cast(Of DataRow).Select(Function(r) r("会場番号")).ToArray())
+            Assert.Equal({10, 12, 11}, back.Rows.Cast(Of DataRow).Select(Function(r) CInt(r("会場番号"))).ToArray())
             Assert.Equal("河川敷", back.Rows(1)("会場名"))
             Assert.Equal(DBNull.Value, back.Rows(2)("会場名英語表記"))
         End Using

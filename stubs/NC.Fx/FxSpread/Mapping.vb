@@ -103,7 +103,7 @@ Namespace NC.Fx.Windows.Forms.FxSpread
 
     ''' <summary>
     ''' The grid's mapping: Import fills one record per table row, ExportDataTable gives the
-    ''' records back in grid order with the imported table's columns.
+    ''' records back in grid order with the mapping's columns.
     ''' </summary>
     Public Class SpreadMapping
         Private ReadOnly _owner As Spread

@@ -653,49 +653,40 @@ Namespace NC.Fx.Windows.Forms.FxSpread
         End Function
 
         ''' <summary>
-        ''' The records as a table: the rule's columns first, in the rule's order, then the other
-        ''' columns of the imported table, then the other mapped cells' columns.
+        ''' The records as a table of the mapping's columns: the rule's columns in the rule's order,
+        ''' then the other mapped cells' columns. A column keeps the imported record's value until
+        ''' a cell gives it one; the values are texts (a check box's a Boolean), whatever the
+        ''' imported column held: callers add rows of texts by position and test LEN() of them,
+        ''' and add their own columns to the table before importing it again.
         ''' </summary>
         Friend Function ExportTable(rule As GridRule) As DataTable
             EnsureLayout()
             If _grid.IsCurrentCellInEditMode Then _grid.EndEdit()
-            Dim dt As DataTable
-            If _schema IsNot Nothing AndAlso _schema.Columns.Count > 0 Then
-                dt = _schema.Clone()
-            Else
-                dt = New DataTable
-            End If
-            Dim imported As Integer = dt.Columns.Count
-            ' The mapping's columns (the rule's and the cells') give their values back as text (a
-            ' check box's as a Boolean), whatever the imported column held: callers add rows of
-            ' texts by position and test LEN() of them.
+            Dim schema As DataTable = If(_schema, New DataTable)
+            Dim dt As New DataTable(schema.TableName)
             Dim mapped As New List(Of String)(rule.Columns)
             For Each mc As MappingCell In MappedCells()
                 mapped.Add(ColumnFor(mc, rule))
             Next
+            ' imported column index of each exported column, or -1
+            Dim source As New List(Of Integer)
             For Each name As String In mapped
-                If Not dt.Columns.Contains(name) Then dt.Columns.Add(name, GetType(String))
-                Dim col As DataColumn = dt.Columns(name)
-                If col.DataType IsNot GetType(String) AndAlso col.DataType IsNot GetType(Boolean) AndAlso col.Expression = "" Then col.DataType = GetType(String)
-            Next
-            Dim importedColumns As DataColumn() = dt.Columns.Cast(Of DataColumn)().Take(imported).ToArray()
-            Dim ordinal As Integer = 0
-            For Each name As String In rule.Columns
-                If dt.Columns(name).Ordinal < ordinal Then Continue For
-                dt.Columns(name).SetOrdinal(ordinal)
-                ordinal += 1
+                If dt.Columns.Contains(name) Then Continue For
+                Dim idx As Integer = schema.Columns.IndexOf(name)
+                If idx >= 0 Then name = schema.Columns(idx).ColumnName
+                dt.Columns.Add(name, If(idx >= 0 AndAlso schema.Columns(idx).DataType Is GetType(Boolean), GetType(Boolean), GetType(String)))
+                source.Add(idx)
             Next
             For k As Integer = 0 To RecordTotal - 1
                 Dim row As DataRow = dt.NewRow()
                 Dim rec As Record = TryCast(_grid.Rows(RowOf(k)).Tag, Record)
-                If rec IsNot Nothing AndAlso rec.Values IsNot Nothing AndAlso rec.Values.Length = imported Then
-                    For i As Integer = 0 To imported - 1
-                        row(importedColumns(i)) = rec.Values(i)
+                If rec IsNot Nothing AndAlso rec.Values IsNot Nothing AndAlso rec.Values.Length = schema.Columns.Count Then
+                    For i As Integer = 0 To source.Count - 1
+                        If source(i) >= 0 Then row(i) = rec.Values(source(i))
                     Next
                 End If
                 For Each mc As MappingCell In MappedCells()
                     Dim name As String = ColumnFor(mc, rule)
-                    If Not dt.Columns.Contains(name) Then Continue For
                     Dim c As DataGridViewCell = _grid.Rows(RowOf(k) + mc.Row - _titleRows).Cells(mc.Column)
                     row(name) = FromCellValue(c.Value, dt.Columns(name).DataType, row(name), mc)
                 Next

@@ -38,6 +38,10 @@ Partial Public Class SBE006B
         dtTeam.Rows.Add(_TeamNoS.ToString, "先攻　" & dt.Rows(0)("チーム名").ToString())
         dtTeam.Rows.Add(_TeamNoK.ToString, "後攻　" & dt.Rows(0)("チーム名2").ToString())
 
+        '合計欄の表示(btnDispKei)：記録欄の元の位置と、合計欄(pnl02)に重ねて広げた位置
+        MOTO_LocationX = pnl03.Left : MOTO_LocationY = pnl03.Top : MOTO_SizeX = pnl03.Width : MOTO_SizeY = pnl03.Height
+        HENKO_LocationX = pnl02.Left : HENKO_LocationY = pnl02.Top : HENKO_SizeX = pnl03.Width : HENKO_SizeY = pnl02.Height + pnl03.Height
+
         '合計欄
         btn06btn12_Click(Me, EventArgs.Empty)
 

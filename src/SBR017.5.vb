@@ -99,7 +99,7 @@ Partial Public Class SBR017
 #Region "Data Setting"
 
     ''' <summary>
-    ''' Loads the three grids from Ｔ記録今回 (spd01 区分 1, spd02 区分 2, spd03 区分 3) and sets
+    ''' Shows the 年度 and loads the three grids from Ｔ記録今回 (spd01 区分 1, spd02 区分 2, spd03 区分 3) and sets
     ''' CrudMode: Newt while nothing is stored, Update once records exist.
     ''' </summary>
     Private Sub SetData()
@@ -108,14 +108,18 @@ Partial Public Class SBR017
         Me.spd02.AutoRedraw = False
         Me.spd03.AutoRedraw = False
 
-        Dim dtHeader, dt01, dt02, dt03 As New DataTable
+        Dim dtHeader, dt01, dt02, dt03, dtGame As New DataTable
 
         Using biz As New SBR017Service
+            dtGame = biz.GetGameInfo()
             dtHeader = biz.GetNewRecord()
             dt01 = biz.GetNewRecord(1)
             dt02 = biz.GetNewRecord(2)
             dt03 = biz.GetNewRecord(3)
         End Using
+
+        ' 年度: the year of the first game (empty while no game is entered).
+        Me.txt01.Value = If(dtGame.Rows.Count = 0 OrElse IsDBNull(dtGame.Rows(0)("試合日")), "", CDate(dtGame.Rows(0)("試合日")).Year.ToString())
 
         Me.CrudMode = FxForm.CrudModeArgs.Newt
 

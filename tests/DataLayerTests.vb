@@ -206,6 +206,40 @@ Public Class DataLayerTests
         Assert.Equal("1:30", result.Rows(0)("記録"))
     End Sub
 
+    ' ORDER BY 区分 names both the alias of the kind's label and the table's column: Jet sorts by the
+    ' column (審判員 1, 記録員 2, 放送員 3), not by the label's text.
+    <Fact>
+    Public Sub OfficialsAreOrderedByTheKindsCodeNotItsLabel()
+        _db.Execute("INSERT INTO 審判記録員 (区分, 審判・記録員名, 表示順) VALUES (3, '高橋', 1), (2, '佐藤', 1), (1, '鈴木', 1)")
+
+        Dim dt As DataTable
+        Using dao As New Dao_SHINPAN_KIROKUIN()
+            dt = dao.FillByKbnCd("0")
+        End Using
+
+        Assert.Equal({"鈴木", "佐藤", "高橋"}, dt.Rows.Cast(Of DataRow)().Select(Function(r) r("審判・記録員名").ToString()).ToArray())
+        Assert.Equal({"審判員", "記録員", "放送員"}, dt.Rows.Cast(Of DataRow)().Select(Function(r) r("区分").ToString()).ToArray())
+    End Sub
+
+    ' SBE001's save: the game info is written in the form's transaction, then Update_Sokuho writes
+    ' through a Dao made without one while that transaction is still open; both are kept.
+    <Fact>
+    Public Sub DaoWithoutTransactionWritesWhileTheFormsTransactionIsOpen()
+        _db.Execute("INSERT INTO 試合情報 (試合番号, 試合タイブレーカー) VALUES (1, 8);" &
+                    "INSERT INTO 速報 (チーム番号, 先勝数) VALUES (1, 3)")
+
+        Dim tran As New FxTransaction()
+        tran.BeginTransaction()
+        Using service As New SBE001Service()
+            service.updateGameInfo(7, tran)
+            service.Update_Sokuho()
+        End Using
+        tran.Commit()
+
+        Assert.Equal(7L, _db.Scalar("SELECT 試合タイブレーカー FROM 試合情報"))
+        Assert.Equal(0L, _db.Scalar("SELECT 先勝数 FROM 速報"))
+    End Sub
+
     Private Class SqlDao
         Inherits FxDao
         Public Function Update(sql As String) As Integer

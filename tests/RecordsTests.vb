@@ -4,6 +4,7 @@ Imports Mono.Data.Sqlite
 Imports NC.Fx.Data
 Imports NC.Fx.Utilities.Message
 Imports NC.Fx.Windows.Forms
+Imports NCCommonLib
 
 ' J20 (this tournament's records, SBR017) driven through its screen as the program joins it: the
 ' extraction computes the records from the games and stores them in Ｔ記録今回; the grids are edited
@@ -40,6 +41,7 @@ Public Class RecordsTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         FxMessage.TestAnswer = Nothing
+        AbsReportPreview.ShowHook = Nothing
         FxConnectionFactory.DataFileOverride = Nothing
         SqliteConnection.ClearAllPools()
         File.Delete(_dataFile)
@@ -63,8 +65,9 @@ Public Class RecordsTests
         Return Convert.ToInt64(Scalar("SELECT COUNT(*) FROM Ｔ記録今回 WHERE " & where))
     End Function
 
+    ''' <summary>今回の記録抽出 for the 年度 the screen shows (the first game's year).</summary>
     Private Shared Sub Extract(form As Form)
-        Find(Of FxTextBox)(form, "txt01").Value = "2024"
+        Assert.Equal("2024", Find(Of FxTextBox)(form, "txt01").Value)
         Find(Of FxButton)(form, "btn04").PerformClick()
     End Sub
 
@@ -119,6 +122,55 @@ Public Class RecordsTests
             Assert.Equal(2L, Count("項目ＩＤ = 204"))
             Assert.Equal(stored, Count("1 = 1"))
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub PrintHandsTheReportTheStoredRecords()
+        Dim reportName As String = Nothing
+        Dim tables As List(Of DataTable) = Nothing
+        AbsReportPreview.ShowHook =
+            Sub(p)
+                reportName = p._cr.Name
+                tables = p.ShownTables()
+            End Sub
+
+        Using form As New SoftBallScore.SBR017()
+            form.Show()
+            Extract(form)
+            Find(Of FxButton)(form, "btnPrint").PerformClick()
+        End Using
+
+        Assert.Equal("SBR016Report", reportName)
+        ' The 打撃の部 table holds the stored 最多打点数 row with its value and player.
+        Dim batting As DataTable = tables.Single(Function(t) t.TableName = "dtSBR016_03")
+        Dim rbi As DataRow = batting.Rows.Cast(Of DataRow).Single(Function(r) r("KOUMOKU_ID").ToString() = "302")
+        Assert.Equal("3", rbi("KIROKU_HYOJI").ToString())
+        Assert.Equal("山田（Ａチーム）", rbi("TEAM_NAME1").ToString())
+        Assert.Equal("春季大会", tables.Single(Function(t) t.TableName = "dtSBR016").Rows(0)("TAIKAIMEI").ToString())
+    End Sub
+
+    <Fact>
+    Public Sub NewRecordsAreLoadedAndAnEditedOneIsSavedByUpdate()
+        ' J21: Ｔ記録新 as the menu's 記録更新 leaves it (one row per section).
+        Scalar("INSERT INTO Ｔ記録新(区分, 項目ＩＤ, 項目, 記録表示, 試合番号, チーム名１, 年度) VALUES (1, 104, '最多得点(1試合)', '12', 3, 'Ａチーム', '2023')")
+        Scalar("INSERT INTO Ｔ記録新(区分, 項目ＩＤ, 項目, 記録表示, 試合番号, チーム名１, 年度) VALUES (2, 202, '最多奪三振(1試合)', '9', 4, '田中（Ｂチーム）', '2023')")
+        Scalar("INSERT INTO Ｔ記録新(区分, 項目ＩＤ, 項目, 記録表示, 試合番号, チーム名１, 年度) VALUES (3, 302, '最多打点数(個人・1試合)', '5', 5, '山田（Ａチーム）', '2023')")
+
+        Using form As New SoftBallScore.SBR018()
+            form.Show()
+            Dim spd03 As NC.Fx.Windows.Forms.FxSpread.FxSpread = Find(Of NC.Fx.Windows.Forms.FxSpread.FxSpread)(form, "spd03")
+            Dim row As Integer = RecordOf(spd03, "302")
+            Assert.Equal("5", spd03.Cells(row, "記録").Value.ToString())
+            Assert.NotEqual(-1, RecordOf(Find(Of NC.Fx.Windows.Forms.FxSpread.FxSpread)(form, "spd01"), "104"))
+            Assert.NotEqual(-1, RecordOf(Find(Of NC.Fx.Windows.Forms.FxSpread.FxSpread)(form, "spd02"), "202"))
+
+            spd03.Cells(row, "記録").Value = "6"
+            Find(Of FxButton)(form, "btnAdd").PerformClick()
+        End Using
+
+        Assert.Contains(FxMessage.ShownMessages, Function(m) DirectCast(m, FxMessage).Id = "I0001")
+        Assert.Equal("6", Convert.ToString(Scalar("SELECT 記録表示 FROM Ｔ記録新 WHERE 項目ＩＤ = 302")))
+        Assert.Equal(3L, Convert.ToInt64(Scalar("SELECT COUNT(*) FROM Ｔ記録新")))
     End Sub
 
 End Class

@@ -145,9 +145,17 @@ Namespace NC.Fx.Data
             Return count
         End Function
 
+        ''' <summary>The Dao's own begun transaction, else one that holds the data file's lock.</summary>
+        Private Function Joined() As FxTransaction
+            If _transaction IsNot Nothing AndAlso _transaction.Connection IsNot Nothing Then Return _transaction
+            Return FxTransaction.HoldingLock(_connectionDefinitionName)
+        End Function
+
         Private Function Fill(ByVal sql As String, ByVal values As Func(Of String, FxParameter)) As DataTable
-            If _transaction IsNot Nothing AndAlso _transaction.Connection IsNot Nothing Then
-                Return JetCommand.Fill(_transaction.Connection, _transaction.Transaction, sql, values)
+            Dim tx As FxTransaction = Joined()
+            If tx IsNot Nothing Then
+                tx.Used()
+                Return JetCommand.Fill(tx.Connection, tx.Transaction, sql, values)
             End If
             Using cn As SqliteConnection = FxConnectionFactory.Open(_connectionDefinitionName)
                 Return JetCommand.Fill(cn, Nothing, sql, values)
@@ -155,8 +163,10 @@ Namespace NC.Fx.Data
         End Function
 
         Private Function Execute(ByVal sql As String, ByVal values As Func(Of String, FxParameter)) As Integer
-            If _transaction IsNot Nothing AndAlso _transaction.Connection IsNot Nothing Then
-                Return JetCommand.Execute(_transaction.Connection, _transaction.Transaction, sql, values)
+            Dim tx As FxTransaction = Joined()
+            If tx IsNot Nothing Then
+                tx.Used()
+                Return JetCommand.Execute(tx.Connection, tx.Transaction, sql, values)
             End If
             Using cn As SqliteConnection = FxConnectionFactory.Open(_connectionDefinitionName)
                 Return JetCommand.Execute(cn, Nothing, sql, values)

@@ -1,5 +1,5 @@
 ' Stand-in for NC.Fx.Data.FxTransaction of the in-house framework NC.Fx: one connection and one
-' transaction that every Dao made with it joins.
+' transaction that every Dao made with it joins (and, once it has run a statement, a Dao made with none).
 Imports Mono.Data.Sqlite
 
 Namespace NC.Fx.Data
@@ -10,6 +10,10 @@ Namespace NC.Fx.Data
         Private ReadOnly _connectionDefinitionName As String
         Private _connection As SqliteConnection
         Private _transaction As SqliteTransaction
+        Private _file As String
+
+        ''' <summary>Begun transactions that have run a statement: they hold SQLite's lock on their data file.</summary>
+        Private Shared ReadOnly Holding As New List(Of FxTransaction)
 
         Public Sub New()
             Me.New(FxConnectionFactory.DefaultName)
@@ -40,9 +44,30 @@ Namespace NC.Fx.Data
 
         Public Sub BeginTransaction()
             If _transaction IsNot Nothing Then Return
-            _connection = FxConnectionFactory.Open(_connectionDefinitionName)
-            _transaction = _connection.BeginTransaction()
+            _file = FxConnectionFactory.DataFile(_connectionDefinitionName)
+            _connection = FxConnectionFactory.OpenFile(_file)
+            ' Jet takes no lock at the start: a deferred BEGIN (the default one is BEGIN IMMEDIATE)
+            _transaction = _connection.BeginTransaction(System.Data.IsolationLevel.ReadCommitted)
         End Sub
+
+        ''' <summary>A Dao runs a statement in this transaction.</summary>
+        Friend Sub Used()
+            SyncLock Holding
+                If Not Holding.Contains(Me) Then Holding.Add(Me)
+            End SyncLock
+        End Sub
+
+        ''' <summary>
+        ''' The latest transaction that holds the data file's lock: a Dao outside any transaction joins it,
+        ''' where Jet would have let it write beside it; Nothing when none.
+        ''' </summary>
+        Friend Shared Function HoldingLock(ByVal connectionDefinitionName As String) As FxTransaction
+            SyncLock Holding
+                If Holding.Count = 0 Then Return Nothing
+                Dim file As String = FxConnectionFactory.DataFile(connectionDefinitionName)
+                Return Holding.FindLast(Function(t) t._file = file)
+            End SyncLock
+        End Function
 
         Public Sub Commit()
             If _transaction IsNot Nothing Then _transaction.Commit()
@@ -61,6 +86,9 @@ Namespace NC.Fx.Data
         End Sub
 
         Private Sub Close()
+            SyncLock Holding
+                Holding.Remove(Me)
+            End SyncLock
             If _transaction IsNot Nothing Then _transaction.Dispose()
             _transaction = Nothing
             If _connection IsNot Nothing Then _connection.Dispose()

@@ -194,7 +194,10 @@ Namespace NC.Fx.Data
         Private Shared Function ReadValue(ByVal rd As SqliteDataReader, ByVal i As Integer) As Object
             If rd.IsDBNull(i) Then Return DBNull.Value
             Try
-                Return rd.GetValue(i)
+                ' a REAL column comes back as Single; Jet's Double is read whole
+                Dim v As Object = rd.GetValue(i)
+                If TypeOf v Is Single Then Return rd.GetDouble(i)
+                Return v
             Catch ex As FormatException
                 Return rd.GetString(i)
             Catch ex As InvalidCastException

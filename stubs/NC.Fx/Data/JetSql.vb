@@ -252,6 +252,11 @@ Namespace NC.Fx.Data
             Return t IsNot Nothing AndAlso t.Kind = TK.Op AndAlso t.Text = op
         End Function
 
+        Private Shared Function IsComma(ByVal o As Object) As Boolean
+            Dim t As Tok = TryCast(o, Tok)
+            Return t IsNot Nothing AndAlso t.Kind = TK.Comma
+        End Function
+
         Private Shared Function IndexOfWord(ByVal g As List(Of Object), ByVal word As String, ByVal start As Integer, ByVal last As Integer) As Integer
             For i As Integer = start To last - 1
                 If IsWord(g(i), word) Then Return i
@@ -444,11 +449,61 @@ Namespace NC.Fx.Data
                     g(i + 1) = New Grp(New Object() {inner})
                 End If
             Next
+            OrderByTableColumns(g, schema)
             FoldNames(g, schema, r)
             DropGroupByNumbers(g)
             If Not isCreate Then RewriteOperators(g)
             CompareInAsJet(g)
             RewriteTop(g)
+        End Sub
+
+        ''' <summary>
+        ''' ORDER BY a name that is both a select alias and a column of the FROM tables: Jet sorts by the
+        ''' table's column, SQLite by the alias; the name is qualified with its table.
+        ''' </summary>
+        Private Shared Sub OrderByTableColumns(ByVal g As Grp, ByVal schema As JetSchema)
+            Dim selectAt As Integer = g.FindIndex(Function(o) IsWord(o, "SELECT"))
+            If selectAt < 0 OrElse g.Exists(Function(o) IsWord(o, "UNION")) Then Return
+            Dim fromAt As Integer = IndexOfWord(g, "FROM", selectAt + 1, g.Count)
+            Dim orderAt As Integer = If(fromAt < 0, -1, IndexOfWord(g, "ORDER", fromAt + 1, g.Count))
+            If orderAt < 0 OrElse orderAt + 1 >= g.Count OrElse Not IsWord(g(orderAt + 1), "BY") Then Return
+            Dim aliases As New HashSet(Of String)
+            For Each item As List(Of Object) In SplitCommas(g.GetRange(selectAt + 1, fromAt - selectAt - 1))
+                If item.Count >= 3 AndAlso IsWord(item(item.Count - 2), "AS") AndAlso TypeOf item(item.Count - 1) Is Tok Then aliases.Add(FoldName(DirectCast(item(item.Count - 1), Tok).Name))
+            Next
+            Dim sourceEnd As Integer = fromAt + 1
+            While sourceEnd < orderAt AndAlso Not (IsWord(g(sourceEnd), "WHERE") OrElse IsWord(g(sourceEnd), "GROUP") OrElse IsWord(g(sourceEnd), "HAVING"))
+                sourceEnd += 1
+            End While
+            Dim sources As New List(Of Object)
+            For Each o As Object In g.GetRange(fromAt + 1, sourceEnd - fromAt - 1)
+                Dim inner As Grp = TryCast(o, Grp)
+                If inner Is Nothing Then
+                    sources.Add(o)
+                ElseIf inner.Count > 0 AndAlso Not IsWord(inner(0), "SELECT") Then
+                    Flatten(inner, sources)
+                End If
+            Next
+            For k As Integer = g.Count - 1 To orderAt + 2 Step -1
+                Dim key As Tok = TryCast(g(k), Tok)
+                If key Is Nothing OrElse key.Kind <> TK.Ident OrElse Not aliases.Contains(FoldName(key.Name)) Then Continue For
+                If Not (IsWord(g(k - 1), "BY") OrElse IsComma(g(k - 1))) Then Continue For
+                If k + 1 < g.Count AndAlso Not (IsWord(g(k + 1), "ASC") OrElse IsWord(g(k + 1), "DESC") OrElse IsComma(g(k + 1))) Then Continue For
+                For s As Integer = 0 To sources.Count - 1
+                    Dim t As Tok = TryCast(sources(s), Tok)
+                    If t Is Nothing OrElse t.Kind <> TK.Ident OrElse (s > 0 AndAlso IsOp(sources(s - 1), ".")) Then Continue For
+                    Dim table As String = schema.TableName(t.Name)
+                    If table Is Nothing OrElse schema.ColumnTypeOf(table, key.Name) Is Nothing Then Continue For
+                    Dim qualifier As Tok = t
+                    If s + 2 < sources.Count AndAlso IsWord(sources(s + 1), "AS") Then
+                        qualifier = DirectCast(sources(s + 2), Tok)
+                    ElseIf s + 1 < sources.Count AndAlso TypeOf sources(s + 1) Is Tok AndAlso DirectCast(sources(s + 1), Tok).Kind = TK.Ident AndAlso Not Boundaries.Contains(DirectCast(sources(s + 1), Tok).Text) Then
+                        qualifier = DirectCast(sources(s + 1), Tok)
+                    End If
+                    g.InsertRange(k, New Object() {New Tok(TK.Ident, qualifier.Text) With {.Quoted = qualifier.Quoted}, New Tok(TK.Op, ".")})
+                    Exit For
+                Next
+            Next
         End Sub
 
         ''' <summary>Full- and half-width spellings of a table or column name → the schema's spelling.</summary>

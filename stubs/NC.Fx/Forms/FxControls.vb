@@ -308,6 +308,30 @@ Namespace NC.Fx.Windows.Forms
             End Set
         End Property
 
+        ''' <summary>
+        ''' The value is taken as the ValueMember column's type first: .NET finds an Integer 2 among
+        ''' Int16 values through the data view, Mono's ComboBox only by the exact type.
+        ''' </summary>
+        <System.ComponentModel.Browsable(False)>
+        Public Shadows Property SelectedValue As Object
+            Get
+                Return MyBase.SelectedValue
+            End Get
+            Set(value As Object)
+                Dim prop As System.ComponentModel.PropertyDescriptor = Nothing
+                If value IsNot Nothing AndAlso value IsNot DBNull.Value AndAlso value.ToString() <> "" AndAlso Me.DataManager IsNot Nothing AndAlso Not String.IsNullOrEmpty(Me.ValueMember) Then
+                    prop = Me.DataManager.GetItemProperties().Find(Me.ValueMember, True)
+                End If
+                If prop IsNot Nothing AndAlso prop.PropertyType IsNot value.GetType() AndAlso prop.PropertyType IsNot GetType(Object) Then
+                    Try
+                        value = Convert.ChangeType(value, prop.PropertyType, System.Globalization.CultureInfo.InvariantCulture)
+                    Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is InvalidCastException OrElse TypeOf ex Is OverflowException
+                    End Try
+                End If
+                MyBase.SelectedValue = value
+            End Set
+        End Property
+
         Public Sub SetError(message As NC.Fx.Utilities.Message.IMessage)
             FxErrorMarker.SetError(Me, message)
         End Sub

@@ -240,6 +240,38 @@ Public Class DataLayerTests
         Assert.Equal(0L, _db.Scalar("SELECT 先勝数 FROM 速報"))
     End Sub
 
+    ' Jet converts what it stores: 試合日 written as the text literal "2024/05/01" (選手成績's Insert for a
+    ' game) is a date a DateTime key finds, and SBR017's sums (Double) land in the text columns 記録１/記録２
+    ' in the general number form ("2", not "2.0").
+    <Fact>
+    Public Sub ValuesAreStoredInTheColumnsType()
+        Dim lines As New DataTable()
+        lines.Columns.Add("背番号", GetType(String))
+        lines.Rows.Add("10")
+        Dim keys As New DataTable()
+        keys.Columns.Add("試合番号", GetType(Integer))
+        keys.Columns.Add("試合日", GetType(DateTime))
+        keys.Columns.Add("チーム番号", GetType(Integer))
+        keys.Columns.Add("区分", GetType(Integer))
+        keys.Columns.Add("背番号", GetType(String))
+        keys.Rows.Add(1, New DateTime(2024, 5, 1), 2, 2, "10")
+        Dim sums As New DataTable()
+        sums.Columns.Add("チーム名", GetType(String))
+        sums.Columns.Add("記録１", GetType(Double))
+        sums.Columns.Add("記録２", GetType(Double))
+        sums.Rows.Add("赤", 2.0, 2.5)
+
+        Using dao As New Dao_SENSHU_SEISEKI()
+            dao.Insert(1, 2, 2, "2024/05/01", "大会", lines)
+            Assert.Equal(1, dao.UpdateTotalRecordOutputFlg(keys))
+        End Using
+        Using dao As New Dao_TKIROKU_KONKAI()
+            dao.Insert(sums)
+        End Using
+
+        Assert.Equal("2|2.5", _db.Scalar("SELECT 記録１ || '|' || 記録２ FROM Ｔ記録今回"))
+    End Sub
+
     Private Class SqlDao
         Inherits FxDao
         Public Function Update(sql As String) As Integer

@@ -41,13 +41,13 @@ Namespace NC.Fx.Data
             For i As Integer = 0 To jet.Parameters.Count - 1
                 Dim p As FxParameter = Nothing
                 If values IsNot Nothing Then p = values(jet.Parameters(i))
-                cmd.Parameters.Add(New SqliteParameter("@jp" & i.ToString(CultureInfo.InvariantCulture), StoredValue(p, jet.DateParameters(i))))
+                cmd.Parameters.Add(New SqliteParameter("@jp" & i.ToString(CultureInfo.InvariantCulture), StoredValue(p, jet.DateParameters(i), jet.TextParameters(i))))
             Next
             Return cmd
         End Function
 
-        ''' <summary>A caller's value as Jet would store it: dates in one text form, True as -1.</summary>
-        Friend Shared Function StoredValue(ByVal p As FxParameter, ByVal isDate As Boolean) As Object
+        ''' <summary>A caller's value as Jet would store it: dates in one text form, True as -1, a real in a Text column as its general number text.</summary>
+        Friend Shared Function StoredValue(ByVal p As FxParameter, ByVal isDate As Boolean, ByVal isText As Boolean) As Object
             If p Is Nothing OrElse p.Value Is Nothing OrElse p.Value Is DBNull.Value Then Return DBNull.Value
             Dim v As Object = p.Value
             Select Case p.DbType
@@ -71,6 +71,8 @@ Namespace NC.Fx.Data
                     End If
             End Select
             If isDate Then Return JetSql.ToStoredDate(v)
+            If isText AndAlso (TypeOf v Is Double OrElse TypeOf v Is Decimal) Then Return Convert.ToDouble(v).ToString("G15", CultureInfo.InvariantCulture)
+            If isText AndAlso TypeOf v Is Single Then Return DirectCast(v, Single).ToString("G7", CultureInfo.InvariantCulture)
             If TypeOf v Is Boolean Then Return If(DirectCast(v, Boolean), -1L, 0L)
             If TypeOf v Is DateTime Then Return JetSql.FormatStoredDate(DirectCast(v, DateTime))
             If TypeOf v Is UInt16 OrElse TypeOf v Is UInt32 Then Return Convert.ToInt64(v)

@@ -143,6 +143,18 @@ Namespace NC.Fx.Data
             Return seen
         End Function
 
+        ''' <summary>True when, in the given tables that have the column, it holds Text values.</summary>
+        Public Function IsTextColumn(ByVal name As String, ByVal tables As ICollection(Of String)) As Boolean
+            Dim seen As Boolean = False
+            For Each table As String In tables
+                Dim type As String = ColumnTypeOf(table, name)
+                If type Is Nothing Then Continue For
+                If Not (type.Contains("TEXT") OrElse type.Contains("CHAR") OrElse type.Contains("MEMO")) Then Return False
+                seen = True
+            Next
+            Return seen
+        End Function
+
         ''' <summary>True when the column of the table holds Date/Time values.</summary>
         Public Function IsDateColumnOf(ByVal table As String, ByVal column As String) As Boolean
             Dim dates As HashSet(Of String) = Nothing

@@ -17,6 +17,8 @@ Namespace NC.Fx.Data
             Public ReadOnly Parameters As New List(Of String)
             ''' <summary>Per placeholder: it is compared with or stored into a Date/Time column.</summary>
             Public ReadOnly DateParameters As New List(Of Boolean)
+            ''' <summary>Per placeholder: it is compared with or stored into a Text column.</summary>
+            Public ReadOnly TextParameters As New List(Of Boolean)
             ''' <summary>A statement SQLite has no counterpart for and that changes nothing here (ALTER COLUMN).</summary>
             Public NoOp As Boolean
             ''' <summary>The statement may change the schema (ALTER, CREATE, DROP).</summary>
@@ -779,9 +781,10 @@ Namespace NC.Fx.Data
 #End Region
 
 #Region "Parameters"
-        ''' <summary>Numbers the placeholders and notes which ones meet a Date/Time column.</summary>
+        ''' <summary>Numbers the placeholders, notes which ones meet a Date/Time or Text column; text met by a Date/Time column in the stored form.</summary>
         Private Shared Sub FinishParameters(ByVal root As Grp, ByVal schema As JetSchema, ByVal r As Result)
             Dim dateParams As New HashSet(Of Tok)
+            Dim textParams As New HashSet(Of Tok)
             ' INSERT INTO t (c1, c2, ...) VALUES (:p1, :p2, ...)
             If root.Count >= 6 AndAlso IsWord(root(0), "INSERT") AndAlso IsWord(root(1), "INTO") Then
                 Dim cols As Grp = TryCast(root(3), Grp)
@@ -792,7 +795,9 @@ Namespace NC.Fx.Data
                     For k As Integer = 0 To Math.Min(names.Count, vals.Count) - 1
                         If names(k).Count = 1 AndAlso vals(k).Count = 1 AndAlso TypeOf vals(k)(0) Is Tok Then
                             Dim colTok As Tok = TryCast(names(k)(0), Tok)
-                            If colTok IsNot Nothing AndAlso schema.IsDateColumn(colTok.Name, New HashSet(Of String) From {schema.TableName(DirectCast(root(2), Tok).Name)}) Then dateParams.Add(DirectCast(vals(k)(0), Tok))
+                            Dim into As New HashSet(Of String) From {schema.TableName(DirectCast(root(2), Tok).Name)}
+                            If colTok IsNot Nothing AndAlso schema.IsDateColumn(colTok.Name, into) Then dateParams.Add(DirectCast(vals(k)(0), Tok))
+                            If colTok IsNot Nothing AndAlso schema.IsTextColumn(colTok.Name, into) Then textParams.Add(DirectCast(vals(k)(0), Tok))
                         End If
                     Next
                 End If
@@ -802,16 +807,25 @@ Namespace NC.Fx.Data
             Dim index As Integer = 0
             For k As Integer = 0 To flat.Count - 1
                 Dim t As Tok = TryCast(flat(k), Tok)
-                If t Is Nothing OrElse t.Kind <> TK.Param Then Continue For
+                If t Is Nothing OrElse (t.Kind <> TK.Param AndAlso t.Kind <> TK.Str) Then Continue For
                 Dim isDate As Boolean = dateParams.Contains(t)
-                If Not isDate AndAlso k >= 2 AndAlso TypeOf flat(k - 1) Is Tok AndAlso Comparisons.Contains(DirectCast(flat(k - 1), Tok).Text) Then
-                    isDate = IsDateRef(flat(k - 2), schema, r.Tables)
+                Dim isText As Boolean = textParams.Contains(t)
+                If k >= 2 AndAlso TypeOf flat(k - 1) Is Tok AndAlso Comparisons.Contains(DirectCast(flat(k - 1), Tok).Text) Then
+                    isDate = isDate OrElse IsDateRef(flat(k - 2), schema, r.Tables)
+                    isText = isText OrElse IsTextRef(flat(k - 2), schema, r.Tables)
                 End If
-                If Not isDate AndAlso k + 2 < flat.Count AndAlso TypeOf flat(k + 1) Is Tok AndAlso Comparisons.Contains(DirectCast(flat(k + 1), Tok).Text) Then
-                    isDate = IsDateRef(flat(k + 2), schema, r.Tables)
+                If k + 2 < flat.Count AndAlso TypeOf flat(k + 1) Is Tok AndAlso Comparisons.Contains(DirectCast(flat(k + 1), Tok).Text) Then
+                    isDate = isDate OrElse IsDateRef(flat(k + 2), schema, r.Tables)
+                    isText = isText OrElse IsTextRef(flat(k + 2), schema, r.Tables)
+                End If
+                If t.Kind = TK.Str Then
+                    Dim stored As Object = If(isDate, ToStoredDate(t.Text.Substring(1, t.Text.Length - 2).Replace("''", "'")), Nothing)
+                    If TypeOf stored Is String Then t.Text = Quote(CStr(stored))
+                    Continue For
                 End If
                 r.Parameters.Add(t.Text.Substring(1))
                 r.DateParameters.Add(isDate)
+                r.TextParameters.Add(isText)
                 t.Text = "@jp" & index.ToString(CultureInfo.InvariantCulture)
                 index += 1
             Next
@@ -820,6 +834,11 @@ Namespace NC.Fx.Data
         Private Shared Function IsDateRef(ByVal o As Object, ByVal schema As JetSchema, ByVal tables As HashSet(Of String)) As Boolean
             Dim t As Tok = TryCast(o, Tok)
             Return t IsNot Nothing AndAlso t.Kind = TK.Ident AndAlso schema.IsDateColumn(t.Name, tables)
+        End Function
+
+        Private Shared Function IsTextRef(ByVal o As Object, ByVal schema As JetSchema, ByVal tables As HashSet(Of String)) As Boolean
+            Dim t As Tok = TryCast(o, Tok)
+            Return t IsNot Nothing AndAlso t.Kind = TK.Ident AndAlso schema.IsTextColumn(t.Name, tables)
         End Function
 
         Private Shared Sub CollectTables(ByVal g As Grp, ByVal schema As JetSchema, ByVal tables As HashSet(Of String))

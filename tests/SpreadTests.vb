@@ -81,4 +81,37 @@ Public Class SpreadTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ScoreGridTeamCellShowsTheTeamNameAndExportsTheTeamNumber()
+        Using db As New TestDatabase()
+            db.Execute("INSERT INTO 大会名(大会名, タイブレーク) VALUES ('春季大会', 8)")
+            db.Execute("INSERT INTO チーム(チーム番号, チーム名) VALUES (1, '東京A')")
+            db.Execute("INSERT INTO チーム(チーム番号, チーム名) VALUES (2, '大阪B')")
+            db.Execute("INSERT INTO 試合情報(試合番号, 試合日, 先攻チーム番号, 後攻チーム番号) VALUES (1, '2024-05-01 00:00:00', 2, 1)")
+            NC.Fx.Utilities.Message.FxMessage.ShownMessages.Clear()
+            NC.Fx.Utilities.Message.FxMessage.TestAnswer = Function(m) DialogResult.OK
+            Using f As New SBE006
+                f.Show()
+                f.Controls.Find("txt01", True).OfType(Of NC.Fx.Windows.Forms.FxTextBox)().First().Value = "1"
+                If f.Bodys(0).Verify() Then f.Bodys.MoveNext()
+                Dim spd As FxSpread = Grid(f, "spd02")
+                Dim cells As DataGridView = spd.Controls.OfType(Of DataGridView)().First()
+
+                ' the loaded game shows its teams by name and gives their numbers as values
+                Assert.Equal("大阪B", cells.Rows(2).Cells(1).Value)
+                Assert.Equal("大阪B", spd.Cells(2, 1).Text)
+                Assert.Equal("2", spd.Cells(2, 1).Value.ToString())
+
+                ' picking a team in the list stores its name in the cell and exports its number
+                cells.Rows(2).Cells(1).Value = "東京A"
+                Dim back As DataTable = spd.MappingProvider("Score").ExportDataTable
+                Assert.Equal("1", back.Rows(0)("チーム番号").ToString())
+                Assert.Equal("1", back.Rows(1)("チーム番号").ToString())
+            End Using
+            Assert.Empty(NC.Fx.Utilities.Message.FxMessage.ShownMessages)
+            NC.Fx.Utilities.Message.FxMessage.TestAnswer = Nothing
+            Mono.Data.Sqlite.SqliteConnection.ClearAllPools()
+        End Using
+    End Sub
+
 End Class

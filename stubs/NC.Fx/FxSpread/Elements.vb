@@ -82,8 +82,9 @@ Namespace NC.Fx.Windows.Forms.FxSpread
                 Return _dataSource
             End Get
             Set(value As Object)
+                Dim old As Object = _dataSource
                 _dataSource = value
-                If Owner IsNot Nothing Then Owner.RefreshCombo(Me)
+                If Owner IsNot Nothing Then Owner.RefreshCombo(Me, old)
             End Set
         End Property
     End Class

@@ -15,10 +15,13 @@ Namespace NC.Fx.Windows.Forms.FxSpread
             _cell = cell
         End Sub
 
-        ''' <summary>The cell's value; an empty cell gives an empty string, a check box cell a Boolean.</summary>
+        ''' <summary>
+        ''' The cell's value; an empty cell gives an empty string, a check box cell a Boolean, a combo
+        ''' cell the ValueMember of the item it shows.
+        ''' </summary>
         Public Property Value As Object
             Get
-                Dim v As Object = _cell.Value
+                Dim v As Object = If(TypeOf _cell Is DataGridViewComboBoxCell, Spread.ComboValue(_cell), _cell.Value)
                 If v Is Nothing OrElse v Is DBNull.Value Then
                     If TypeOf _cell Is DataGridViewCheckBoxCell Then Return False
                     Return String.Empty
@@ -30,8 +33,10 @@ Namespace NC.Fx.Windows.Forms.FxSpread
             End Set
         End Property
 
+        ''' <summary>The text the cell shows (for a combo cell its DisplayMember text).</summary>
         Public Property Text As String
             Get
+                If TypeOf _cell Is DataGridViewComboBoxCell Then Return Convert.ToString(_cell.Value)
                 Return Convert.ToString(Value)
             End Get
             Set(value As String)

@@ -477,24 +477,99 @@ Namespace NC.Fx.Windows.Forms.FxSpread
             End Select
         End Function
 
+        ''' <summary>
+        ''' A combo cell lists the DisplayMember texts of its DataSource and holds the text shown; its
+        ''' value (Cell.Value, the exported column) is the ValueMember of the item with that text.
+        ''' </summary>
         Private Shared Sub FillCombo(cb As DataGridViewComboBoxCell, mc As MappingCell)
-            If mc.DataSource Is Nothing Then Return
-            If Not String.IsNullOrEmpty(mc.ValueMember) Then cb.ValueMember = mc.ValueMember
-            If Not String.IsNullOrEmpty(mc.DisplayMember) Then cb.DisplayMember = mc.DisplayMember
-            cb.DataSource = mc.DataSource
+            cb.Items.Clear()
+            For Each item In ComboItems(mc.DataSource, mc)
+                If Not cb.Items.Contains(item.Value) Then cb.Items.Add(item.Value)
+            Next
         End Sub
 
-        Friend Sub RefreshCombo(mc As MappingCell)
-            If _dirty Then Return
-            For Each r As DataGridViewRow In _grid.Rows
-                For Each c As DataGridViewCell In r.Cells
-                    If TypeOf c Is DataGridViewComboBoxCell AndAlso InfoOf(c).Template Is mc Then
-                        Dim v As Object = c.Value
-                        FillCombo(DirectCast(c, DataGridViewComboBoxCell), mc)
-                        c.Value = v
-                    End If
-                Next
+        ''' <summary>The (value, display text) pairs of a combo cell's list.</summary>
+        Private Shared Function ComboItems(source As Object, mc As MappingCell) As List(Of KeyValuePair(Of Object, String))
+            Dim items As New List(Of KeyValuePair(Of Object, String))
+            If source Is Nothing Then Return items
+            Dim list As IEnumerable = TryCast(ListBindingHelper.GetList(source), IEnumerable)
+            If list Is Nothing Then Return items
+            For Each item As Object In list
+                Dim display As Object = MemberOf(item, mc.DisplayMember)
+                items.Add(New KeyValuePair(Of Object, String)(MemberOf(item, mc.ValueMember), Convert.ToString(display)))
             Next
+            Return items
+        End Function
+
+        Private Shared Function MemberOf(item As Object, member As String) As Object
+            If String.IsNullOrEmpty(member) Then Return item
+            Dim prop As PropertyDescriptor = TypeDescriptor.GetProperties(item).Find(member, True)
+            If prop Is Nothing Then Return item
+            Return prop.GetValue(item)
+        End Function
+
+        Private Shared Function IsCombo(c As DataGridViewCell) As Boolean
+            Return TypeOf c Is DataGridViewComboBoxCell AndAlso InfoOf(c).Template IsNot Nothing
+        End Function
+
+        ''' <summary>The text a combo cell shows for value v (v itself when no item has it).</summary>
+        Friend Shared Function ComboDisplay(c As DataGridViewCell, v As Object) As Object
+            Dim mc As MappingCell = InfoOf(c).Template
+            If mc Is Nothing Then Return v
+            Return ComboDisplay(mc.DataSource, mc, v)
+        End Function
+
+        Private Shared Function ComboDisplay(source As Object, mc As MappingCell, v As Object) As Object
+            If v Is Nothing OrElse v Is DBNull.Value Then Return v
+            For Each item In ComboItems(source, mc)
+                If SameValue(item.Key, v) Then Return item.Value
+            Next
+            Return v
+        End Function
+
+        ''' <summary>The value of a combo cell: the value of the item with the text it shows.</summary>
+        Friend Shared Function ComboValue(c As DataGridViewCell) As Object
+            Dim mc As MappingCell = InfoOf(c).Template
+            If mc Is Nothing Then Return c.Value
+            Return ComboValue(mc.DataSource, mc, c.Value)
+        End Function
+
+        Private Shared Function ComboValue(source As Object, mc As MappingCell, shown As Object) As Object
+            If shown Is Nothing OrElse shown Is DBNull.Value Then Return shown
+            For Each item In ComboItems(source, mc)
+                If item.Value = Convert.ToString(shown) Then Return item.Key
+            Next
+            Return shown
+        End Function
+
+        ''' <summary>Whether a list value and a given value are the same once converted (Int16 1 = "1" = Int32 1).</summary>
+        Private Shared Function SameValue(a As Object, b As Object) As Boolean
+            If a Is Nothing OrElse a Is DBNull.Value Then Return b Is Nothing OrElse b Is DBNull.Value
+            If a.Equals(b) Then Return True
+            Try
+                If a.Equals(Convert.ChangeType(b, a.GetType())) Then Return True
+            Catch ex As Exception
+            End Try
+            Return String.Equals(Convert.ToString(a), Convert.ToString(b))
+        End Function
+
+        ''' <summary>A combo cell's list changed: each cell keeps its value and shows its new text.</summary>
+        Friend Sub RefreshCombo(mc As MappingCell, oldSource As Object)
+            If _dirty Then Return
+            _busy += 1
+            Try
+                For Each r As DataGridViewRow In _grid.Rows
+                    For Each c As DataGridViewCell In r.Cells
+                        If TypeOf c Is DataGridViewComboBoxCell AndAlso InfoOf(c).Template Is mc Then
+                            Dim v As Object = ComboValue(oldSource, mc, c.Value)
+                            FillCombo(DirectCast(c, DataGridViewComboBoxCell), mc)
+                            c.Value = ComboDisplay(c, v)
+                        End If
+                    Next
+                Next
+            Finally
+                _busy -= 1
+            End Try
         End Sub
 
         Private Shared Function ToGridAlignment(a As ContentAlignment) As DataGridViewContentAlignment
@@ -634,6 +709,7 @@ Namespace NC.Fx.Windows.Forms.FxSpread
                         If idx < 0 Then Continue For
                         Dim c As DataGridViewCell = _grid.Rows(RowOf(k) + mc.Row - _titleRows).Cells(mc.Column)
                         c.Value = ToCellValue(c, dr(idx), mc)
+                        If IsCombo(c) Then c.Value = ComboDisplay(c, c.Value)
                     Next
                     k += 1
                 Next
@@ -688,7 +764,7 @@ Namespace NC.Fx.Windows.Forms.FxSpread
                 For Each mc As MappingCell In MappedCells()
                     Dim name As String = ColumnFor(mc, rule)
                     Dim c As DataGridViewCell = _grid.Rows(RowOf(k) + mc.Row - _titleRows).Cells(mc.Column)
-                    row(name) = FromCellValue(c.Value, dt.Columns(name).DataType, row(name), mc)
+                    row(name) = FromCellValue(If(IsCombo(c), ComboValue(c), c.Value), dt.Columns(name).DataType, row(name), mc)
                 Next
                 dt.Rows.Add(row)
             Next
@@ -774,6 +850,7 @@ Namespace NC.Fx.Windows.Forms.FxSpread
 
         Friend Sub SetCellValue(c As DataGridViewCell, value As Object, byCode As Boolean)
             If TypeOf c Is DataGridViewCheckBoxCell Then value = IsChecked(value, InfoOf(c).Template)
+            If IsCombo(c) Then value = ComboDisplay(c, value)
             _busy += 1
             Try
                 c.Value = value

@@ -74,4 +74,32 @@ Public Class ReportTests
         Assert.Equal(New String() {"青木/審判員", "鈴木/審判員", "佐藤/記録員"}, rows)
     End Sub
 
+    ' J8's print (the team list, SBR004) from SBE004's 印刷 button: the teams of the database, by team number.
+    <Fact>
+    Public Sub TeamListPrintHandsTheReportTheTeamsByNumber()
+        Using cn As New SqliteConnection("Data Source=" & _dataFile & ";Version=3;")
+            cn.Open()
+            Using cmd As SqliteCommand = cn.CreateCommand()
+                cmd.CommandText = "INSERT INTO チーム (チーム番号, チーム名, 都道府県) VALUES (2, '白組', '大阪府'), (1, '赤組', '東京都')"
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+        Dim reportName As String = Nothing
+        Dim rows As String() = Nothing
+        AbsReportPreview.ShowHook =
+            Sub(p)
+                reportName = p._cr.Name
+                rows = p.ShownTables().Single().Rows.Cast(Of DataRow).Select(Function(r) r("チーム番号").ToString() & "/" & r("チーム名").ToString()).ToArray()
+            End Sub
+
+        Using f As New SoftBallScore.SBE004()
+            f.Show()
+            Application.DoEvents()
+            Find(Of FxButton)(f, "btnPrint").PerformClick()
+        End Using
+
+        Assert.Equal("SBR004Report", reportName)
+        Assert.Equal(New String() {"1/赤組", "2/白組"}, rows)
+    End Sub
+
 End Class

@@ -145,6 +145,16 @@ Public Class GameTests
             ' Saved, the screen switches to 更新.
             Assert.False(Find(Of FxButton)(form, "btnAdd").Enabled)
             Assert.True(Find(Of FxButton)(form, "btnModify").Enabled)
+
+            ' 印刷 hands the bulletin report the saved game.
+            Dim printed As String = Nothing
+            NCCommonLib.AbsReportPreview.ShowHook = Sub(p) printed = p._cr.Name
+            Try
+                Find(Of FxButton)(form, "btnPrint").PerformClick()
+            Finally
+                NCCommonLib.AbsReportPreview.ShowHook = Nothing
+            End Try
+            Assert.Equal("SBR008Report", printed)
         End Using
     End Sub
 

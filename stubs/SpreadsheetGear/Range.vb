@@ -74,7 +74,10 @@ Namespace SpreadsheetGear
 
         Public ReadOnly Property Item(ByVal address As String) As IRange Implements IRange.Item
             Get
-                Return New Range(_sheet, _sheet.Range(address), _culture)
+                ' An address may name its corners in either order ("H12:I11"); the range is the same.
+                Dim a As IXLRangeAddress = _sheet.Range(address).RangeAddress
+                Return New Range(_sheet, _sheet.Range(Math.Min(a.FirstAddress.RowNumber, a.LastAddress.RowNumber), Math.Min(a.FirstAddress.ColumnNumber, a.LastAddress.ColumnNumber),
+                                                      Math.Max(a.FirstAddress.RowNumber, a.LastAddress.RowNumber), Math.Max(a.FirstAddress.ColumnNumber, a.LastAddress.ColumnNumber)), _culture)
             End Get
         End Property
 

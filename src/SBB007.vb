@@ -1,6 +1,3 @@
-Imports NCCommonLib
-Imports NC.Fx.Windows.Forms
-
 ''' <summary>
 ''' 大会記録情報の更新(上書き/追加): reads every table of another data file of this program (a backup
 ''' saved by SBB008, for example) and merges it into the current data through SBB007Service, all in

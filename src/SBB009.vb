@@ -1,6 +1,3 @@
-Imports NCCommonLib
-Imports NC.Fx.Windows.Forms
-
 ''' <summary>
 ''' 通算成績情報作成: builds the career records (通算成績) through SBB009Service. rdo01 makes them anew
 ''' from the player records (選手成績) of every tournament held in the data; rdo02 applies the changes

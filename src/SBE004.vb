@@ -1,9 +1,3 @@
-Imports NC.Fx.Data
-Imports NCCommonLib
-Imports NC.Fx.Windows.Forms
-Imports System.ComponentModel
-Imports System.Text
-
 Public Class SBE004
 #Region "フィールド"
 

@@ -1,7 +1,3 @@
-Imports NC.Fx.Windows.Forms.FxSpread
-Imports NC.Fx.Windows.Forms
-Imports NC.Fx.Data
-
 Partial Public Class SBE006A
     Inherits NCCommonLib.AbsInputForm
 

@@ -1,7 +1,3 @@
-Imports NC.Fx.Windows.Forms
-Imports NC.Fx.Data
-Imports NCCommonLib
-
 Partial Public Class SBE006B
     Inherits NCCommonLib.AbsInputForm
 

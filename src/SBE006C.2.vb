@@ -1,7 +1,3 @@
-Imports NC.Fx.Windows.Forms
-Imports NC.Fx.Windows.Forms.FxSpread
-Imports NC.Fx.Data
-
 Partial Public Class SBE006C
     Inherits NCCommonLib.AbsInputForm
 

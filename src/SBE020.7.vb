@@ -1,6 +1,3 @@
-Imports NC.Fx.Windows.Forms
-Imports NC.Fx.Data
-
 Partial Public Class SBE020
     Inherits NCCommonLib.AbsInputForm
 

@@ -1,7 +1,3 @@
-Imports NC.Fx.Utilities.Message
-Imports NC.Fx.Windows.Forms
-Imports NC.Fx.Data
-
 ''' <summary>
 ''' フォームクラス(選手選択：記録の入力から呼ばれ、選んだ選手の行を ReturnValue に返す)
 ''' </summary>

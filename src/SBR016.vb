@@ -1,5 +1,3 @@
-Imports NCCommonLib
-
 ''' <summary>
 ''' 大会記録の印刷: prints this tournament's records (Ｔ記録今回) and the all-time new records (Ｔ記録新),
 ''' and writes the new records to an Excel book, all through SBR016Service.

@@ -1,6 +1,3 @@
-Imports NC.Fx.Data
-Imports NC.Fx.Windows.Forms
-
 Partial Public Class SBR017
     Inherits NCCommonLib.AbsInputForm
 

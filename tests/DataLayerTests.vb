@@ -1,6 +1,3 @@
-Imports System.Data
-Imports NC.Fx.Data
-
 ' The Jet rules the data layer keeps on SQLite, each seen through the program's own Dao that relies on
 ' it, on a fresh data file made from the shipped schema.
 Public Class DataLayerTests

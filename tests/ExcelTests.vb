@@ -1,9 +1,3 @@
-Imports System.IO
-Imports ClosedXML.Excel
-Imports Mono.Data.Sqlite
-Imports NC.Fx.Utilities.Message
-Imports NC.Fx.Windows.Forms.FxSpread
-
 ''' <summary>
 ''' The Excel screens (J: Excel import/export) driven from their entry screens: a book is exported, edited
 ''' (one name changed, one row added) and imported back.

@@ -1,7 +1,3 @@
-Imports System.Windows.Forms
-Imports NC.Fx.Utilities.Message
-Imports NC.Fx.Windows.Forms
-
 ' J12 (試合情報, SBE006) and J15 (大会速報, SBE006C) driven through their screens as the program joins
 ' them: a game is looked up by its number, its inning scores typed into the score grid, and 登録 saves
 ' it with totals and win/loss; 先攻後攻入替え is refused once the game has records; the bulletin

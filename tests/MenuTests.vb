@@ -1,5 +1,3 @@
-Imports NC.Fx.Utilities.Message
-
 ''' <summary>The main menu ScoreMenu: its panels and counts (J4), the regulation numbers (J17) and the new-records update (J22).</summary>
 Public Class MenuTests
     Implements IDisposable

@@ -1,8 +1,3 @@
-Imports System.Windows.Forms
-Imports NC.Fx.Utilities.Message
-Imports NC.Fx.Windows.Forms
-Imports NC.Fx.Windows.Forms.FxSpread
-
 ' J5 (tournament, SBE001), J6 (venues, SBE002), J7 (officials, SBE003), J10 (prefectures, SBE008) and
 ' J11 (rounds, SBE009) driven through their screens as the program joins them, then the screens' refusals.
 Public Class PrepScreensTests

@@ -1,7 +1,3 @@
-Imports System.Windows.Forms
-Imports NC.Fx.Utilities.Message
-Imports NC.Fx.Windows.Forms
-
 ' J14 (記録の入力, SBE006B) driven through its screen as the program joins it: the team is chosen, the
 ' batting and pitching rows typed in and saved as 選手成績 rows; 総合チェック refuses records whose putouts
 ' don't match the innings pitched; 打順表の読込み copies the saved batting order into the batting grid.

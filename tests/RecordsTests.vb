@@ -1,11 +1,3 @@
-Imports System.IO
-Imports System.Windows.Forms
-Imports Mono.Data.Sqlite
-Imports NC.Fx.Data
-Imports NC.Fx.Utilities.Message
-Imports NC.Fx.Windows.Forms
-Imports NCCommonLib
-
 ' J20 (this tournament's records, SBR017) driven through its screen as the program joins it: the
 ' extraction computes the records from the games and stores them in Ｔ記録今回; the grids are edited
 ' (right-click add, 削除) and 更新 saves them.

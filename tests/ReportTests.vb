@@ -1,11 +1,3 @@
-Imports System.IO
-Imports System.Windows.Forms
-Imports Mono.Data.Sqlite
-Imports NC.Fx.Data
-Imports NC.Fx.Utilities.Message
-Imports NC.Fx.Windows.Forms
-Imports NCCommonLib
-
 ' J7 print (the officials list, SBR005) driven through SBE003's 印刷(F1) button as the program joins it: the
 ' preview is handed the report with the rows the service read from the database.
 Public Class ReportTests

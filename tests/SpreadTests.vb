@@ -1,6 +1,5 @@
 ' Tests of the record grid (FxSpread stand-in) as the screens lay it out: the venue list of SBE002 and
 ' the inning score grid of SBE006, each through the screen's own designer layout, mapping rules and handlers.
-Imports NC.Fx.Windows.Forms.FxSpread
 
 Public Class SpreadTests
 

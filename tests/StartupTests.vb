@@ -1,5 +1,3 @@
-Imports NC.Fx.Utilities.Message
-
 ''' <summary>The start: Login on a fresh data file, its upgrade steps and its mode choice (J1).</summary>
 Public Class StartupTests
     Implements IDisposable

@@ -1,10 +1,3 @@
-Imports System.IO
-Imports System.Windows.Forms
-Imports Mono.Data.Sqlite
-Imports NC.Fx.Data
-Imports NC.Fx.Utilities.Message
-Imports NC.Fx.Windows.Forms
-
 ' J8 (teams, SBE004) and J9 (players, SBE005) driven through their screens as the program joins them.
 Public Class TeamPlayerTests
     Implements IDisposable

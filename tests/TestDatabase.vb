@@ -1,8 +1,3 @@
-Imports System.IO
-Imports System.Reflection
-Imports Mono.Data.Sqlite
-Imports NC.Fx.Data
-
 ''' <summary>A fresh data file made from the shipped schema (DB/schema.sql), which FxDao opens while the test runs.</summary>
 Public Class TestDatabase
     Implements IDisposable

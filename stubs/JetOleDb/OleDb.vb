@@ -3,11 +3,6 @@
 ' and written through the same Jet SQL rewrite as NC.Fx.Data.FxDao; an Excel book (Extended
 ' Properties=Excel ...) is read with ClosedXML, one sheet per "SELECT * FROM [sheet$]".
 ' The namespace makes the program's "OleDb.OleDbConnection" (under Imports System.Data) bind here.
-Imports System.Data
-Imports System.Data.Common
-Imports ClosedXML.Excel
-Imports Mono.Data.Sqlite
-Imports NC.Fx.Data
 
 Namespace SoftBallScore.OleDb
 

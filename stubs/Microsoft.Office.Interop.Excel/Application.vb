@@ -1,7 +1,6 @@
 ' Stand-in for Microsoft.Office.Interop.Excel (the Excel automation interop): an application that opens
 ' books through ClosedXML. No Excel process exists, so Visible, ScreenUpdating and Quit change nothing
 ' on screen. Only the members the program calls.
-Imports ClosedXML.Excel
 
 Namespace Microsoft.Office.Interop.Excel
 

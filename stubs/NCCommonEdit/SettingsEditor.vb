@@ -1,7 +1,5 @@
 ' Stand-in for the settings editor NCCommonEdit.exe: shows every setting of AppSettings.xml (the file
 ' in this program's folder) as a key and its value, lets the values be changed and saves them back.
-Imports System.IO
-Imports System.Xml.Linq
 
 Public Module Program
 

@@ -2,7 +2,6 @@
 ' text boxes that carry the run's settings (mode, own team, game style), the tool strip button
 ' tsb01, the screen's help page (_helpPos, shown on F1) and the shared helpers the screens call
 ' without qualification. The bodies, BodyMoved and the messages come from FxForm.
-Imports System.IO
 
 Namespace NCCommonLib
 

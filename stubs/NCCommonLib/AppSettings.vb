@@ -1,7 +1,5 @@
 ' Stand-in for NCCommonLib.AppSettings: the program's settings, kept as text in the XML file
 ' AppSettings.xml beside the program (one element per setting under <AppSettings>).
-Imports System.IO
-Imports System.Xml.Serialization
 
 Namespace NCCommonLib
 

@@ -1,6 +1,5 @@
 ' Stand-in for the in-house library's Excel helpers: writes a table to an .xlsx book and reads one back,
 ' handed on to ClosedXML. The sheet is named after the table; row 1 holds the column names.
-Imports ClosedXML.Excel
 
 Namespace NCCommonLib
 

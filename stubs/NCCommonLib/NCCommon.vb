@@ -1,8 +1,6 @@
 ' Stand-in for NCCommonLib.NCCommon: shared helpers of the screens (function keys, closing a screen,
 ' string and number helpers, starting programs, compacting the data file).
 ' The Excel and report helpers are further parts of this class (NCCommon.Excel.vb, NCCommon.Report.vb).
-Imports System.Globalization
-Imports System.IO
 
 Namespace NCCommonLib
 

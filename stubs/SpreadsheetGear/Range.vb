@@ -1,6 +1,5 @@
 ' Stand-in for SpreadsheetGear (commercial spreadsheet component): cell ranges with their font, borders,
 ' fill, alignment and column width, handed on to ClosedXML. Only the members the program calls.
-Imports ClosedXML.Excel
 
 Namespace SpreadsheetGear
 

@@ -1,6 +1,5 @@
 ' Stand-in for SpreadsheetGear (commercial spreadsheet component): workbook set, workbooks and worksheets,
 ' handed on to ClosedXML. Only the members the program calls.
-Imports ClosedXML.Excel
 
 Namespace SpreadsheetGear
 

@@ -1,8 +1,5 @@
 ' Stand-in for the connection handling of NC.Fx.Data (in-house framework NC.Fx): the named connection
 ' of the program's App.config, opened on the SQLite file that replaces the Jet data file.
-Imports System.Configuration
-Imports System.IO
-Imports Mono.Data.Sqlite
 
 Namespace NC.Fx.Data
 

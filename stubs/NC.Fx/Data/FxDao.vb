@@ -1,7 +1,5 @@
 ' Stand-in for NC.Fx.Data.FxDao of the in-house framework NC.Fx: the base of the program's Dao classes.
 ' It runs the Dao's Jet SQL on the SQLite data file (JetSql rewrites it, JetCommand runs it).
-Imports System.Data
-Imports Mono.Data.Sqlite
 
 Namespace NC.Fx.Data
 

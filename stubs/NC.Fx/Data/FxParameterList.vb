@@ -1,6 +1,5 @@
 ' Stand-in for NC.Fx.Data.FxParameterList of the in-house framework NC.Fx: the named values a Dao
 ' hands to FxDao with its SQL (names without the ":" or "@" the SQL writes before them).
-Imports System.Collections.Generic
 
 Namespace NC.Fx.Data
 

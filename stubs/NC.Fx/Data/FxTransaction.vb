@@ -1,6 +1,5 @@
 ' Stand-in for NC.Fx.Data.FxTransaction of the in-house framework NC.Fx: one connection and one
 ' transaction that every Dao made with it joins (and, once it has run a statement, a Dao made with none).
-Imports Mono.Data.Sqlite
 
 Namespace NC.Fx.Data
 

@@ -1,9 +1,5 @@
 ' Stand-in for the Jet engine's command execution (behind NC.Fx.Data.FxDao of the in-house framework
 ' NC.Fx): runs a rewritten statement on SQLite with the caller's values and returns what Jet returns.
-Imports System.Collections.Generic
-Imports System.Data
-Imports System.Globalization
-Imports Mono.Data.Sqlite
 
 Namespace NC.Fx.Data
 

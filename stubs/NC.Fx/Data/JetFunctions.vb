@@ -1,8 +1,5 @@
 ' Stand-in for the Jet engine's built-in functions (behind NC.Fx.Data.FxDao of the in-house framework
 ' NC.Fx): the VBA functions Jet SQL calls, registered on SQLite under the names JetSql gives them.
-Imports System.Globalization
-Imports System.Text
-Imports Mono.Data.Sqlite
 
 Namespace NC.Fx.Data
 

@@ -1,7 +1,5 @@
 ' Stand-in for the Jet engine's name matching (behind NC.Fx.Data.FxDao of the in-house framework NC.Fx):
 ' the tables and columns of a data file, found by any width, kana form or case of their names.
-Imports System.Collections.Generic
-Imports Mono.Data.Sqlite
 
 Namespace NC.Fx.Data
 

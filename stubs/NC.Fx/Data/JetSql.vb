@@ -1,9 +1,6 @@
 ' Stand-in for the Jet engine's SQL dialect (behind NC.Fx.Data.FxDao of the in-house framework NC.Fx):
 ' rewrites a Jet SQL statement into SQLite SQL that gives Jet's result. The Jet functions it calls are
 ' registered by JetFunctions; JetCommand binds the parameters and builds the DataTable.
-Imports System.Collections.Generic
-Imports System.Globalization
-Imports System.Text
 
 Namespace NC.Fx.Data
 

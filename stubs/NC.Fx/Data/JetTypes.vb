@@ -3,8 +3,6 @@
 ' so a result is typed alike with rows or without. A base column takes its table's type (SMALLINT → Int16,
 ' INTEGER → Int32, REAL → Double, TEXT → String, DATETIME → DateTime); a computed one the type of its
 ' outermost function or operator.
-Imports System.Collections.Generic
-Imports System.Globalization
 
 Namespace NC.Fx.Data
 

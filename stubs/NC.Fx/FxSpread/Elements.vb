@@ -1,6 +1,5 @@
 ' Stand-in for the NC.Fx grid (FxSpread): the designer's setting objects (columns, rows, mapping cells),
 ' the scroll bar settings, the cell event arguments and the collections the grid keeps them in.
-Imports System.ComponentModel
 
 Namespace NC.Fx.Windows.Forms.FxSpread
 

@@ -1,7 +1,5 @@
 ' Stand-in for the NC.Fx grid (FxSpread): a cell of the grid as callers read and write it, and the
 ' grid's mapping provider, which fills records from a DataTable and gives them back as one.
-Imports System.IO
-Imports System.Xml
 
 Namespace NC.Fx.Windows.Forms.FxSpread
 

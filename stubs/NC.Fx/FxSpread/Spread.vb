@@ -1,7 +1,6 @@
 ' Stand-in for the NC.Fx grid (FxSpread.Spread): a record grid over a WinForms DataGridView. The designer
 ' gives columns, title rows, the rows of one record and the cells of both (MappingCell); the grid shows
 ' TitleRowCount title rows and then one block of record rows per record, filled through the mapping.
-Imports System.ComponentModel
 
 Namespace NC.Fx.Windows.Forms.FxSpread
 

@@ -127,33 +127,21 @@ Namespace NC.Fx.Windows.Forms
             MyBase.OnKeyPress(e)
         End Sub
 
-        Private _leaveFailed As Boolean
-        ' Only a control the user was in is checked on leaving (a closing form validates every control).
-        Private _entered As Boolean
+        Private ReadOnly _leave As New LeaveCheck
 
         Protected Overrides Sub OnEnter(e As System.EventArgs)
-            _entered = True
+            _leave.Entered()
             MyBase.OnEnter(e)
         End Sub
 
-        ''' <summary>
-        ''' Leaving the control raises Verifing. A cancelled check keeps the focus here when the user
-        ''' leaves by keyboard; a mouse click elsewhere is let through, the control staying marked.
-        ''' </summary>
         Protected Overrides Sub OnValidating(e As System.ComponentModel.CancelEventArgs)
             MyBase.OnValidating(e)
-            _leaveFailed = False
-            If e.Cancel OrElse FxInput.FocusMovedByFramework OrElse Not _entered Then Return
-            ClearError()
-            RaiseEvent Verifing(Me, e)
-            _leaveFailed = e.Cancel
-            If e.Cancel AndAlso Control.MouseButtons <> System.Windows.Forms.MouseButtons.None Then e.Cancel = False
+            _leave.Validating(e, AddressOf ClearError, Sub(args) RaiseEvent Verifing(Me, args))
         End Sub
 
         Protected Overrides Sub OnValidated(e As System.EventArgs)
             MyBase.OnValidated(e)
-            If Not _leaveFailed AndAlso Not FxInput.FocusMovedByFramework AndAlso _entered Then RaiseEvent Verified(Me, System.EventArgs.Empty)
-            _entered = False
+            _leave.Validated(Sub() RaiseEvent Verified(Me, System.EventArgs.Empty))
         End Sub
     End Class
 
@@ -365,33 +353,21 @@ Namespace NC.Fx.Windows.Forms
             e.DrawFocusRectangle()
         End Sub
 
-        Private _leaveFailed As Boolean
-        ' Only a control the user was in is checked on leaving (a closing form validates every control).
-        Private _entered As Boolean
+        Private ReadOnly _leave As New LeaveCheck
 
         Protected Overrides Sub OnEnter(e As System.EventArgs)
-            _entered = True
+            _leave.Entered()
             MyBase.OnEnter(e)
         End Sub
 
-        ''' <summary>
-        ''' Leaving the control raises Verifing. A cancelled check keeps the focus here when the user
-        ''' leaves by keyboard; a mouse click elsewhere is let through, the control staying marked.
-        ''' </summary>
         Protected Overrides Sub OnValidating(e As System.ComponentModel.CancelEventArgs)
             MyBase.OnValidating(e)
-            _leaveFailed = False
-            If e.Cancel OrElse FxInput.FocusMovedByFramework OrElse Not _entered Then Return
-            ClearError()
-            RaiseEvent Verifing(Me, e)
-            _leaveFailed = e.Cancel
-            If e.Cancel AndAlso Control.MouseButtons <> System.Windows.Forms.MouseButtons.None Then e.Cancel = False
+            _leave.Validating(e, AddressOf ClearError, Sub(args) RaiseEvent Verifing(Me, args))
         End Sub
 
         Protected Overrides Sub OnValidated(e As System.EventArgs)
             MyBase.OnValidated(e)
-            If Not _leaveFailed AndAlso Not FxInput.FocusMovedByFramework AndAlso _entered Then RaiseEvent Verified(Me, System.EventArgs.Empty)
-            _entered = False
+            _leave.Validated(Sub() RaiseEvent Verified(Me, System.EventArgs.Empty))
         End Sub
     End Class
 
@@ -438,33 +414,21 @@ Namespace NC.Fx.Windows.Forms
             Return True
         End Function
 
-        Private _leaveFailed As Boolean
-        ' Only a control the user was in is checked on leaving (a closing form validates every control).
-        Private _entered As Boolean
+        Private ReadOnly _leave As New LeaveCheck
 
         Protected Overrides Sub OnEnter(e As System.EventArgs)
-            _entered = True
+            _leave.Entered()
             MyBase.OnEnter(e)
         End Sub
 
-        ''' <summary>
-        ''' Leaving the control raises Verifing. A cancelled check keeps the focus here when the user
-        ''' leaves by keyboard; a mouse click elsewhere is let through, the control staying marked.
-        ''' </summary>
         Protected Overrides Sub OnValidating(e As System.ComponentModel.CancelEventArgs)
             MyBase.OnValidating(e)
-            _leaveFailed = False
-            If e.Cancel OrElse FxInput.FocusMovedByFramework OrElse Not _entered Then Return
-            ClearError()
-            RaiseEvent Verifing(Me, e)
-            _leaveFailed = e.Cancel
-            If e.Cancel AndAlso Control.MouseButtons <> System.Windows.Forms.MouseButtons.None Then e.Cancel = False
+            _leave.Validating(e, AddressOf ClearError, Sub(args) RaiseEvent Verifing(Me, args))
         End Sub
 
         Protected Overrides Sub OnValidated(e As System.EventArgs)
             MyBase.OnValidated(e)
-            If Not _leaveFailed AndAlso Not FxInput.FocusMovedByFramework AndAlso _entered Then RaiseEvent Verified(Me, System.EventArgs.Empty)
-            _entered = False
+            _leave.Validated(Sub() RaiseEvent Verified(Me, System.EventArgs.Empty))
         End Sub
     End Class
 
@@ -585,6 +549,35 @@ Namespace NC.Fx.Windows.Forms
 
         Public Sub ClearValue() Implements IFxVerifiable.ClearValue
             Me.Value = DefaultValue
+        End Sub
+    End Class
+
+    ''' <summary>
+    ''' The check an Fx input runs when the user leaves it: Verifing on leaving (a cancelled check keeps the
+    ''' focus when the user leaves by keyboard; a mouse click elsewhere is let through, the control staying
+    ''' marked), then Verified when nobody cancelled. Only a control the user was in is checked (a closing form
+    ''' validates every control).
+    ''' </summary>
+    Friend NotInheritable Class LeaveCheck
+        Private _entered As Boolean
+        Private _leaveFailed As Boolean
+
+        Public Sub Entered()
+            _entered = True
+        End Sub
+
+        Public Sub Validating(e As System.ComponentModel.CancelEventArgs, clearError As System.Action, verifing As System.Action(Of System.ComponentModel.CancelEventArgs))
+            _leaveFailed = False
+            If e.Cancel OrElse FxInput.FocusMovedByFramework OrElse Not _entered Then Return
+            clearError()
+            verifing(e)
+            _leaveFailed = e.Cancel
+            If e.Cancel AndAlso Control.MouseButtons <> System.Windows.Forms.MouseButtons.None Then e.Cancel = False
+        End Sub
+
+        Public Sub Validated(verified As System.Action)
+            If Not _leaveFailed AndAlso Not FxInput.FocusMovedByFramework AndAlso _entered Then verified()
+            _entered = False
         End Sub
     End Class
 

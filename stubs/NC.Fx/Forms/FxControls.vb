@@ -85,8 +85,8 @@ Namespace NC.Fx.Windows.Forms
             End Set
         End Property
 
-        ' The designers size a box with a width sample such as "Ｋ（３０）－－…Ｋ"; it is no value.
-        Private Shared ReadOnly WidthSample As New System.Text.RegularExpressions.Regex("^Ｋ（[０-９]+）－*Ｋ$")
+        ' The designers size a box with a width sample such as "Ｋ（３０）－－…Ｋ" or "K(20)--…K"; it is no value.
+        Private Shared ReadOnly WidthSample As New System.Text.RegularExpressions.Regex("^Ｋ（[０-９]+）－*Ｋ$|^K\([0-9]+\)-*K$")
 
         Public Overrides Property Text As String
             Get

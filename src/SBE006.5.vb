@@ -237,8 +237,8 @@ Partial Public Class SBE006
 
 #Region "チーム戦略入力へボタンクリック"
     ''' <summary>
-    ''' This saves the game before opening the team-strategy screen. Create mode inserts the game;
-    ''' Update mode updates it only if the form or scoreboard differs from the snapshot. A
+    ''' This saves the game before opening the team-strategy screen. Add mode inserts the game;
+    ''' Modify mode updates it only if the form or scoreboard differs from the snapshot. A
     ''' validation failure or Cancel returns before anything is written.
     ''' </summary>
     Private Sub btn01_Click(sender As Object, e As EventArgs) Handles btn01.Click
@@ -263,12 +263,12 @@ Partial Public Class SBE006
                 Return
             End If
 
-            ' Only Create and Update save first. Any other mode goes straight to reloading and
+            ' Only Add and Modify save first. Any other mode goes straight to reloading and
             ' opening the screen.
             Select Case CrudMode
 
                 ' 登録モードの場合
-                Case FxForm.CrudModeArgs.Create
+                Case FxForm.CrudModeArgs.Add
                     If Me.MessageProvider.Item("Q0015", "試合情報を登録して、" + btn01.Text + "画面を開きます。").Show() = DialogResult.Cancel Then
                         Return
                     End If
@@ -328,7 +328,7 @@ Partial Public Class SBE006
                     End If
 
                     ' 修正モードの場合
-                Case FxForm.CrudModeArgs.Update
+                Case FxForm.CrudModeArgs.Modify
                     Dim chkFlg As Boolean = True
 
                     Dim gameUpdateData As DataTable = Me.MappingProvider.Item("Form").ExportDataTable()
@@ -450,7 +450,7 @@ Partial Public Class SBE006
             End Using
 
             ' 新規モードの場合
-            If CrudMode = FxForm.CrudModeArgs.Create Then
+            If CrudMode = FxForm.CrudModeArgs.Add Then
 
                 'チーム戦略入力へ、記録候補選手一覧、対戦成績入力へ、リアルタイム入力へ、
                 '選択削除、登録、削除ボタン状態を変更する
@@ -460,7 +460,7 @@ Partial Public Class SBE006
                 btnDelete.Enabled = True
 
                 ' 修正モードへ入る
-                CrudMode = FxForm.CrudModeArgs.Update
+                CrudMode = FxForm.CrudModeArgs.Modify
 
             End If
 
@@ -501,7 +501,7 @@ Partial Public Class SBE006
             Select Case CrudMode
 
                 ' 登録モードの場合
-                Case FxForm.CrudModeArgs.Create
+                Case FxForm.CrudModeArgs.Add
                     If Me.MessageProvider.Item("Q0015", "試合情報を登録して、" + btn02.Text + "画面を開きます。").Show() = DialogResult.Cancel Then
                         Return
                     End If
@@ -555,7 +555,7 @@ Partial Public Class SBE006
                     End If
 
                 ' 修正モードの場合
-                Case FxForm.CrudModeArgs.Update
+                Case FxForm.CrudModeArgs.Modify
                     Dim chkFlg As Boolean = True
 
                     Dim gameUpdateData As DataTable = Me.MappingProvider.Item("Form").ExportDataTable()
@@ -669,7 +669,7 @@ Partial Public Class SBE006
             End Using
 
             ' 新規モードの場合
-            If CrudMode = FxForm.CrudModeArgs.Create Then
+            If CrudMode = FxForm.CrudModeArgs.Add Then
 
                 'チーム戦略入力へ、記録候補選手一覧、対戦成績入力へ、リアルタイム入力へ、
                 '選択削除、登録、削除ボタン状態を変更する
@@ -679,7 +679,7 @@ Partial Public Class SBE006
                 btnDelete.Enabled = True
 
                 ' 修正モードへ入る
-                CrudMode = FxForm.CrudModeArgs.Update
+                CrudMode = FxForm.CrudModeArgs.Modify
 
             End If
 

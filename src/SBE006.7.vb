@@ -11,8 +11,8 @@ Partial Public Class SBE006
 
 #Region "ボタンイベント"
     ''' <summary>
-    ''' Create inserts the game and Update updates it only when something changed; both paths then
-    ''' reload the game, open SBE020 and leave the form in Update mode.
+    ''' Create inserts the game and Modify updates it only when something changed; both paths then
+    ''' reload the game, open SBE020 and leave the form in Modify mode.
     ''' </summary>
     Private Sub FxButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FxButton1.Click
 
@@ -84,7 +84,7 @@ Partial Public Class SBE006
                     Return
                 End Try
 
-            Case FxForm.CrudModeArgs.Update
+            Case FxForm.CrudModeArgs.Modify
                 ' DelFlg stays True only when the form row and score rows 0 and 1 match the
                 ' _FormDt and _ScoreDT snapshots by string value. The scores must have at least
                 ' two rows, and the snapshots at least as many columns as the exports.
@@ -187,14 +187,14 @@ Partial Public Class SBE006
             frm.ShowDialog(Me)
         End Using
 
-        ' After the first insert the form switches to Update, so a second click updates instead of
+        ' After the first insert the form switches to Modify, so a second click updates instead of
         ' inserting again.
         If Me.CrudMode = FxForm.CrudModeArgs.Create Then
             btnAdd.Enabled = False
             btn_SelectDel.Enabled = False
             btnModify.Enabled = True
             btnDelete.Enabled = True
-            Me.CrudMode = FxForm.CrudModeArgs.Update
+            Me.CrudMode = FxForm.CrudModeArgs.Modify
         End If
 
         '対戦チーム権限があるなら入力可

@@ -101,4 +101,21 @@ Public Class TeamPlayerTests
         Assert.Equal(1L, Convert.ToInt64(Scalar("SELECT COUNT(*) FROM 選手 WHERE チーム番号 = 3 AND 背番号 = '8'")))
     End Sub
 
+    <Fact>
+    Public Sub BackNumberBoxesTakeDigitsAndKanaOpensEmpty()
+        Scalar("INSERT INTO チーム(チーム番号, チーム名) VALUES (4, 'Ｃチーム')")
+        Using players As New SoftBallScore.SBE005("4", "Ｃチーム")
+            players.Show()
+            Dim onKeyPress As MethodInfo = GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance)
+            For Each box In {"txt01", "txt04"}
+                Dim typed As New KeyPressEventArgs("1"c)
+                onKeyPress.Invoke(Find(Of FxTextBox)(players, box), {typed})
+                Assert.False(typed.Handled, box)
+            Next
+            Assert.Equal("", Find(Of FxTextBox)(players, "txt03").Value)
+            AddPlayer(players, "11", "高橋", "301")
+        End Using
+        Assert.Equal("", Convert.ToString(Scalar("SELECT ifnull(仮名, '') FROM 選手 WHERE チーム番号 = 4 AND 背番号 = '11'")))
+    End Sub
+
 End Class

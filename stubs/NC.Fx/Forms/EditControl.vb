@@ -37,10 +37,10 @@ Namespace NC.Fx.Windows.Forms.EditControl
         NoCheck = 0
         ''' <summary>Half-width letters A-Z, a-z.</summary>
         HanAlpha = &H1
-        ''' <summary>Half-width marks (. , - ' / and the like).</summary>
-        HanSymbol = &H100
         ''' <summary>Half-width digits 0-9.</summary>
-        HanNumberOnly = &H100000
+        HanNumberOnly = &H100
+        ''' <summary>Half-width marks (. , - ' / and the like).</summary>
+        HanSymbol = &H100000
         Number_Hankaku = HanNumberOnly
         半角数字 = HanNumberOnly
         ''' <summary>Digits with sign and decimal point.</summary>

@@ -11,8 +11,9 @@ Namespace NC.Fx.Windows.Forms
             Null = 0
             Create
             Update
-            Add
-            Modify
+            ' The screens name the same two modes either way.
+            Add = Create
+            Modify = Update
             List
             Insert
             Newt

@@ -297,6 +297,10 @@ Partial Public Class ScoreMenu
 
     Private Sub btn1007_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn1007.Click
         '読込実行
+        If String.IsNullOrEmpty(lbl1004.Text) OrElse Not IO.File.Exists(lbl1004.Text) Then
+            Me.MessageProvider.Instance("E9101", "読込元のデータファイルを選択してください。").Show()
+            Exit Sub
+        End If
         Dim errorMsg As String = ""
         Me.Cursor = Cursors.WaitCursor
         Transaction.BeginTransaction()
@@ -481,10 +485,11 @@ Partial Public Class ScoreMenu
                     End If
                 End If
             Next
-            ' An empty result shows E0108 and returns before deleteInsert, so nothing is written
-            ' or committed.
+            ' An empty result shows E0108, rolls the transaction back and returns before deleteInsert,
+            ' so nothing is written or committed.
             If dtNew Is Nothing OrElse dtNew.Rows.Count = 0 Then
                 Me.MessageProvider.Instance("E0108").Show()
+                Transaction.Rollback()
                 Me.Cursor = Cursors.Default
                 Exit Sub
             Else

@@ -85,6 +85,32 @@ Public Class MenuTests
         Assert.Equal(2L, _db.Scalar("SELECT COUNT(*) FROM Ｔ記録新 WHERE 項目ＩＤ = 200"))
     End Sub
 
+    ' With nothing to update, 記録更新 shows E0108 and leaves the data file free: this tournament's records
+    ' can then be stored and 記録更新 takes them in the same run.
+    <Fact>
+    Public Sub NothingToUpdateLeavesTheDataFileFreeForTheNextUpdate()
+        Using menu As ScoreMenu = OpenMenu()
+            menu.TreeView1.SelectedNode = FindNode(menu.TreeView1.Nodes, "新記録編集/印刷")
+            Application.DoEvents()
+            menu.btn1003.PerformClick()
+            _db.Execute("INSERT INTO Ｔ記録今回 (区分, 項目ＩＤ, 項目, 記録表示, 試合番号) VALUES (1, 310, '最多安打', '5', 7)")
+            menu.btn1003.PerformClick()
+        End Using
+        Assert.Equal({"Q1017", "E0108", "Q1017", "I1012"}, FxMessage.ShownMessages.Select(Function(m) DirectCast(m, FxMessage).Id).ToArray())
+        Assert.Equal("5", _db.Scalar("SELECT group_concat(記録表示) FROM Ｔ記録新 WHERE 項目ＩＤ = 310"))
+    End Sub
+
+    ' 読込実行 before a file is chosen asks for one and reads nothing.
+    <Fact>
+    Public Sub ReadingWithoutAChosenFileAsksForOne()
+        Using menu As ScoreMenu = OpenMenu()
+            menu.TreeView1.SelectedNode = FindNode(menu.TreeView1.Nodes, "新記録編集/印刷")
+            Application.DoEvents()
+            menu.btn1007.PerformClick()
+        End Using
+        Assert.Equal({"E9101"}, FxMessage.ShownMessages.Select(Function(m) DirectCast(m, FxMessage).Id).ToArray())
+    End Sub
+
     ' 読込実行 reads this tournament's records of another data file (picked with 読込元ファイル選択, which sets
     ' the file's connection) into the new records; a file of the old format, without 記録１, is refused.
     <Fact>
@@ -101,6 +127,7 @@ Public Class MenuTests
                     Dim service As New SBR016Service()
                     service.CnOLD = New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & file.DataFile)
                     GetType(ScoreMenu).GetField("_SBR016Service", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(menu, service)
+                    menu.lbl1004.Text = file.DataFile
                     menu.btn1007.PerformClick()
                 End Using
             Next

@@ -61,7 +61,7 @@ Partial Public Class SBE020
         For Each cmb As FxComboBox In {CMB_POSI1, CMB_POSI2, CMB_POSI3, CMB_POSI4, cmbResult1}
             cmb.DisplayMember = "NAME"
             cmb.ValueMember = "POSI"
-            cmb.DataSource = PositionTable(cmb IsNot cmbResult1)
+            cmb.DataSource = PositionTable(If(cmb Is cmbResult1, "0", ""))
         Next
         CMB_POSI2.Enabled = False
         CMB_POSI3.Enabled = False
@@ -76,12 +76,12 @@ Partial Public Class SBE020
         ClearBatterRecord()
     End Sub
 
-    ''' <summary>守備位置の選択肢（値 = 位置番号）</summary>
-    Private Shared Function PositionTable(ByVal withBlank As Boolean) As DataTable
+    ''' <summary>守備位置の選択肢（値 = 位置番号、空欄の値 = blankPosi：成績の位置 0 はその他）</summary>
+    Private Shared Function PositionTable(ByVal blankPosi As String) As DataTable
         Dim dt As New DataTable
         dt.Columns.Add("NAME")
         dt.Columns.Add("POSI")
-        If withBlank Then dt.Rows.Add("", "")
+        dt.Rows.Add("", blankPosi)
         For i As Integer = 0 To POSITIONS.Length - 1
             dt.Rows.Add(POSITIONS(i), (i + 1).ToString())
         Next
@@ -492,6 +492,9 @@ Partial Public Class SBE020
     End Sub
 
     Private Sub SetResultChoices()
+        ' その他：位置 0 の成績（位置は問わない）
+        cmbResult1.Enabled = BType <> 3
+        If BType = 3 Then cmbResult1.SelectedIndex = 0
         cmbResult2.DataSource = Nothing
         cmbResult2.Items.Clear()
         If cmbResult1.SelectedIndex < 0 OrElse BType = 0 Then Exit Sub
@@ -571,6 +574,7 @@ Partial Public Class SBE020
         dt.Rows.Add(GameNo, TeamOf(side), no, cmbInning2.Text, side, cmbBatter2.Text, txtBatterNUM.Value, txtBatterNM.Value, BType, _
                     cmbResult2.Text, NumOf(cmbScore.Text), pitcher(1), pitcher(0), cmbResult1.Value)
         Try
+            SaveBatterList(side)   ' 帳票はリアルタイム打者の打者だけを載せる
             Using svc As New SBE020Service
                 If Not NewUpdateFlg Then svc.DelBatterRecord(GameNo, no.ToString())
                 svc.InsBatterRecord(dt)

@@ -183,22 +183,23 @@ Public Class RealtimeTests
         End Using
     End Sub
 
+    ' 山田 is listed from the batting order only (打者情報更新 never pressed); その他 asks for no position.
     <Fact>
-    Public Sub PreviewShowsTheRecordedResults()
+    Public Sub PreviewShowsAnOtherResultOfABatterListedFromTheBattingOrder()
+        _db.Execute("INSERT INTO Ｔ打順表(試合番号, 日付, 先攻チーム番号, 先氏名１, 先背番号１, 先位置１) VALUES (3, '2024-05-01 00:00:00', 1, '山田', '18', '6')")
+        _db.Execute("INSERT INTO Ｔ打順表_SUB(試合番号, 日付) VALUES (3, '2024-05-01 00:00:00')")
         Dim tables As List(Of DataTable) = Nothing
         AbsReportPreview.ShowHook = Sub(p) tables = p.ShownTables().ToList()
         Using form = Open()
-            SaveBatter(form, "18", "1", "6")
             Find(Of FxTextBox)(form, "txtBatterNUM").Value = "18"
-            Find(Of FxRadioButton)(form, "rdoBattingTyp2").Checked = True
-            Find(Of FxComboBox)(form, "cmbResult1").Value = "7"
-            Find(Of FxComboBox)(form, "cmbResult2").Text = "左安"
+            Find(Of FxRadioButton)(form, "rdoBattingTyp3").Checked = True
+            Find(Of FxComboBox)(form, "cmbResult2").Text = "四球"
             Click(form, "btnBatterRecord")
             Click(form, "btnPre")
         End Using
         Assert.False(Shown("E0000"))
         Assert.NotNull(tables)
-        Assert.Contains(tables, Function(t) t.Rows.Cast(Of DataRow).Any(Function(r) r.Table.Columns.Contains("選手名") AndAlso r("選手名").ToString() = "山田" AndAlso r("成績1_1").ToString() = "左安"))
+        Assert.Contains(tables, Function(t) t.Rows.Cast(Of DataRow).Any(Function(r) r.Table.Columns.Contains("選手名") AndAlso r("選手名").ToString() = "山田" AndAlso r("成績1_1").ToString() = "四球"))
     End Sub
 
 End Class

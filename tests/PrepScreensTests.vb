@@ -135,6 +135,23 @@ Public Class PrepScreensTests
     End Sub
 
     <Fact>
+    Public Sub QuickClickLeavingGameCountKeepsNoMouseCaptureSoOneF9ClickRegisters()
+        Using f As New SoftBallScore.SBE001()
+            f.Show()
+            FillTournament(f, "春季大会")
+            Dim txt07 As FxTextBox = Find(Of FxTextBox)(f, "txt07")
+            Find(Of FxTextBox)(f, "txt03").Focus()
+            ' A quick click into 大会期間: its release waits in the queue while the press leaves 規定試合数,
+            ' whose LostFocus calculation pumps messages.
+            txt07.BeginInvoke(Sub() TestDatabase.CallFriend(txt07, "WndProc", Message.Create(txt07.Handle, &H202, IntPtr.Zero, IntPtr.Zero)))
+            TestDatabase.CallFriend(txt07, "WndProc", Message.Create(txt07.Handle, &H201, New IntPtr(1), IntPtr.Zero))
+            Assert.False(txt07.Capture)
+            Click(f, "btnAdd")
+        End Using
+        Assert.Equal({"Q0001", "I0001"}, ShownIds())
+    End Sub
+
+    <Fact>
     Public Sub VenuesAreAddedListedUpdatedAndDeleted()
         Using f As New SoftBallScore.SBE002()
             f.Show()

@@ -127,6 +127,13 @@ Namespace NC.Fx.Windows.Forms
             MyBase.OnKeyPress(e)
         End Sub
 
+        Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
+            MyBase.OnMouseDown(e)
+            ' The button was released while the press moved the focus (a LostFocus handler that pumps messages):
+            ' WinForms then takes no capture; Mono keeps it and the next click elsewhere would come to this box.
+            If Control.MouseButtons = MouseButtons.None Then Me.Capture = False
+        End Sub
+
         Private ReadOnly _leave As New LeaveCheck
 
         Protected Overrides Sub OnEnter(e As System.EventArgs)

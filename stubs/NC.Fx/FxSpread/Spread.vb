@@ -141,6 +141,8 @@ Namespace NC.Fx.Windows.Forms.FxSpread
             g.BackgroundColor = SystemColors.Window
             g.ShowCellToolTips = True
             g.SelectionMode = DataGridViewSelectionMode.CellSelect
+            ' a combo cell's editor asks the grid for a BindingContext; one made then re-binds the grid and ends that edit
+            g.BindingContext = New BindingContext
             Return g
         End Function
 
@@ -736,7 +738,8 @@ Namespace NC.Fx.Windows.Forms.FxSpread
         ''' </summary>
         Friend Function ExportTable(rule As GridRule) As DataTable
             EnsureLayout()
-            If _grid.IsCurrentCellInEditMode Then _grid.EndEdit()
+            ' an open edit (a combo list a click handler reads the records under) is committed and stays open
+            If _grid.IsCurrentCellInEditMode Then _grid.CommitEdit(DataGridViewDataErrorContexts.Commit)
             Dim schema As DataTable = If(_schema, New DataTable)
             Dim dt As New DataTable(schema.TableName)
             Dim mapped As New List(Of String)(rule.Columns)

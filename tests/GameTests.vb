@@ -76,6 +76,28 @@ Public Class GameTests
     End Sub
 
     <Fact>
+    Public Sub GameRegisteredThenUpdatedAndDeletedInOneScreen()
+        Using form = OpenGame(5)
+            ' Add mode: the game number is fixed.
+            Assert.False(Find(Of FxTextBox)(form, "txt02").Enabled)
+            EnterScores(form, {"1"}, {"2"})
+            Find(Of FxButton)(form, "btnAdd").PerformClick()
+
+            ' The same screen looks the game up again (update mode), updates it, then deletes it.
+            Find(Of FxTextBox)(form, "txt01").Value = "5"
+            If form.Bodys(0).Verify() Then form.Bodys.MoveNext()
+            TypeInto(Find(Of NC.Fx.Windows.Forms.FxSpread.FxSpread)(form, "spd02"), 2, 2, "4")
+            Find(Of FxButton)(form, "btnModify").PerformClick()
+            Assert.Equal(4L, Convert.ToInt64(_db.Scalar("SELECT 先合計 FROM 試合情報 WHERE 試合番号 = 5")))
+
+            Find(Of FxTextBox)(form, "txt01").Value = "5"
+            If form.Bodys(0).Verify() Then form.Bodys.MoveNext()
+            Find(Of FxButton)(form, "btnDelete").PerformClick()
+        End Using
+        Assert.Equal(0L, Convert.ToInt64(_db.Scalar("SELECT COUNT(*) FROM 試合情報 WHERE 試合番号 = 5")))
+    End Sub
+
+    <Fact>
     Public Sub TiedGameHasNoWinner()
         Using form = OpenGame(2)
             EnterScores(form, {"2", "0"}, {"1", "1"})

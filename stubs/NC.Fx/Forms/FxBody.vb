@@ -73,7 +73,14 @@ Namespace NC.Fx.Windows.Forms
             Set(value As Boolean)
                 _enabled = value
                 For Each bc In _controls
-                    If bc.Target IsNot Nothing Then bc.Target.Enabled = value
+                    If bc.Target Is Nothing Then Continue For
+                    bc.Target.Enabled = value
+                    ' A body entered anew starts with its controls enabled; the form's BodyMoved then turns off what its mode does not use.
+                    If value Then
+                        For Each c As Control In bc.Target.Controls
+                            c.Enabled = True
+                        Next
+                    End If
                 Next
             End Set
         End Property

@@ -40,11 +40,16 @@ Public Class GameTests
     Private Shared Function OpenGame(gameNo As Integer) As SoftBallScore.SBE006
         Dim form As New SoftBallScore.SBE006()
         form.Show()
+        LookUp(form, gameNo)
+        Return form
+    End Function
+
+    ''' <summary>Game gameNo typed into the header's 試合番号 of an open SBE006.</summary>
+    Private Shared Sub LookUp(form As SoftBallScore.SBE006, gameNo As Integer)
         Find(Of FxTextBox)(form, "txt01").Value = gameNo.ToString()
         ' Enter on 試合番号 (the header's VerifyTrigger): the header is checked, then the body opens.
         If form.Bodys(0).Verify() Then form.Bodys.MoveNext()
-        Return form
-    End Function
+    End Sub
 
     ''' <summary>Types the teams (先攻 1, 後攻 2) and the innings, e.g. {"1","0","2"} and {"0","1","X"}.</summary>
     Private Shared Sub EnterScores(form As SoftBallScore.SBE006, senko As String(), koko As String())
@@ -84,14 +89,12 @@ Public Class GameTests
             Find(Of FxButton)(form, "btnAdd").PerformClick()
 
             ' The same screen looks the game up again (update mode), updates it, then deletes it.
-            Find(Of FxTextBox)(form, "txt01").Value = "5"
-            If form.Bodys(0).Verify() Then form.Bodys.MoveNext()
+            LookUp(form, 5)
             TypeInto(Find(Of NC.Fx.Windows.Forms.FxSpread.FxSpread)(form, "spd02"), 2, 2, "4")
             Find(Of FxButton)(form, "btnModify").PerformClick()
             Assert.Equal(4L, Convert.ToInt64(_db.Scalar("SELECT 先合計 FROM 試合情報 WHERE 試合番号 = 5")))
 
-            Find(Of FxTextBox)(form, "txt01").Value = "5"
-            If form.Bodys(0).Verify() Then form.Bodys.MoveNext()
+            LookUp(form, 5)
             Find(Of FxButton)(form, "btnDelete").PerformClick()
         End Using
         Assert.Equal(0L, Convert.ToInt64(_db.Scalar("SELECT COUNT(*) FROM 試合情報 WHERE 試合番号 = 5")))

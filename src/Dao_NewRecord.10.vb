@@ -167,6 +167,8 @@ Partial Public Class Dao_NewRecord
             .AppendLine(" 試合情報.試合日,   ")
             .AppendLine(" 試合情報.終了時間,   ")
             .AppendLine(" 選手成績.チーム番号")
+            ' HAVING drops team-games with no 打数, whose rate is undefined.
+            .AppendLine(" HAVING (((Sum(選手成績.打数))>0))")
             ' The sort is ascending, so the lowest rate is picked, and ties go to the earliest
             ' game.
             .AppendLine(" ORDER BY Sum([選手成績].[安打])/Sum([選手成績].[打数]),   ")

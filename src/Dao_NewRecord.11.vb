@@ -274,7 +274,7 @@ Partial Public Class Dao_NewRecord
             .AppendLine("SELECT DISTINCTROW TOP 1")
             .AppendLine(" Cint(0) AS 記録,")
             ' Batting rate is 安打 / 打数 over one game; 12 hits in 30 at-bats gives 0.4.
-            .AppendLine(" Cdbl(Sum([選手成績].[安打])/Sum([選手成績].[打数])) AS 記録率,   ")
+            .AppendLine(" Cdbl(IIf(Sum([選手成績].[打数])=0,0,Sum([選手成績].[安打])/Sum([選手成績].[打数]))) AS 記録率,   ")
             .AppendLine(" チーム.チーム名 AS チーム名１,   ")
             .AppendLine(" チーム_1.チーム名 AS チーム名２,   ")
             .AppendLine(" 試合情報.先合計,   ")
@@ -296,7 +296,7 @@ Partial Public Class Dao_NewRecord
             .AppendLine(" 試合情報.終了時間")
             ' DESC puts the highest rate first; the ORDER BY repeats the expression for the same
             ' reason as the fielding query.
-            .AppendLine(" ORDER BY Sum([選手成績].[安打])/Sum([選手成績].[打数]) DESC ,   ")
+            .AppendLine(" ORDER BY IIf(Sum([選手成績].[打数])=0,0,Sum([選手成績].[安打])/Sum([選手成績].[打数])) DESC ,   ")
             .AppendLine(" 試合情報.試合日,   ")
             .AppendLine(" 試合情報.終了時間")
         End With
@@ -352,7 +352,7 @@ Partial Public Class Dao_NewRecord
         With sql
             .AppendLine("SELECT DISTINCTROW TOP 1")
             .AppendLine(" Cint(0) AS 記録,")
-            .AppendLine(" Cdbl(Sum([選手成績].[安打])/Sum([選手成績].[打数])) AS 記録率,   ")
+            .AppendLine(" Cdbl(IIf(Sum([選手成績].[打数])=0,0,Sum([選手成績].[安打])/Sum([選手成績].[打数]))) AS 記録率,   ")
             .AppendLine(" チーム.チーム名 AS チーム名１,   ")
             .AppendLine(" チーム_1.チーム名 AS チーム名２,   ")
             .AppendLine(" 試合情報.先合計,   ")
@@ -373,7 +373,7 @@ Partial Public Class Dao_NewRecord
             .AppendLine(" 試合情報.試合日,   ")
             .AppendLine(" 試合情報.終了時間")
             ' Ascending order, otherwise identical to the item 429 query.
-            .AppendLine(" ORDER BY Sum([選手成績].[安打])/Sum([選手成績].[打数]),   ")
+            .AppendLine(" ORDER BY IIf(Sum([選手成績].[打数])=0,0,Sum([選手成績].[安打])/Sum([選手成績].[打数])),   ")
             .AppendLine(" 試合情報.試合日,   ")
             .AppendLine(" 試合情報.終了時間")
         End With

@@ -70,7 +70,7 @@ Partial Public Class Dao_NewRecord
             .AppendLine("             FROM  (選手成績 LEFT JOIN 試合情報 ON 選手成績.試合番号 = 試合情報.試合番号) LEFT JOIN 選手 ON 選手成績.背番号 = 選手.背番号 AND 選手成績.チーム番号 = 選手.チーム番号")
             .AppendLine("             WHERE 選手成績.区分 = 2")
             .AppendLine("             AND   ((LEN(TRIM(試合情報.先７)) <> 0 ) AND 選手成績.補殺 >=6)")
-            .AppendLine("             AND 選手成績.補殺 >=7 OR ( LEN(TRIM(試合情報.先７)) <> 0 AND 試合情報.先合計 < 試合情報.後合計  )")
+            .AppendLine("             AND (選手成績.補殺 >=7 OR ( LEN(TRIM(試合情報.先７)) <> 0 AND 試合情報.先合計 < 試合情報.後合計  ))")
             .AppendLine("             AND   試合情報.試合時間 IS NOT NULL")
             .AppendLine("             AND   FORMAT(試合情報.試合時間, 'hh:mm') <> '00:00'")
             .AppendLine("             GROUP BY")

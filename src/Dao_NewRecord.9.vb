@@ -247,9 +247,8 @@ Partial Public Class Dao_NewRecord
             .AppendLine(" Cint(3) AS 区分")
             .AppendLine("  FROM ((選手成績 LEFT JOIN 試合情報 ON 選手成績.試合番号 = 試合情報.試合番号) LEFT JOIN チーム ON 試合情報.先攻チーム番号 = チーム.チーム番号) LEFT JOIN チーム AS チーム_1 ON 試合情報.後攻チーム番号 = チーム_1.チーム番号")
             .AppendLine(" WHERE (((選手成績.区分)=2) ")
-            ' Len of Null is Null, so a game whose 先８ is Null is excluded and only a zero-length
-            ' 先８ passes.
-            .AppendLine("   AND (LEN((試合情報.先８)) =0))")
+            ' A game whose 先８ is Null or zero-length passes.
+            .AppendLine("   AND ((試合情報.先８ Is Null) OR (LEN((試合情報.先８)) =0)))")
             .AppendLine(" GROUP BY")
             .AppendLine(" IIf([選手成績].[チーム番号]=[試合情報].[先攻チーム番号],[チーム].[チーム名],[チーム_1].[チーム名]),   ")
             .AppendLine(" IIf([選手成績].[チーム番号]=[試合情報].[先攻チーム番号],[チーム_1].[チーム名],[チーム].[チーム名]),   ")

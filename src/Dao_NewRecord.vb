@@ -157,7 +157,7 @@ Partial Public Class Dao_NewRecord
 			.AppendLine("AND   IIf(LEN(TRIM(先１４)) <> 0 , 14 , IIf(LEN(TRIM(先１３)) <> 0 , 13, IIf(LEN(TRIM(先１２)) <> 0 , 12, IIf(LEN(TRIM(先１１)) <> 0 , 11, IIf(LEN(TRIM(先１０)) <> 0 , 10, IIf(LEN(TRIM(先９)) <> 0 , 9, IIf(LEN(TRIM(先８)) <> 0 , 8, IIf(LEN(TRIM(先７)) <> 0 , 7, IIf(LEN(TRIM(先６)) <> 0 , 6, 5))))))))) =")
             .AppendLine("      (SELECT Max(Cint(IIf(LEN(TRIM(先１４)) <> 0 , 14 , IIf(LEN(TRIM(先１３)) <> 0 , 13, IIf(LEN(TRIM(先１２)) <> 0 , 12, IIf(LEN(TRIM(先１１)) <> 0 , 11, IIf(LEN(TRIM(先１０)) <> 0 , 10, IIf(LEN(TRIM(先９)) <> 0 , 9, IIf(LEN(TRIM(先８)) <> 0 , 8, IIf(LEN(TRIM(先７)) <> 0 , 7, IIf(LEN(TRIM(先６)) <> 0 , 6, 5)))))))))))")
 			.AppendLine("      FROM 試合情報")
-            .AppendLine("      WHERE 試合情報.試合時間 IS NOT NULL AND FORMAT(試合情報.試合時間, 'hh:mm') <> '00:00' AND TRIM(LEN(試合情報.先８)) <> 0)")
+            .AppendLine("      WHERE 試合情報.試合時間 IS NOT NULL AND FORMAT(試合情報.試合時間, 'hh:mm') <> '00:00' AND LEN(TRIM(試合情報.先８)) <> 0)")
 			.AppendLine("ORDER BY 試合情報.試合日 DESC, 試合情報.終了時間 DESC")
 		End With
 

@@ -39,8 +39,8 @@ Partial Public Class Dao_REALTIME
             .AppendLine("LEFT OUTER JOIN ")
             .AppendLine("    ( ")
             .AppendLine("    SELECT ")
-            ' The inning and batting-order maxima are taken separately, so a row comes back only
-            ' when the highest 打順 recorded also occurs in the highest イニング.
+            ' Both maxima are taken only over rows in the highest イニング, so the pair always
+            ' matches a recorded row.
             .AppendLine("         MAX(A.イニング) AS イニング ")
             .AppendLine("        ,MAX(A.打順)   AS 打順 ")
             .AppendLine("    FROM ")
@@ -48,6 +48,7 @@ Partial Public Class Dao_REALTIME
             .AppendLine("    WHERE ")
             .AppendLine("            A.試合番号   = :試合番号 ")
             .AppendLine("        AND A.チーム番号 = :チーム番号 ")
+            .AppendLine("        AND A.イニング = (SELECT MAX(X.イニング) FROM リアルタイム結果 X WHERE X.試合番号 = :試合番号 AND X.チーム番号 = :チーム番号) ")
             .AppendLine("    GROUP BY ")
             .AppendLine("        A.試合番号,A.チーム番号 ")
             .AppendLine("    ) AA ")

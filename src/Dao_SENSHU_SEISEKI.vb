@@ -695,7 +695,7 @@ Public Class Dao_SENSHU_SEISEKI
         Try
             Return Me.DoInsert(sql.ToString(), paramList)
         Catch ex As Exception
-            '全てのエラーをトラップ
+            Throw
         End Try
 
     End Function

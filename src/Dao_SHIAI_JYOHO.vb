@@ -311,8 +311,8 @@ Public Class Dao_SHIAI_JYOHO
 
             ' 先にデータを引いておく
             .AppendLine("LEFT JOIN")
-            ' Each lookup has no GROUP BY, so it always yields exactly one row. That row holds the
-            ' MAX of each column, taken separately, over the rows with the given 区分.
+            ' Each lookup is grouped by name, so it yields one row per official with the given
+            ' 区分. That row holds the MAX of the kana recorded for that name.
             .AppendLine("    (SELECT")
             .AppendLine("         MAX(審判・記録員名) AS 審判・記録員名A")
             .AppendLine("     ,   MAX(仮名) AS 仮名A")
@@ -320,6 +320,8 @@ Public Class Dao_SHIAI_JYOHO
             .AppendLine("         審判記録員")
             .AppendLine("     WHERE")
             .AppendLine("         区分 = 1")
+            .AppendLine("     GROUP BY")
+            .AppendLine("         審判・記録員名")
             .AppendLine("    )球審")
             .AppendLine("ON  試合情報.球審 = 球審.審判・記録員名A)")
             .AppendLine("LEFT JOIN")
@@ -330,6 +332,8 @@ Public Class Dao_SHIAI_JYOHO
             .AppendLine("         審判記録員")
             .AppendLine("     WHERE")
             .AppendLine("         区分 = 1")
+            .AppendLine("     GROUP BY")
+            .AppendLine("         審判・記録員名")
             .AppendLine("    )一塁")
             .AppendLine("ON  試合情報.一塁 = 一塁.審判・記録員名A)")
             .AppendLine("LEFT JOIN")
@@ -340,6 +344,8 @@ Public Class Dao_SHIAI_JYOHO
             .AppendLine("         審判記録員")
             .AppendLine("     WHERE")
             .AppendLine("         区分 = 1")
+            .AppendLine("     GROUP BY")
+            .AppendLine("         審判・記録員名")
             .AppendLine("    )二塁")
             .AppendLine("ON  試合情報.二塁 = 二塁.審判・記録員名A)")
             .AppendLine("LEFT JOIN")
@@ -350,6 +356,8 @@ Public Class Dao_SHIAI_JYOHO
             .AppendLine("         審判記録員")
             .AppendLine("     WHERE")
             .AppendLine("         区分 = 1")
+            .AppendLine("     GROUP BY")
+            .AppendLine("         審判・記録員名")
             .AppendLine("    )三塁")
             .AppendLine("ON  試合情報.三塁 = 三塁.審判・記録員名A)")
             .AppendLine("LEFT JOIN")
@@ -360,6 +368,8 @@ Public Class Dao_SHIAI_JYOHO
             .AppendLine("         審判記録員")
             .AppendLine("     WHERE")
             .AppendLine("         区分 = 2")
+            .AppendLine("     GROUP BY")
+            .AppendLine("         審判・記録員名")
             .AppendLine("    )記録")
             .AppendLine("ON  試合情報.記録 = 記録.審判・記録員名A)")
             .AppendLine("LEFT JOIN")
@@ -370,6 +380,8 @@ Public Class Dao_SHIAI_JYOHO
             .AppendLine("         審判記録員")
             .AppendLine("     WHERE")
             .AppendLine("         区分 = 3")
+            .AppendLine("     GROUP BY")
+            .AppendLine("         審判・記録員名")
             .AppendLine("    )天候")
             .AppendLine("ON  試合情報.天候 = 天候.審判・記録員名A)")
             .AppendLine("LEFT JOIN")
@@ -380,6 +392,8 @@ Public Class Dao_SHIAI_JYOHO
             .AppendLine("         審判記録員")
             .AppendLine("     WHERE")
             .AppendLine("         区分 = 1")
+            .AppendLine("     GROUP BY")
+            .AppendLine("         審判・記録員名")
             .AppendLine("    )副審１")
             .AppendLine("ON  試合情報.副審１ = 副審１.審判・記録員名A)")
             .AppendLine("LEFT JOIN")
@@ -390,6 +404,8 @@ Public Class Dao_SHIAI_JYOHO
             .AppendLine("         審判記録員")
             .AppendLine("     WHERE")
             .AppendLine("         区分 = 1")
+            .AppendLine("     GROUP BY")
+            .AppendLine("         審判・記録員名")
             .AppendLine("    )副審２")
             .AppendLine("ON  試合情報.副審２ = 副審２.審判・記録員名A")
 
@@ -1091,7 +1107,7 @@ Public Class Dao_SHIAI_JYOHO
             .Add("記録", DbType.String, NullHenkan(gameInfoDr("記録").ToString))
             .Add("コールド", DbType.String, NullHenkan(gameInfoDr("コールド").ToString))
             .Add("試合タイブレーカー", DbType.Int16, NullHenkan(gameInfoDr("試合タイブレーカー").ToString))
-            .Add("後合計表示", DbType.Int16, NullHenkan(gameInfoDr("先合計").ToString))
+            .Add("後合計表示", DbType.Int16, NullHenkan(gameInfoDr("後合計").ToString))
 
             .Add("先１", DbType.String, NullHenkan(gameInfoDr("先１").ToString))
             .Add("後１", DbType.String, NullHenkan(gameInfoDr("後１").ToString))

@@ -318,9 +318,8 @@ Partial Public Class Dao_TDAJYUNHYO
         ' transaction of its own, so an exception on one row stops the loop after the earlier rows
         ' have already been sent.
         For i As Integer = 0 To dt.Rows.Count - 1
-            ' The result of each per-row call is not kept, and intRet is returned without being
-            ' assigned from it.
-            Me.UpdateOneplayer(dt.Rows(i))
+            ' The result of each per-row call is added to intRet, which is returned as the total.
+            intRet += Me.UpdateOneplayer(dt.Rows(i))
         Next
 
         Return intRet

@@ -322,9 +322,11 @@ Partial Public Class Dao_TDAJYUNHYO
         ' Each row is written by its own UPDATE, in table order, and an empty table sends no
         ' statement. If one row throws, the rows before it have already been handed to DoUpdate
         ' and the rows after it are not tried.
+        Dim intCnt As Integer = 0
         For intIdx As Integer = 0 To dt.Rows.Count - 1
-            UpdateSubOneplayer(dt.Rows(intIdx))
+            intCnt += UpdateSubOneplayer(dt.Rows(intIdx))
         Next
+        Return intCnt
     End Function
 
     '*******************************************************

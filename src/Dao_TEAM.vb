@@ -342,8 +342,9 @@ Public Class Dao_TEAM
         ' The reset has to run before the per-team updates, or it would wipe the ranks just
         ' written.
         DoUpdate(sqlall.ToString, OptimisticLockType.None)
-        DoUpdate(sqlp.ToString, dt, OptimisticLockType.None)
+        reV = DoUpdate(sqlp.ToString, dt, OptimisticLockType.None)
 
+        Return reV
     End Function
 
     Friend Function FillAll_ALL() As DataTable

@@ -146,6 +146,7 @@ Public Class Dao_TSUSAN_SEISEKI
         End If
 
         If taikaiNM.Count > 0 Then
+            Dim inStart As Integer = sqlPram.Length
             sqlPram.AppendLine("AND 大会名 IN(")
             For i As Integer = 0 To taikaiNM.Count - 1
                 ' Empty names are skipped, but placeholder numbering uses the list index, so
@@ -157,13 +158,18 @@ Public Class Dao_TSUSAN_SEISEKI
                     kugiri = ", "
                 End If
             Next
-            sqlPram.AppendLine("    )")
+            If kugiri = String.Empty Then
+                sqlPram.Length = inStart
+            Else
+                sqlPram.AppendLine("    )")
+            End If
         End If
 
         ' The tournament loop leaves kugiri as ", ". Without this reset, a comma would come
         ' before the first team.
         kugiri = String.Empty
         If teamNo.Count > 0 Then
+            Dim inStart As Integer = sqlPram.Length
             sqlPram.AppendLine("AND チーム名 IN(")
             For i As Integer = 0 To teamNo.Count - 1
                 If Not String.IsNullOrEmpty(teamNo(i).ToString) Then
@@ -172,7 +178,11 @@ Public Class Dao_TSUSAN_SEISEKI
                     kugiri = ", "
                 End If
             Next
-            sqlPram.AppendLine("    )")
+            If kugiri = String.Empty Then
+                sqlPram.Length = inStart
+            Else
+                sqlPram.AppendLine("    )")
+            End If
         End If
 
         params.Add("区分", DbType.Int16, kbn)

@@ -1717,9 +1717,9 @@ Public Class Dao_report
                 .AppendLine("AND 試合日 >=#" & ToSqlDate(staDate) & "#")
                 .AppendLine("AND 試合日 <=#" & ToSqlDate(endDate) & "#")
             End If
-            ' Empty entries are skipped. If the list is non-empty but every entry is empty, the
-            ' text reads IN( ) and the statement does not parse.
+            ' Empty entries are skipped. If every entry is empty, the IN clause is left out.
             If taikaiNM.Count > 0 Then
+                Dim inStart As Integer = .Length
                 .AppendLine("AND 大会名 IN(")
 
                 For i As Integer = 0 To taikaiNM.Count - 1
@@ -1729,7 +1729,11 @@ Public Class Dao_report
                     End If
                 Next
 
-                .AppendLine("    )")
+                If sWork = String.Empty Then
+                    .Length = inStart
+                Else
+                    .AppendLine("    )")
+                End If
             End If
 
             ' sWork is reset here so the team list does not start with the comma left over from
@@ -1738,6 +1742,7 @@ Public Class Dao_report
             ' Despite its name, teamNo holds team names here; they are matched against チーム名 as
             ' quoted text.
             If teamNo.Count > 0 Then
+                Dim inStart As Integer = .Length
                 .AppendLine("AND チーム名 IN(")
                 For i As Integer = 0 To teamNo.Count - 1
                     If Not String.IsNullOrEmpty(teamNo(i).ToString) Then
@@ -1745,7 +1750,11 @@ Public Class Dao_report
                         sWork = ", "
                     End If
                 Next
-                .AppendLine("    )")
+                If sWork = String.Empty Then
+                    .Length = inStart
+                Else
+                    .AppendLine("    )")
+                End If
             End If
 
         End With
@@ -1821,6 +1830,7 @@ Public Class Dao_report
                 .AppendLine("AND 試合日 <=#" & ToSqlDate(endDate) & "#")
             End If
             If taikaiNM.Count > 0 Then
+                Dim inStart As Integer = .Length
                 .AppendLine("AND 大会名 IN(")
 
                 For i As Integer = 0 To taikaiNM.Count - 1
@@ -1830,13 +1840,18 @@ Public Class Dao_report
                     End If
                 Next
 
-                .AppendLine("    )")
+                If sWork = String.Empty Then
+                    .Length = inStart
+                Else
+                    .AppendLine("    )")
+                End If
             End If
 
             ' Reset so the team-name list does not inherit the comma from the tournament list.
             sWork = String.Empty
             If teamNo.Count > 0 Then
                 ' teamNo holds team names here, compared with チーム名.
+                Dim inStart As Integer = .Length
                 .AppendLine("AND チーム名 IN(")
                 For i As Integer = 0 To teamNo.Count - 1
                     If Not String.IsNullOrEmpty(teamNo(i).ToString) Then
@@ -1844,7 +1859,11 @@ Public Class Dao_report
                         sWork = ", "
                     End If
                 Next
-                .AppendLine("    )")
+                If sWork = String.Empty Then
+                    .Length = inStart
+                Else
+                    .AppendLine("    )")
+                End If
             End If
 
         End With

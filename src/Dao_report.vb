@@ -940,7 +940,7 @@ Public Class Dao_report
             .AppendLine(" ,CINT(SUM(失策)) AS 失策計 ")
             .AppendLine(" ,IIF(SUM(打数)+SUM(四球)+SUM(死球)+SUM(犠牲打フライ) = 0,0.0,CDBL((SUM(安打)+SUM(四球)+SUM(死球))/(SUM(打数)+SUM(四球)+SUM(死球)+SUM(犠牲打フライ)))) AS 出塁率 ")
             .AppendLine(" ,IIF(SUM(補殺)+SUM(刺殺)+SUM(失策)=0,0.0,CDBL((SUM(補殺)+SUM(刺殺))/(SUM(補殺)+SUM(刺殺)+SUM(失策)))) AS 守備率 ")
-            .AppendLine(" ,SUM(試合番号) AS 試合数計 ")
+            .AppendLine(" ,SUM(出場試合) AS 試合数計 ")
             .AppendLine(" FROM ")
             .AppendLine(" 選手成績 ")
             .AppendLine(" LEFT JOIN ")

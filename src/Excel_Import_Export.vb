@@ -71,8 +71,8 @@ Public Class Excel_Import_Export
     '//////////　エクスポート/インポート正常終了true　//////////////////////////////////////
     Private _Result As Boolean
     ''' <summary>
-    ''' This is True after a commit and also when the user cancels a confirmation. It is False on
-    ''' any failure.
+    ''' This is True after a commit or a finished export, and also when the user cancels a
+    ''' confirmation. It is False on any failure.
     ''' </summary>
     Public Property Result() As Boolean
         Get
@@ -284,6 +284,7 @@ Public Class Excel_Import_Export
         Application.DoEvents()
 
         '終了メッセージ設定
+        Result = True
         MessageProvider("I1003").Show()
         Me.Close()
 
@@ -335,6 +336,7 @@ Public Class Excel_Import_Export
                 ' A non-empty messageSubText means ExcelImportEX reported a problem. The import
                 ' stops here, before the transaction begins.
                 If Not String.IsNullOrEmpty(messageSubText) Then
+                    lbl02.Visible = False
                     MessageProvider("E9037", {messageSubText}).Show()
                     Result = False
                     Exit Sub
@@ -346,6 +348,7 @@ Public Class Excel_Import_Export
 
                 '入力チェック
                 If Not chkImportdt(Exceldt, TableNM) Then
+                    lbl02.Visible = False
                     MessageProvider("E9036").Show()
                     Result = False
                     Exit Sub
@@ -367,6 +370,7 @@ Public Class Excel_Import_Export
                                     If Not Exceldt.Rows(i)("区分").ToString = "1" Then
                                         If Not Exceldt.Rows(i)("区分").ToString = "2" Then
                                             If Not Exceldt.Rows(i)("区分").ToString = "3" Then
+                                                lbl02.Visible = False
                                                 Call MessageProvider("E9101", {"区分に1,2,3以外の文字が入力されているデータは読み込めません"}).Show()
                                                 Call MessageProvider("E9036").Show()
                                                 Transaction.Rollback()
@@ -379,6 +383,7 @@ Public Class Excel_Import_Export
                                 ' The rule is length above 20 is rejected, so exactly 20
                                 ' characters is accepted.
                                 If Exceldt.Rows(i)("審判・記録員名").ToString.Length > 20 Then
+                                    lbl02.Visible = False
                                     Call MessageProvider("E9101", {"審判・記録員名に２０桁以上の文字が入力されているデータは読み込めません"}).Show()
                                     Call MessageProvider("E9036").Show()
                                     Transaction.Rollback()
@@ -386,6 +391,7 @@ Public Class Excel_Import_Export
                                     Exit Sub
                                 End If
                                 If Exceldt.Rows(i)("仮名").ToString.Length > 20 Then
+                                    lbl02.Visible = False
                                     Call MessageProvider("E9101", {"仮名に２０桁以上の文字が入力されているデータは読み込めません"}).Show()
                                     Call MessageProvider("E9036").Show()
                                     Transaction.Rollback()
@@ -393,6 +399,7 @@ Public Class Excel_Import_Export
                                     Exit Sub
                                 End If
                                 If Exceldt.Rows(i)("審判記録員英語表記").ToString.Length > 20 Then
+                                    lbl02.Visible = False
                                     Call MessageProvider("E9101", {"審判記録員英語表記に２０桁以上の文字が入力されているデータは読み込めません"}).Show()
                                     Call MessageProvider("E9036").Show()
                                     Transaction.Rollback()
@@ -423,6 +430,7 @@ Public Class Excel_Import_Export
                             '入力文字数チェック
                             For i As Integer = 0 To Exceldt.Rows.Count - 1
                                 If Exceldt.Rows(i)("チーム名").ToString.Length > 30 Then
+                                    lbl02.Visible = False
                                     Call MessageProvider("E9101", {"チーム名に３０桁以上の文字が入力されているデータは読み込めません"}).Show()
                                     Call MessageProvider("E9036").Show()
                                     Transaction.Rollback()
@@ -430,6 +438,7 @@ Public Class Excel_Import_Export
                                     Exit Sub
                                 End If
                                 If Exceldt.Rows(i)("都道府県").ToString.Length > 16 Then
+                                    lbl02.Visible = False
                                     Call MessageProvider("E9101", {"都道府県に１６桁以上の文字が入力されているデータは読み込めません"}).Show()
                                     Call MessageProvider("E9036").Show()
                                     Transaction.Rollback()
@@ -437,6 +446,7 @@ Public Class Excel_Import_Export
                                     Exit Sub
                                 End If
                                 If Exceldt.Rows(i)("チーム名英語表記").ToString.Length > 30 Then
+                                    lbl02.Visible = False
                                     Call MessageProvider("E9101", {"チーム名英語表記に３０桁以上の文字が入力されているデータは読み込めません"}).Show()
                                     Call MessageProvider("E9036").Show()
                                     Transaction.Rollback()
@@ -449,6 +459,7 @@ Public Class Excel_Import_Export
                                 ' チーム番号 must be numeric, but only on rows that have a チーム名.
                                 If Exceldt.Rows(i)("チーム名").ToString.Length <> 0 Then
                                     If Not NCCommonLib.NCCommon.IsNumeric(Exceldt.Rows(i)("チーム番号").ToString) Then
+                                        lbl02.Visible = False
                                         Call MessageProvider("E9101", {"チーム番号に数値以外の文字が入力されているデータは読み込めません"}).Show()
                                         Call MessageProvider("E9036").Show()
                                         Transaction.Rollback()
@@ -478,6 +489,7 @@ Public Class Excel_Import_Export
                             '入力文字数チェック
                             For i As Integer = 0 To Exceldt.Rows.Count - 1
                                 If Exceldt.Rows(i)("都道府県").ToString.Length > 16 Then
+                                    lbl02.Visible = False
                                     Call MessageProvider("E9101", {"都道府県に１６桁以上の文字が入力されているデータは読み込めません"}).Show()
                                     Call MessageProvider("E9036").Show()
                                     Transaction.Rollback()

@@ -218,6 +218,7 @@ Public Class Excel_Import_Export_KAIJO
 
         lbl02.Visible = False
         Application.DoEvents()
+        Result = True
         Call Me.MessageProvider("I1003").Show()
         Me.Close()
 
@@ -258,6 +259,7 @@ Public Class Excel_Import_Export_KAIJO
                 ' A non-empty message from the import means the sheet could not be read, and the
                 ' import stops before any check or database work.
                 If String.IsNullOrEmpty(msg) = False Then
+                    lbl02.Visible = False
                     Call Me.MessageProvider("E9037", New String() {msg}).Show()
                     Result = False
                     Exit Sub

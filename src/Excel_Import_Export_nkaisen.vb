@@ -165,6 +165,7 @@ Public Class Excel_Import_Export_nkaisen
 
         lbl02.Visible = False
         Windows.Forms.Application.DoEvents()
+        Result = True
         Me.MessageProvider("I1003").Show()
 
         Me.Close()
@@ -204,6 +205,7 @@ Public Class Excel_Import_Export_nkaisen
                 ' ExcelImportEX reports failure by filling ErrorMsg, and it reads from the path
                 ' rather than from objWb.
                 If Not String.IsNullOrEmpty(ErrorMsg) Then
+                    lbl02.Visible = False
                     Me.MessageProvider("E9037", ErrorMsg).Show()
                     Result = False
                     Exit Sub
@@ -263,6 +265,7 @@ Public Class Excel_Import_Export_nkaisen
                     ' This counts characters, so ten full-width or ten half-width characters are
                     ' both allowed.
                     If ImportdtTemp.Rows(i)("ｎ回戦").ToString.Length > 10 Then       '全角半角10文字まで
+                        lbl02.Visible = False
                         Me.MessageProvider("E9101", "ｎ回戦に１０桁以上の文字が入力されているデータは読込めません").Show()
                         Me.MessageProvider("E9036").Show()
                         Result = False
@@ -271,6 +274,7 @@ Public Class Excel_Import_Export_nkaisen
                     ' This counts Shift_JIS bytes, where a full-width character takes 2. Twenty
                     ' bytes allow 10 full-width or 20 half-width characters.
                     If System.Text.Encoding.GetEncoding("Shift_JIS").GetByteCount(ImportdtTemp.Rows(i)("英語表記").ToString) > 20 Then      '全角半角20文字まで
+                        lbl02.Visible = False
                         Me.MessageProvider("E9101", "英語表記に２０桁以上の文字が入力されているデータは読込めません").Show()
                         Me.MessageProvider("E9036").Show()
                         Result = False

@@ -268,6 +268,7 @@ Public Class Excel_Import_Export_player
         lbl02.Visible = False
         ' The label is hidden only after a successful export. Failures hide it in the Catch.
         System.Windows.Forms.Application.DoEvents()
+        Result = True
         MessageProvider("I1003").Show()
         Me.Close()
 

@@ -217,6 +217,7 @@ Partial Public Class Excel_Import_Export_team_player
         End If
         Me.lbl02.Visible = False
         Application.DoEvents()
+        Result = True
         Me.MessageProvider("I1003").Show()
         Me.Close()
     End Sub
@@ -258,6 +259,7 @@ Partial Public Class Excel_Import_Export_team_player
                 ' A non-empty ColumnsName returned by ExcelImportEX stops the import before any
                 ' row is checked or written.
                 If Not String.IsNullOrEmpty(ColumnsName) Then
+                    Me.lbl02.Visible = False
                     Me.MessageProvider("E9037", ColumnsName).Show()
                     Result = False
                     Exit Sub
@@ -275,6 +277,7 @@ Partial Public Class Excel_Import_Export_team_player
                     view2.RowFilter = "チーム番号 IS NULL"
                     '件数がある場合エラー
                     If view2.ToTable.Rows.Count <> 0 Then
+                        Me.lbl02.Visible = False
                         Me.MessageProvider("E9101", "チーム番号が未入力のデータは読み込めません").Show()
                         Exit Sub
                     End If
@@ -284,6 +287,7 @@ Partial Public Class Excel_Import_Export_team_player
                     view1.RowFilter = "チーム名 IS NULL"
                     '件数がある場合エラー
                     If view1.ToTable.Rows.Count <> 0 Then
+                        Me.lbl02.Visible = False
                         Me.MessageProvider("E9101", "チーム名が未入力のデータは読み込めません").Show()
                         Exit Sub
                     End If
@@ -300,6 +304,7 @@ Partial Public Class Excel_Import_Export_team_player
                     '件数がある場合エラー
                     If dt2.Rows.Count <> 0 Then
                         If dt2.Rows.Count <> importdt.Rows.Count Then
+                            Me.lbl02.Visible = False
                             Me.MessageProvider("E9101", "チーム番号が重複しているデータは読み込めません").Show()
                             Exit Sub
                         End If
@@ -312,6 +317,7 @@ Partial Public Class Excel_Import_Export_team_player
                             ' Only names longer than 30 characters are rejected; exactly 30
                             ' passes.
                             If importdt.Rows(i)("チーム名").ToString.Length > 30 Then
+                                Me.lbl02.Visible = False
                                 Me.MessageProvider("E9101", "チーム名に３０桁以上の文字が入力されているデータは読み込めません").Show()
                                 Me.MessageProvider("E9036").Show()
                                 Transaction.Rollback()
@@ -321,6 +327,7 @@ Partial Public Class Excel_Import_Export_team_player
                             ' Only prefecture text longer than 16 characters is rejected; exactly
                             ' 16 passes.
                             If importdt.Rows(i)("都道府県").ToString.Length > 16 Then
+                                Me.lbl02.Visible = False
                                 Me.MessageProvider("E9101", "都道府県に１６桁以上の文字が入力されているデータは読み込めません").Show()
                                 Me.MessageProvider("E9036").Show()
                                 Transaction.Rollback()
@@ -334,6 +341,7 @@ Partial Public Class Excel_Import_Export_team_player
                             ' a non-empty team name.
                             If importdt.Rows(i)("チーム名").ToString.Length Then
                                 If Not NCCommonLib.NCCommon.IsNumeric(importdt.Rows(i)("チーム番号").ToString) Then
+                                    Me.lbl02.Visible = False
                                     Me.MessageProvider("E9101", "チーム番号に数値以外の文字が入力されているデータは読み込めません").Show()
                                     Me.MessageProvider("E9036").Show()
                                     Transaction.Rollback()

@@ -377,7 +377,7 @@ Public Class Excel_Import_ExportService
                     ' The bound comes from the table's columns instead of the sheet's fields. The
                     ' sheet must have a field for every column that is not read-only, or dr(j)
                     ' throws.
-                    For i = 0 To iDataTable.Columns.Count - 1 + readonlyCount
+                    For i = 0 To iDataTable.Columns.Count - 1
 
                         ' 読み取り専用スキップ
                         If iDataTable.Columns(i).ReadOnly = True Then
@@ -426,7 +426,9 @@ Public Class Excel_Import_ExportService
             Loop
 
         Finally
-            dr.Close()
+            If dr IsNot Nothing Then
+                dr.Close()
+            End If
             cmd.Dispose()
             cn.Close()
         End Try

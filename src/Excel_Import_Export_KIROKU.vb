@@ -226,6 +226,7 @@ Public Class Excel_Import_Export_KIROKU
                 If System.Runtime.InteropServices.Marshal.IsComObject(app) Then System.Runtime.InteropServices.Marshal.ReleaseComObject(app)
 
                 If Not String.IsNullOrEmpty(errorMessage) Then
+                    Me.lbl02.Visible = False
                     Call Me.MessageProvider("E9037", {errorMessage}).Show()
                     Result = False
                     Exit Sub
@@ -237,6 +238,7 @@ Public Class Excel_Import_Export_KIROKU
 
                 '項目チェック
                 If Not chkImportdt(dt, TableNM) Then
+                    Me.lbl02.Visible = False
                     Call Me.MessageProvider("E9036").Show()
                     Result = False
                     Exit Sub
@@ -261,6 +263,7 @@ Public Class Excel_Import_Export_KIROKU
                     ElseIf dt.Rows(i)("区分").ToString = "3" Then
                         Continue For
                     Else
+                        Me.lbl02.Visible = False
                         Me.MessageProvider("E9101", {"区分に1,2,3以外の文字が入力されているデータは読み込めません"}).Show()
                         Call Me.MessageProvider("E9036").Show()
                         Transaction.Rollback()
@@ -268,6 +271,10 @@ Public Class Excel_Import_Export_KIROKU
                         Exit Sub
                     End If
                 Next
+
+                If Transaction IsNot Nothing Then
+                    Transaction.Rollback()
+                End If
 
                 ' Exceldt is assigned only after the column, required-field and 区分 checks all
                 ' pass.
@@ -279,6 +286,8 @@ Public Class Excel_Import_Export_KIROKU
                 Result = False
                 Transaction.Rollback()
                 '不測の事態が発生しました。
+                Me.MessageProvider("E9201", {"Excelの読込", ex.Message & " " & errorMessage}).Show()
+                Exit Sub
             End Try
         Else
             Me.lbl02.Visible = False

@@ -258,7 +258,7 @@ Partial Public Class Login
 
         'カラム「後失策」　がないときのみカラムを追加する
         Try
-            If Row_Chk.Columns.Item("先失策") Is Nothing Then
+            If Row_Chk.Columns.Item("後失策") Is Nothing Then
                 Using Modifytable As New LoginService
                     int_kou_kentei_Shissaku = Modifytable.Modify_Sokuho_Koukou_Shissaku_SU()     '後攻、後２失策、３失策
                 End Using

@@ -186,7 +186,7 @@ Public Class SBB001Service
         Using dao As New Dao_Import(tran)
             dao.Delete(tblNM, "")
             Using dao1 As New Dao_Import
-                dao1.ResetAutoNumber(tblNM, resetField)
+                dao.ResetAutoNumber(tblNM, resetField)
             End Using
 
             dao.Insert_MT02(dt)

@@ -170,7 +170,6 @@ Public Class SBB007Service
         Using dao As New Dao_SHINPAN_KIROKUIN(tran)
 
             For Each rowIMPORT As DataRow In importDt.Rows
-                For Each row As DataRow In dt.Rows
 
                     '空やから数値にする
                     If Not IsNumeric(rowIMPORT("区分コード").ToString) Then
@@ -192,6 +191,7 @@ Public Class SBB007Service
                         rowIMPORT("表示順") = "0"
                     End If
 
+                For Each row As DataRow In dt.Rows
                     'インポートしたレコードと一致するレコードがあったら
                     If rowIMPORT("区分コード").ToString = row("区分コード").ToString Then
                         ' Key is the category code plus the name. Only the first matching existing
@@ -216,11 +216,11 @@ Public Class SBB007Service
                     Case 1
                         'インポートしたレコードと一致するレコードがない場合、新規登録する
                         Try
-                            ' Errors from either Integer.Parse or the insert are caught here. A
-                            ' failing row is skipped and the loop moves on to the next import row.
+                            ' Errors from either Integer.Parse or the insert are caught here and
+                            ' thrown again, so the import does not commit without this row.
                             dao.Insert(Integer.Parse(rowIMPORT("区分コード").ToString), rowIMPORT("審判・記録員名").ToString, rowIMPORT("仮名").ToString, Integer.Parse(rowIMPORT("表示順").ToString), rowIMPORT("審判記録員英語表記").ToString)
                         Catch ex As Exception
-
+                            Throw
                         End Try
                     Case 2
                         'インポートしたレコードと一致するレコードがある場合、更新する
@@ -264,7 +264,6 @@ Public Class SBB007Service
         Using dao As New Dao_TEAM(tran)
 
             For Each rowIMPORT As DataRow In importDt.Rows
-                For Each row As DataRow In dt.Rows
 
                     '空やから数値にする
                     If Not IsNumeric(rowIMPORT("チーム番号").ToString) Then
@@ -272,6 +271,7 @@ Public Class SBB007Service
                         ' rows therefore match, or are inserted as, team 0.
                         rowIMPORT("チーム番号") = "0"
                     End If
+                For Each row As DataRow In dt.Rows
                     'インポートしたレコードと一致するレコードがあったら
                     If rowIMPORT("チーム番号").ToString = row("チーム番号").ToString Then
 
@@ -331,7 +331,6 @@ Public Class SBB007Service
         Using dao As New Dao_SENSHU(tran)
 
             For Each rowIMPORT As DataRow In importDt.Rows
-                For Each row As DataRow In dt.Rows
                     ' A trimmed blank becomes DBNull. A non-numeric value also becomes DBNull,
                     ' since DBNull.ToString gives "" and IsNumeric("") is False.
                     rowIMPORT("通算成績番号") = Trim(rowIMPORT("通算成績番号").ToString)
@@ -348,6 +347,7 @@ Public Class SBB007Service
                     End If
 
 
+                For Each row As DataRow In dt.Rows
                     'インポートしたレコードと一致するレコードがあったら
                     If rowIMPORT("チーム番号").ToString = row("チーム番号").ToString Then
                         If rowIMPORT("背番号").ToString = row("背番号").ToString Then
@@ -368,10 +368,10 @@ Public Class SBB007Service
                         'インポートしたレコードと一致するレコードがない場合、新規登録する
                         Try
                             ' A DBNull career number reaches the DAO as "" through ToString. Parse
-                            ' or insert errors skip this row only.
+                            ' or insert errors are passed on to the caller.
                             dao.Insert(Integer.Parse(rowIMPORT("チーム番号").ToString), rowIMPORT("背番号").ToString, rowIMPORT("選手名").ToString, rowIMPORT("仮名").ToString, rowIMPORT("通算成績番号").ToString, rowIMPORT("打方").ToString, rowIMPORT("FirstName").ToString, rowIMPORT("LastName").ToString)
                         Catch ex As Exception
-
+                            Throw
                         End Try
 
                     Case 2
@@ -426,7 +426,6 @@ Public Class SBB007Service
         Using dao As New Dao_SHIAI_JYOHO(tran)
 
             For Each rowIMPORT As DataRow In importDt.Rows
-                For Each row As DataRow In dt.Rows
 
                     ' A non-numeric team number or tie-breaker becomes DBNull, so the DAO gets a
                     ' null instead of text it cannot store.
@@ -439,6 +438,7 @@ Public Class SBB007Service
                     If Not IsNumeric(rowIMPORT("試合タイブレーカー").ToString) Then
                         rowIMPORT("試合タイブレーカー") = DBNull.Value
                     End If
+                For Each row As DataRow In dt.Rows
                     'インポートしたレコードと一致するレコードがあったら
                     If rowIMPORT("試合番号").ToString = row("試合番号").ToString Then
                         If syoriKbn = "1" Then

@@ -353,7 +353,8 @@ Partial Public Class SBE001
         End If
 
         ' 数値範囲チェック
-        If Integer.Parse(Me.txt03.Value) < 1 Then
+        Dim iTxt03 As Integer
+        If Not Integer.TryParse(Me.txt03.Value, iTxt03) OrElse iTxt03 < 1 Then
             Me.txt03.SetError(Me.MessageProvider("E0052", New String() {"1以上"}))
             e.Cancel = True
         End If
@@ -374,8 +375,13 @@ Partial Public Class SBE001
         End If
 
 
-        If Integer.Parse(Me.txt04.Value) < 1 Then
+        Dim iTxt04 As Integer
+        If Not Integer.TryParse(Me.txt04.Value, iTxt04) OrElse iTxt04 < 1 Then
             calc_KiteiDaseki(Me.txt03, _oldTxt03)
+            If Not Integer.TryParse(Me.txt04.Value, iTxt04) OrElse iTxt04 < 1 Then
+                txt04.SetError(Me.MessageProvider("E0052", New String() {"1以上"}))
+                e.Cancel = True
+            End If
         End If
 
         Me.txt09.Focus()
@@ -425,7 +431,8 @@ Partial Public Class SBE001
             e.Cancel = True
         End If
 
-        If Integer.Parse(Me.txt04.Value) < 1 Then
+        Dim iTxt04 As Integer
+        If Not Integer.TryParse(Me.txt04.Value, iTxt04) OrElse iTxt04 < 1 Then
             calc_KiteiDaseki(Me.txt03, _oldTxt03)
         End If
         Me.txt12.Focus()
@@ -446,7 +453,8 @@ Partial Public Class SBE001
             Me.txt11.SetError(Me.MessageProvider("E0019", New String() {"2"}))
             e.Cancel = True
         End If
-        If Integer.Parse(Me.txt11.Value) < 1 Then
+        Dim iTxt11 As Integer
+        If Not Integer.TryParse(Me.txt11.Value, iTxt11) OrElse iTxt11 < 1 Then
             Me.txt11.SetError(Me.MessageProvider("E0052", New String() {"1以上"}))
             e.Cancel = True
         End If

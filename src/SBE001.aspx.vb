@@ -30,7 +30,8 @@ Partial Public Class SBE001
         End If
 
         ' The value must be 1 or greater.
-        If Integer.Parse(txt08.Value) < 1 Then
+        Dim iVal As Integer
+        If Integer.TryParse(txt08.Value, iVal) = False OrElse iVal < 1 Then
             txt08.SetError(MessageProvider.GetMessage("E0052", "1以上"))
             e.Cancel = True
             Return
@@ -292,11 +293,13 @@ Partial Public Class SBE001
 
     Private Sub btn01_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn01.Click
 
+        Dim iGames As Integer
+
         Select Case cmb01.SelectedIndex
 
             Case 0
 
-                If String.IsNullOrEmpty(txt03.Value) = False Then
+                If Integer.TryParse(txt03.Value, iGames) Then
                     ' Index 0 uses fixed ratios: 24/10 plate appearances and 7/3 innings per game.
                     ' For 10 games that gives 24 and 23.33…, before rounding. Other indexes leave
                     ' the fields unchanged.
@@ -306,7 +309,7 @@ Partial Public Class SBE001
 
             Case 1
 
-                If String.IsNullOrEmpty(txt03.Value) = False Then
+                If Integer.TryParse(txt03.Value, iGames) Then
                     ' Index 1 differs only in the plate appearance ratio, 21/10. For 10 games that
                     ' gives 21.
                     txt04.Value = NCCommon.Marume("UKIN", "0", (((Integer.Parse(txt03.Value)) * 21) / 10.0).ToString(), 0).ToString
@@ -368,7 +371,8 @@ Partial Public Class SBE001
 
         ' The inputs are checked in order. The first empty or non-numeric one gets the error, the
         ' focus and a message, and nothing is recalculated.
-        If String.IsNullOrEmpty(txt03.Value) OrElse NCCommonLib.NCCommon.IsNumeric(txt03.Value) = False Then
+        Dim iChk As Integer
+        If String.IsNullOrEmpty(txt03.Value) OrElse Integer.TryParse(txt03.Value, iChk) = False Then
 
             txt03.SetError(MessageProvider.GetMessage("E9101"))
 
@@ -388,7 +392,7 @@ Partial Public Class SBE001
             Return
 
         End If
-        If String.IsNullOrEmpty(txt11.Value) OrElse NCCommonLib.NCCommon.IsNumeric(txt11.Value) = False Then
+        If String.IsNullOrEmpty(txt11.Value) OrElse Integer.TryParse(txt11.Value, iChk) = False Then
 
             txt11.SetError(MessageProvider.GetMessage("E9101"))
 
@@ -424,7 +428,7 @@ Partial Public Class SBE001
                     ' its fraction before rounding. For example, 10 games × 7 / 3 = 23.33…, which
                     ' is then rounded to one decimal place. The plate appearance value above is
                     ' rounded to zero decimals, so 10 × 2.4 gives 24.
-                    txt05.Value = NCCommonLib.NCCommon.Marume("UKIN", "0", ((Integer.Parse(txt03.Value) * Integer.Parse(txt11.Value)) / Integer.Parse(txt12.Value)).ToString(), 1).ToString
+                    txt05.Value = NCCommonLib.NCCommon.Marume("UKIN", "0", ((Integer.Parse(txt03.Value) * Integer.Parse(txt11.Value)) / Double.Parse(txt12.Value)).ToString(), 1).ToString
 
                 End If
 
@@ -435,7 +439,7 @@ Partial Public Class SBE001
 
                     txt04.Value = NCCommonLib.NCCommon.Marume("UKIN", "0", ((Integer.Parse(txt03.Value) * Double.Parse(txt09.Value))).ToString(), 0).ToString
 
-                    txt05.Value = NCCommonLib.NCCommon.Marume("UKIN", "0", ((Integer.Parse(txt03.Value) * Integer.Parse(txt11.Value) / Integer.Parse(txt12.Value))).ToString(), 1).ToString
+                    txt05.Value = NCCommonLib.NCCommon.Marume("UKIN", "0", ((Integer.Parse(txt03.Value) * Integer.Parse(txt11.Value) / Double.Parse(txt12.Value))).ToString(), 1).ToString
 
                 End If
 
@@ -445,7 +449,7 @@ Partial Public Class SBE001
 
                     txt04.Value = NCCommonLib.NCCommon.Marume("UKIN", "0", ((Integer.Parse(txt03.Value) * Double.Parse(txt09.Value))).ToString(), 0).ToString
 
-                    txt05.Value = NCCommonLib.NCCommon.Marume("UKIN", "0", ((Integer.Parse(txt03.Value) * Integer.Parse(txt11.Value) / Integer.Parse(txt12.Value))).ToString(), 1).ToString
+                    txt05.Value = NCCommonLib.NCCommon.Marume("UKIN", "0", ((Integer.Parse(txt03.Value) * Integer.Parse(txt11.Value) / Double.Parse(txt12.Value))).ToString(), 1).ToString
 
                 End If
 
@@ -470,7 +474,8 @@ Partial Public Class SBE001
 
         End If
 
-        If String.IsNullOrEmpty(txt03.Value) OrElse NCCommonLib.NCCommon.IsNumeric(txt03.Value) = False Then
+        Dim iChk As Integer
+        If String.IsNullOrEmpty(txt03.Value) OrElse Integer.TryParse(txt03.Value, iChk) = False Then
 
             txt03.SetError(MessageProvider.GetMessage("E9101"))
 
@@ -537,7 +542,8 @@ Partial Public Class SBE001
 
         End If
 
-        If String.IsNullOrEmpty(txt03.Value) OrElse NCCommonLib.NCCommon.IsNumeric(txt03.Value) = False Then
+        Dim iChk As Integer
+        If String.IsNullOrEmpty(txt03.Value) OrElse Integer.TryParse(txt03.Value, iChk) = False Then
 
             txt03.SetError(MessageProvider.GetMessage("E9101"))
 
@@ -548,7 +554,7 @@ Partial Public Class SBE001
 
         End If
 
-        If String.IsNullOrEmpty(txt11.Value) OrElse NCCommonLib.NCCommon.IsNumeric(txt11.Value) = False Then
+        If String.IsNullOrEmpty(txt11.Value) OrElse Integer.TryParse(txt11.Value, iChk) = False Then
 
             txt11.SetError(MessageProvider.GetMessage("E9101"))
 

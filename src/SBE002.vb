@@ -164,10 +164,12 @@ Public Class SBE002
         'データテーブルの列に表示順を振り直す
         dt = spd01.MappingProvider("KaijyoList").ExportDataTable
         ' Existing rows are numbered from 2 so the new row can take 1 when the order is ascending.
-        ' For example, three rows get 2, 3 and 4, and the new row gets 1.
+        ' For example, three rows get 2, 3 and 4, and the new row gets 1. Otherwise they are
+        ' numbered from 1 and the new row follows the last.
+        Dim nFirst As Integer = If(UCase(AppSettings.Instance.KaijyoTorokuSortOrder) = "ASC", 2, 1)
         For idx = 0 To dt.Rows.Count - 1
-            dt.Rows(idx)("表示順") = idx + 2
-            nMaxSort = idx
+            dt.Rows(idx)("表示順") = idx + nFirst
+            nMaxSort = idx + nFirst
         Next
 
         Dim row As DataRow = dt.NewRow
@@ -177,7 +179,7 @@ Public Class SBE002
         If UCase(AppSettings.Instance.KaijyoTorokuSortOrder) = "ASC" Then
             row("表示順") = 1
         Else
-            row("表示順") = nMaxSort + 2
+            row("表示順") = nMaxSort + 1
         End If
         ' The new row is always placed first in the table, whichever sort setting is in force.
         dt.Rows.InsertAt(row, 0)

@@ -229,10 +229,12 @@ Public Class SBE003
             Using svc As New SBE003Service
 
                 Dim seq As Integer = 0
+                Dim startNo As Integer = 2
 
                 ' With the ASC setting the new entry is inserted with display order 1, otherwise
-                ' with seq. The renumbering below runs in both cases.
-                seq = spd01.Rows.Count + 2
+                ' with seq, one past the shown entries (Rows.Count includes the title row). The
+                ' renumbering below runs in both cases.
+                seq = spd01.Rows.Count
 
                 '並び順、昇順の場合
                 If UCase(AppSettings.Instance.ShinpanTourokuSortOrder) = "ASC" Then
@@ -242,6 +244,7 @@ Public Class SBE003
 
                     '並び順、昇順以外の場合
                 Else
+                    startNo = 1
                     'データをINSERTする
                     svc.insert(Integer.Parse(cmb02.SelectedItem.ToString.Substring(0, 1)), txt01.Value, txt02.Value, seq, Transaction, txt03.Value)
                 End If
@@ -253,23 +256,24 @@ Public Class SBE003
                 '区分と登録する区分が一致の場合、または全件の場合
                 If cmb01.SelectedItem.ToString.Substring(0, 1) = cmb02.SelectedItem.ToString.Substring(0, 1) OrElse cmb01.SelectedItem.ToString.Substring(0, 1) = "0" Then
                     ' This table is read from the grid before it is reloaded, so it lacks the row
-                    ' just inserted. Numbering from 2 leaves order 1 for the new entry, and three
-                    ' shown rows become 2, 3, 4. In the all view the grid holds every category, so
+                    ' just inserted. With the ASC setting, numbering from 2 leaves order 1 for the
+                    ' new entry, and three shown rows become 2, 3, 4; otherwise they become 1, 2, 3.
+                    ' In the all view the grid holds every category, so
                     ' the numbering runs across all of them.
                     dt = spd01.MappingProvider("YakuinList").ExportDataTable()
                     '区分が一致する場合
                     For i = 0 To dt.Rows.Count - 1
                         '表示順を更新するためspreadの値をコピー
-                        dt.Rows(i).Item("表示順") = i + 2
+                        dt.Rows(i).Item("表示順") = i + startNo
                     Next
                 Else
                     '区分が一致しない場合
                     dt = GetYakuinList(cmb02.SelectedItem.ToString.Substring(0, 1))
                     ' The target category is not on screen here, so its rows are read from the
-                    ' database and shifted to start at 2.
+                    ' database and renumbered, starting at 2 with the ASC setting and at 1 otherwise.
                     For j = 0 To dt.Rows.Count - 1
                         '表示順を更新するためspreadの値をコピー
-                        dt.Rows(j).Item("表示順") = j + 2
+                        dt.Rows(j).Item("表示順") = j + startNo
                     Next
                 End If
 

@@ -406,7 +406,7 @@ Public Class SBE005
                     ' Filters on the old back number read from the grid, because the database
                     ' still holds the old value at this point.
                     dv.RowFilter = "チーム番号 = " & lbl08.Value _
-                                 & "AND 背番号 = " & spd01.Cells(spd01.Rows.SelectedIndex, 1).Value.ToString
+                                 & " AND 背番号 = '" & spd01.Cells(spd01.Rows.SelectedIndex, 1).Value.ToString.Replace("'", "''") & "'"
                     dt1 = dv.ToTable()
                     If (dt1 IsNot Nothing AndAlso dt1.Rows.Count > 0) Then
                         ' lastcoulnCount is taken before any columns are added, so the loops cover

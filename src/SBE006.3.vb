@@ -237,11 +237,14 @@ Partial Public Class SBE006
                                 Handles txt02.Verifing
 
 
-        Dim oldGameInfoDt As DataTable
+        Dim oldGameInfoDt As DataTable = Nothing
+        Dim gameNo As Integer
 
-        Using bizSBE006 As New SBE006Service
-            oldGameInfoDt = bizSBE006.GetGameInfo(Integer.Parse(txt02.Value))
-        End Using
+        If Integer.TryParse(txt02.Value, gameNo) Then
+            Using bizSBE006 As New SBE006Service
+                oldGameInfoDt = bizSBE006.GetGameInfo(gameNo)
+            End Using
+        End If
 
         '>DBに、既に登録されている試合No場合（編集中の試合No自身は除く）
         If Not oldGameInfoDt Is Nothing AndAlso _

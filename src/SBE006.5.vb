@@ -703,11 +703,11 @@ Partial Public Class SBE006
 
             ' 取得データがあればリストにチェックをいれる
             If Not dt Is Nothing AndAlso dt.Rows.Count <> 0 AndAlso dt.Rows(0)("チェック") IsNot Nothing AndAlso dt.Rows(0)("試合番号") IsNot Nothing Then
-                ' Only the first result row is used. Row 0 of the list is skipped; column 0 holds
+                ' Only the first result row is used. Column 0 of the list holds
                 ' the game number, and column 4 receives the チェック value.
                 With spd01
                     ' 試合一覧
-                    For row As Integer = 1 To .Rows.Count - 1
+                    For row As Integer = 0 To .Rows.Count - 1
                         If dt.Rows(0)("試合番号").ToString = .Cells(row, 0).Value.ToString Then
                             .Cells(row, 4).Value = dt.Rows(0)("チェック").ToString
                         End If

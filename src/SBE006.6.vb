@@ -500,7 +500,7 @@ Partial Public Class SBE006
             deltargetdv.RowFilter = "先攻チーム番号 <> " & _MyTeamNO & " AND 後攻チーム番号 <> " & _MyTeamNO
             Dim deltargetdt As DataTable = deltargetdv.ToTable
             '試合情報部分の検索結果部分の検証
-            For intGame As Integer = 1 To spd01.Rows.Count - 1
+            For intGame As Integer = 0 To spd01.Rows.Count - 1
                 For deltargetcnt As Integer = 0 To deltargetdt.Rows.Count - 1
                     ' Games of other teams have their delete checkbox cleared and locked. The
                     ' function always returns True.

@@ -1000,7 +1000,7 @@ Partial Class SBE006A
         CellElement54.VisitedLinkColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(128, Byte), Integer))
         CellElement55.Column = 1
         CellElement55.Edit = True
-        CellElement55.InputMode = NC.Fx.Windows.Forms.EditControl.InputModeArgs.AlphaOnly
+        CellElement55.InputMode = NC.Fx.Windows.Forms.EditControl.InputModeArgs.AlphaNumeric
         CellElement55.LinkColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(255, Byte), Integer))
         CellElement55.MappingName = "POSITION"
         CellElement55.MaxLength = 2

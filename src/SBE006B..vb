@@ -306,6 +306,10 @@ Partial Public Class SBE006B
 
         For i = 0 To spd04.RecordCount - 1
 
+            CalcDaita = 0
+            CalcKan = 0
+            CalcdaitProd = 0
+
             ' These values are parsed from the same cells that are summed below.
             If String.IsNullOrEmpty(spd04.Cells(i, "COL4").Value.ToString()) = False Then CalcDaita = Integer.Parse(spd04.Cells(i, "COL4").Value.ToString())
             If String.IsNullOrEmpty(spd04.Cells(i, "COL5").Value.ToString()) = False Then CalcKan = Integer.Parse(spd04.Cells(i, "COL5").Value.ToString())

@@ -86,6 +86,8 @@ Partial Public Class SBE006B
             If Not String.IsNullOrEmpty(strError) Then
                 msgId = "E0052"
                 msg = msg & strError
+                Me.spd03.AutoRedraw = True
+                Me.spd04.AutoRedraw = True
                 Return 2
             End If
         End If
@@ -368,7 +370,9 @@ Partial Public Class SBE006B
                     If warningMsg.IndexOf("引き分けです。") < 0 Then
                         warningMsgId = "Q0016"
                         warningMsg &= "勝利投手、敗戦投手がどちらも指定されていません。" & vbCrLf
-                        resultFlg = 6
+                        If resultFlg <> 2 Then
+                            resultFlg = 6
+                        End If
                     End If
                 End If
 

@@ -159,7 +159,7 @@ Partial Public Class SBE006B
         '
         MappingCell6.BackColor = System.Drawing.Color.FromArgb(78, 125, 214)
         MappingCell6.Column = 5
-        MappingCell6.ColumnSpan = 3
+        MappingCell6.ColumnSpan = 4
         MappingCell6.ForeColor = System.Drawing.Color.White
         MappingCell6.LinkColor = System.Drawing.Color.FromArgb(0, 0, 255)
         MappingCell6.Row = 0

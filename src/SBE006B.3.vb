@@ -69,6 +69,9 @@ Partial Public Class SBE006B
 
             '試合番号、開催日をセットする
             dt1 = Me.spd03.MappingProvider("BATTER_REC").ExportDataTable()
+            If IsNothing(dt1) Then
+                Exit Sub
+            End If
 
             If Not IsNothing(dt1) Then
                 If dt1.Rows.Count <> 0 Then
@@ -100,9 +103,9 @@ Partial Public Class SBE006B
             '打順データを取得する
             dt2 = New DataTable
 
-            ' The team is chosen by the first two characters of the combo text. Substring throws
-            ' if the text is shorter than two characters.
-            If cmb01.Text.Substring(0, 2) = "先攻" Then
+            ' The team is chosen by the first two characters of the combo text. Text shorter
+            ' than two characters is treated as the second team.
+            If cmb01.Text.StartsWith("先攻") Then
 
                 Using SBE006S As SBE006AService = New SBE006AService
 

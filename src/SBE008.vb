@@ -209,15 +209,12 @@ Public Class SBE008
             dtcheck = service.GetTodofukenList(Integer.Parse(spd01.Cells(spd01.Rows.SelectedIndex, 3).Value.ToString))
         End Using
 
-        ' The update is rejected only when the selected ID no longer returns a row and the display
-        ' order in the box differs from the grid's.
+        ' The update is rejected whenever the selected ID no longer returns a row.
         If dtcheck Is Nothing OrElse dtcheck.Rows.Count <= 0 Then
-            If spd01.Cells(spd01.Rows.SelectedIndex, 1).Value.ToString <> txt01.Value Then
-                txt01.SetError(MessageProvider.Item("E0049"))
-                MessageProvider.Item("E0049").Show()
-                txt01.Focus()
-                Exit Sub
-            End If
+            txt01.SetError(MessageProvider.Item("E0049"))
+            MessageProvider.Item("E0049").Show()
+            txt01.Focus()
+            Exit Sub
         End If
 
         '確認メッセージ
@@ -266,12 +263,10 @@ Public Class SBE008
         End Using
 
         If dtcheck Is Nothing OrElse dtcheck.Rows.Count <= 0 Then
-            If spd01.Cells(spd01.Rows.SelectedIndex, 1).Value.ToString <> txt01.Value Then
-                txt01.SetError(MessageProvider.Item("E0047"))
-                MessageProvider.Item("E0047").Show()
-                txt01.Focus()
-                Exit Sub
-            End If
+            txt01.SetError(MessageProvider.Item("E0047"))
+            MessageProvider.Item("E0047").Show()
+            txt01.Focus()
+            Exit Sub
         End If
 
         '確認メッセージ

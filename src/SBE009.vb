@@ -42,6 +42,7 @@ Public Class SBE009
             txt03.Text = String.Empty
             btnCSVOutput.Enabled = False
             btnCSVInput.Enabled = True
+            btnAdd.Enabled = True
             btnClear.Enabled = True
             txt01.Focus()
             Exit Sub
@@ -182,14 +183,11 @@ Public Class SBE009
         End Using
         If dt Is Nothing = False AndAlso dt.Rows.Count > 0 Then
         Else
-            ' If the record is no longer found and the display order was edited, E0047 is shown
-            ' and nothing is written.
-            If spd01.Cells(spd01.Rows.SelectedIndex, 1).Value.ToString <> txt01.Value Then
-                txt01.SetError(MessageProvider("E0047"))
-                MessageProvider("E0047").Show()
-                txt01.Focus()
-                Exit Sub
-            End If
+            ' If the record is no longer found, E0047 is shown and nothing is written.
+            txt01.SetError(MessageProvider("E0047"))
+            MessageProvider("E0047").Show()
+            txt01.Focus()
+            Exit Sub
         End If
 
         If MessageProvider("Q0002").Show() = DialogResult.Cancel Then
@@ -241,12 +239,10 @@ Public Class SBE009
         End Using
         If dt Is Nothing = False AndAlso dt.Rows.Count > 0 Then
         Else
-            If spd01.Cells(spd01.Rows.SelectedIndex, 1).Value.ToString <> txt01.Value Then
-                txt01.SetError(MessageProvider("E0047"))
-                MessageProvider("E0047").Show()
-                txt01.Focus()
-                Exit Sub
-            End If
+            txt01.SetError(MessageProvider("E0047"))
+            MessageProvider("E0047").Show()
+            txt01.Focus()
+            Exit Sub
         End If
 
         If MessageProvider("Q0004").Show() = DialogResult.Cancel Then

@@ -109,6 +109,11 @@ Public Class SBE010
                         spd01.Cells(k + 1, 1).Value.ToString = "True" Then
 
 
+                        If String.IsNullOrEmpty(ds.Rows(k).Item("通算成績番号").ToString()) = True Then
+                            NO = "''"
+                        Else
+                            NO = ds.Rows(k).Item("通算成績番号").ToString()
+                        End If
                         Using dbAccess As New SBE010Service
                             dbAccess.Delete_Tsusan_Seiseki(DB_ds.Rows(j), NO, Me.Transaction)
                         End Using

@@ -353,6 +353,10 @@ Public Class SBE020Service
                 End With
                 ' ShowDialog is modal, so cr is disposed only after the preview window closes.
                 cr.Dispose()
+                os.Dispose()
+                obj.Dispose()
+                obj2.Dispose()
+                obj3.Dispose()
             Case Else
                 'Excel表示
                 Dim SaveFileName As String = "【リアルタイム結果_" & DateTime.Now.ToString("yyyyMMddHHmmss") & "】"
@@ -876,7 +880,7 @@ Public Class SBE020Service
             cells("A" & iGYO & RENZOKU & iGYO).HorizontalAlignment = SpreadsheetGear.HAlign.Center
 
             '罫線
-            BORDER_LINE_TATE(workbookSet, wb, worksheet, cells, iGYO, iGYO, 6, iRETSU_END)
+            BORDER_LINE_TATE(workbookSet, wb, worksheet, cells, iGYO, iGYO, 1, iRETSU_END)
             '色
             cells("A" & iGYO & RENZOKU & iGYO).Borders(SpreadsheetGear.BordersIndex.EdgeBottom).LineStyle = SpreadsheetGear.LineStyle.Continuous
             cells("A" & iGYO & RENZOKU & iGYO).Borders(SpreadsheetGear.BordersIndex.EdgeBottom).Weight = SpreadsheetGear.BorderWeight.Hairline

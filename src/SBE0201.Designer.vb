@@ -461,7 +461,7 @@ Partial Class SBE0201
         FxSpreadMappingCell2.VisitedLinkColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(128, Byte), Integer))
         FxSpreadMappingCell3.BackColor = System.Drawing.Color.FromArgb(CType(CType(78, Byte), Integer), CType(CType(125, Byte), Integer), CType(CType(214, Byte), Integer))
         FxSpreadMappingCell3.Column = 2
-        FxSpreadMappingCell3.ColumnSpan = 13
+        FxSpreadMappingCell3.ColumnSpan = 14
         FxSpreadMappingCell3.ForeColor = System.Drawing.Color.White
         FxSpreadMappingCell3.LinkColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(255, Byte), Integer))
         FxSpreadMappingCell3.Row = 0
@@ -1661,7 +1661,7 @@ Partial Class SBE0201
         FxSpreadMappingCell139.InputMode = NC.Fx.Windows.Forms.EditControl.InputModeArgs.StringValidation
         FxSpreadMappingCell139.LinkColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(255, Byte), Integer))
         FxSpreadMappingCell139.MappingName = "COL1"
-        FxSpreadMappingCell139.PermitChars = New Char() {Global.Microsoft.VisualBasic.ChrW(82)}
+        FxSpreadMappingCell139.PermitChars = New Char() {Global.Microsoft.VisualBasic.ChrW(76), Global.Microsoft.VisualBasic.ChrW(82)}
         FxSpreadMappingCell139.Row = 2
         FxSpreadMappingCell139.VisitedLinkColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(128, Byte), Integer))
         FxSpreadMappingCell140.Column = 2

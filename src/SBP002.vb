@@ -259,6 +259,10 @@ Public Class SBP002
     ''' <remarks></remarks>
     Private Sub btn01_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn01.Click
 
+        If _IsLumpSet = False AndAlso spd01.SelectedRecordIndex = -1 Then
+            Return
+        End If
+
         If Me.Body.Verify(FxBodyMoveEventArgs.Empty) = False Then
             Return
         End If
@@ -293,9 +297,9 @@ Public Class SBP002
             '後続行に「設定順」を設定
             For i = 0 To dtReturn.Rows.Count - 1
                 If String.IsNullOrEmpty(dtReturn.Rows(i)("設定順").ToString) Then
-                    ' Unordered rows get max plus their position among the returned rows. With
-                    ' orders 3, empty, 1 the second row gets 3 + 1 = 4.
-                    dtReturn.Rows(i)("設定順") = max + i
+                    ' Unordered rows get max plus their 1-based position among the returned rows. With
+                    ' orders 3, empty, 1 the second row gets 3 + 2 = 5.
+                    dtReturn.Rows(i)("設定順") = max + i + 1
                 End If
             Next
 

@@ -72,7 +72,7 @@ Public Class SBP003
         End If
         let_Kaigyo()
         If chk_gyoCount() = False Then
-            txt01.SetError(MessageProvider("E0080", "500"))
+            txt01.SetError(MessageProvider("E0080", "7"))
             lblGyoErr.Text = "７行以内で入力してください"
         Else
             lblGyoErr.Text = ""

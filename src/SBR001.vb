@@ -82,9 +82,9 @@ Public Class SBR001
         ' Empty or non-numeric input parses as 0, which sets both qualifying values to 0.
         Dim sWkShiai As Decimal = StringUtil.ParseDecimal(txnShiai.Value, 0)
 
-        ' Reads the first tournament row kept from OnLoad, so this relies on at least one row
-        ' having been loaded.
-        If _TaikaimeiData.Rows(0).Item("日本リーグ").ToString.Equals("１") Then
+        ' Reads the first tournament row kept from OnLoad. With no row loaded, the non-league
+        ' rule applies.
+        If _TaikaimeiData.Rows.Count > 0 AndAlso _TaikaimeiData.Rows(0).Item("日本リーグ").ToString.Equals("１") Then
             ' The Japan league flag is compared with the full-width digit "１". Plate appearances
             ' are floor(games × 2.1) here and floor(games × 2.4) otherwise, e.g. 5 games gives 10
             ' and 12. Innings are floor(games × 7 / 3) in both cases, e.g. 5 games gives 11.

@@ -26,6 +26,7 @@ Public Class SBR004Service
         ' False.
         If dtSource.Rows.Count = 0 Then
             _MessageProvider("E0042").Show()
+            cr.Dispose()
             Return False
         End If
 
@@ -63,6 +64,7 @@ Public Class SBR004Service
             ' viewing ends.
             .ShowDialog()
         End With
+        frm.Dispose()
         cr.Dispose()
 
         Return True

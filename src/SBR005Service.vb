@@ -26,6 +26,7 @@ Public Class SBR005Service
         ' preview, just with no rows.
         If dtSource.Rows.Count = 0 Then
             _MessageProvider("E0042").Show()
+            cr.Dispose()
             Return False
         End If
 
@@ -90,6 +91,7 @@ Public Class SBR005Service
             End Select
             .ShowDialog()
         End With
+        frm.Dispose()
         ' Disposed only after the modal preview returns, since the form still renders from cr
         ' until then.
         cr.Dispose()

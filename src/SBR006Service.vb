@@ -25,6 +25,7 @@ Public Class SBR006Service
         ' Stops here with message E0042 so an empty report is never previewed.
         If dtSource.Rows.Count = 0 Then
             _MessageProvider("E0042").Show()
+            cr.Dispose()
             Return False
         End If
         ' Copies the rows into the typed table the report layout is bound to.
@@ -81,6 +82,7 @@ Public Class SBR006Service
             End Select
             .ShowDialog()
         End With
+        frm.Dispose()
         ' Disposed only after the modal preview closes.
         cr.Dispose()
 

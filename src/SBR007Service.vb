@@ -50,6 +50,7 @@ Public Class SBR007Service
         If dtDajyunList.Rows.Count = 0 Then
             'データがない場合
             _MessageProvider("E0042").Show()
+            rptReport.Dispose()
             Return False
         End If
 
@@ -216,16 +217,20 @@ Public Class SBR007Service
 
         'プレビュー画面を表示
         '他の画面と合わせたため、内部的には残っていた「PDF」の文字を削除
-        Dim frmRepo As New NCCommonLib.AbsReportPreview
-        With frmRepo
-            .Text = "打順表"
-            ._cr = rptReport
-            ._pdfFileName = "打順表"
-            .ShowDialog()
-        End With
-        ' ShowDialog blocks until the preview closes, so the report is disposed only after
-        ' viewing.
-        rptReport.Dispose()
+        Try
+            Using frmRepo As New NCCommonLib.AbsReportPreview
+                With frmRepo
+                    .Text = "打順表"
+                    ._cr = rptReport
+                    ._pdfFileName = "打順表"
+                    .ShowDialog()
+                End With
+            End Using
+        Finally
+            ' ShowDialog blocks until the preview closes, so the report is disposed only after
+            ' viewing.
+            rptReport.Dispose()
+        End Try
         Return True
     End Function
 
@@ -353,7 +358,7 @@ Public Class SBR007Service
 
             Try
                 Using dao As New Dao_KAIJYO
-                    dtKaijyoNm = dao.FillByKaijyoNm(dtDajyunList.Rows(0)("会場").ToString)
+                    dtKaijyoNm = dao.FillByKaijyoNm(dtDajyunList.Rows(i)("会場").ToString)
                     If dtKaijyoNm Is Nothing OrElse dtKaijyoNm.Rows.Count = 0 Then
                         '会場名が存在しない場合、空文字にする
                         dtDajyunList.Rows(i)("会場名英語表記") = ""

@@ -21,6 +21,7 @@ Public Class SBR008Service : Implements IDisposable
     Friend Function PrintReport(ByVal gameNo As Integer) As Boolean
 
         Dim _rpt As ReportClass = New SBR008Report()
+        Try
         Dim _ds As New dsListWork
         Dim dtSokuhou As DataTable = Nothing
         Dim dtSensyu As DataTable = Nothing
@@ -548,20 +549,22 @@ Public Class SBR008Service : Implements IDisposable
         ' matching column names.
         _rpt.SetDataSource(_ds)
         '帳票プレビュー
-        Dim _preview As New AbsReportPreview
-        With _preview
-            .Text = "大会速報"
-            ._cr = _rpt
-            ' This title doubles as the PDF file name offered when saving from the preview.
-            ._pdfFileName = "大会速報"
-            ' ShowDialog blocks until the preview closes. Only then is the report disposed below,
-            ' so the preview never outlives it.
-            .ShowDialog()
-        End With
-
-        _rpt.Dispose()
+        Using _preview As New AbsReportPreview
+            With _preview
+                .Text = "大会速報"
+                ._cr = _rpt
+                ' This title doubles as the PDF file name offered when saving from the preview.
+                ._pdfFileName = "大会速報"
+                ' ShowDialog blocks until the preview closes. Only then is the report disposed below,
+                ' so the preview never outlives it.
+                .ShowDialog()
+            End With
+        End Using
 
         Return True
+        Finally
+            _rpt.Dispose()
+        End Try
 
     End Function
 

@@ -37,6 +37,7 @@ Public Class SBR009Service
             'データが取得できない時はエラー　出力せず終了
             _MessageProvider("E0042").Show()
             printcomplete = False
+            rp.Dispose()
             Return False
         Else
             ' Merge copies the rows into dtSBR009, matching columns by name, so the report reads
@@ -117,6 +118,7 @@ Public Class SBR009Service
         printcomplete = True
 
         dispFrm.ShowDialog()
+        dispFrm.Dispose()
         dispFrm = Nothing
 
         ' Disposed only after the modal preview closes, because the dialog renders from rp.

@@ -91,6 +91,7 @@ Public Class SBR010Service
         If dtSokuhou.Rows.Count = 0 Then
             _MessageProvider("E0042").Show()
             printing = False
+            crR010.Dispose()
             Return False
         End If
         ' GetTaikaimei and GetTaikaimeiData each read the same table; the name comes from its
@@ -661,7 +662,8 @@ Public Class SBR010Service
             .ShowDialog()
         End With
 
-        ' Only the report object is released; the preview form is not disposed here.
+        ' The preview form and the report object are released after the dialog closes.
+        prvR010.Dispose()
         crR010.Dispose()
 
         Return True
@@ -718,6 +720,7 @@ Public Class SBR010Service
         If dtSokuhou.Rows.Count = 0 Then
             _MessageProvider("E0042").Show()
             printing = False
+            crR010.Dispose()
             Return False
         End If
         Dim Taikaimei As String = GetTaikaimei()
@@ -1277,7 +1280,8 @@ Public Class SBR010Service
             End With
         End If
 
-        ' Only the report object is disposed after the modal preview returns.
+        ' The preview form and the report object are disposed after the modal preview returns.
+        prvR010.Dispose()
         crR010.Dispose()
 
         Return True
@@ -1709,6 +1713,10 @@ Public Class SBR010Service
         If dtSokuhou.Rows.Count = 0 Then
             _MessageProvider("E0042").Show()
             printing = False
+            crR0103.Dispose()
+            crR0101SUB.Dispose()
+            crR0131SUB.Dispose()
+            crR0111SUB.Dispose()
             Return False
         End If
         Dim Taikaimei As String = GetTaikaimei()
@@ -2132,9 +2140,8 @@ Public Class SBR010Service
         dsR001.dtSBR010.Merge(dvSort.ToTable)
         crR0101SUB.SetDataSource(dsR001)
 
-        ' Reads the teams of the first selected game only. The 記録６号 and 記録５号 rows of every
-        ' game are prefixed by comparing their team with this one team, so rows of other games
-        ' get "1" unless they share that team number.
+        ' Starts from the teams of the first selected game. Each 記録６号 and 記録５号 row then takes
+        ' the 先攻 team of its own game before its prefix is chosen.
         strSenkouTeamNo = gamedt.Rows(0).Item("先攻チーム番号").ToString
         strKoukouTeamNo = gamedt.Rows(0).Item("後攻チーム番号").ToString
         dtTEAM = Nothing
@@ -2169,6 +2176,12 @@ Public Class SBR010Service
             If Not dtUchikata Is Nothing AndAlso dtUchikata.Rows.Count > 0 Then
                 dtSokuhou.Rows(i).Item("打方") = dtUchikata.Rows(0).Item("打方").ToString
             End If
+            For ii As Integer = 0 To gamedt.Rows.Count - 1
+                If gamedt.Rows(ii).Item("試合番号").ToString = dtSokuhou.Rows(i).Item("試合番号").ToString Then
+                    strSenkouTeamNo = gamedt.Rows(ii).Item("先攻チーム番号").ToString
+                    Exit For
+                End If
+            Next
             ' Puts "0" (先攻) or "1" in front of 大会名 so the text carries the batting side. For
             ' example, "0" plus the tournament name marks the 先攻 team.
             If dtSokuhou.Rows(i).Item("チーム番号").ToString = strSenkouTeamNo Then
@@ -2216,6 +2229,10 @@ Public Class SBR010Service
         If dtSokuhou.Rows.Count = 0 Then
             _MessageProvider("E0042").Show()
             printing = False
+            crR0103.Dispose()
+            crR0101SUB.Dispose()
+            crR0131SUB.Dispose()
+            crR0111SUB.Dispose()
             Return False
         End If
         For i As Integer = 0 To dtSokuhou.Rows.Count - 1
@@ -2226,6 +2243,12 @@ Public Class SBR010Service
             If Not dtNagekata Is Nothing AndAlso dtNagekata.Rows.Count > 0 Then
                 dtSokuhou.Rows(i).Item("投方") = dtNagekata.Rows(0).Item("投方").ToString
             End If
+            For ii As Integer = 0 To gamedt.Rows.Count - 1
+                If gamedt.Rows(ii).Item("試合番号").ToString = dtSokuhou.Rows(i).Item("試合番号").ToString Then
+                    strSenkouTeamNo = gamedt.Rows(ii).Item("先攻チーム番号").ToString
+                    Exit For
+                End If
+            Next
             ' Prefix rule as for 記録６号. 大会名 here is whatever the 記録５号 query returned, because
             ' this loop never sets it to Taikaimei.
             If dtSokuhou.Rows(i).Item("チーム番号").ToString = strSenkouTeamNo Then
@@ -2286,8 +2309,12 @@ Public Class SBR010Service
             .ShowDialog()
         End With
 
-        ' Only crR0103 is disposed here.
+        ' The preview form, the main report and the three sub-report objects are disposed here.
+        prvR010.Dispose()
         crR0103.Dispose()
+        crR0101SUB.Dispose()
+        crR0131SUB.Dispose()
+        crR0111SUB.Dispose()
 
         Return True
 
@@ -2295,7 +2322,7 @@ Public Class SBR010Service
 
     ''' <summary>
     ''' The Rev02 layout for the 投打 print. It uses GetSensyu for players, per-game side prefixes
-    ''' for the sub tables, and always Japanese labels on the composed blocks.
+    ''' for the sub tables, and labels on the composed blocks that follow the chosen language.
     ''' </summary>
     Friend Function PrintReport_Rev02_KIROKU_TOUDA(ByVal gameDt As DataTable, ByRef printing As Boolean, ByVal iRENRAKU_PRINT As String, ByVal iPrintType As String, ByVal iGengo As String) As Boolean
 
@@ -2346,6 +2373,10 @@ Public Class SBR010Service
         If dtSokuhou.Rows.Count = 0 Then
             _MessageProvider("E0042").Show()
             printing = False
+            crR0103.Dispose()
+            crR0101SUB.Dispose()
+            crR0131SUB.Dispose()
+            crR0111SUB.Dispose()
             Return False
         End If
         Dim Taikaimei As String = GetTaikaimei()
@@ -2727,32 +2758,37 @@ Public Class SBR010Service
             Next
         End If
 
-        ' This pass always uses the Japanese labels, even when ENGLISH is True. It must run
+        ' This pass uses English labels when ENGLISH is True and Japanese labels otherwise. It must run
         ' after the loop, which fills the lists it reads.
+        Dim lblP As String = If(ENGLISH, "(P)", "（投　手）")
+        Dim lblC As String = If(ENGLISH, "(C)", "（捕　手）")
+        Dim lblHR As String = If(ENGLISH, "(HR)", "（本塁打）")
+        Dim lbl3B As String = If(ENGLISH, "(3B)", "（三塁打）")
+        Dim lbl2B As String = If(ENGLISH, "(2B)", "（二塁打）")
         For i As Integer = 0 To dtSokuhou.Rows.Count - 1
-            dtSokuhou.Rows(i).Item("先攻投手") = "（投　手）" & dtSokuhou.Rows(i).Item("先攻投手").ToString & Chr(13) & Chr(10) & "（捕　手）" & dtSokuhou.Rows(i).Item("先攻捕手").ToString
-            dtSokuhou.Rows(i).Item("後攻投手") = "（投　手）" & dtSokuhou.Rows(i).Item("後攻投手").ToString & Chr(13) & Chr(10) & "（捕　手）" & dtSokuhou.Rows(i).Item("後攻捕手").ToString
+            dtSokuhou.Rows(i).Item("先攻投手") = lblP & dtSokuhou.Rows(i).Item("先攻投手").ToString & Chr(13) & Chr(10) & lblC & dtSokuhou.Rows(i).Item("先攻捕手").ToString
+            dtSokuhou.Rows(i).Item("後攻投手") = lblP & dtSokuhou.Rows(i).Item("後攻投手").ToString & Chr(13) & Chr(10) & lblC & dtSokuhou.Rows(i).Item("後攻捕手").ToString
 
             ' All branches give the same three-line layout, with empty lists leaving only
             ' their label.
             If Not String.IsNullOrEmpty(dtSokuhou.Rows(i).Item("先攻本塁打").ToString) And Not String.IsNullOrEmpty(dtSokuhou.Rows(i).Item("先攻三塁打").ToString) Then
-                dtSokuhou.Rows(i).Item("先攻本塁打") = "（本塁打）" & dtSokuhou.Rows(i).Item("先攻本塁打").ToString & Chr(13) & Chr(10) & "（三塁打）" & dtSokuhou.Rows(i).Item("先攻三塁打").ToString & Chr(13) & Chr(10) & "（二塁打）" & dtSokuhou.Rows(i).Item("先攻二塁打").ToString
+                dtSokuhou.Rows(i).Item("先攻本塁打") = lblHR & dtSokuhou.Rows(i).Item("先攻本塁打").ToString & Chr(13) & Chr(10) & lbl3B & dtSokuhou.Rows(i).Item("先攻三塁打").ToString & Chr(13) & Chr(10) & lbl2B & dtSokuhou.Rows(i).Item("先攻二塁打").ToString
             ElseIf Not String.IsNullOrEmpty(dtSokuhou.Rows(i).Item("先攻本塁打").ToString) And String.IsNullOrEmpty(dtSokuhou.Rows(i).Item("先攻三塁打").ToString) Then
-                dtSokuhou.Rows(i).Item("先攻本塁打") = "（本塁打）" & dtSokuhou.Rows(i).Item("先攻本塁打").ToString & Chr(13) & Chr(10) & "（三塁打）" & Chr(13) & Chr(10) & "（二塁打）" & dtSokuhou.Rows(i).Item("先攻二塁打").ToString
+                dtSokuhou.Rows(i).Item("先攻本塁打") = lblHR & dtSokuhou.Rows(i).Item("先攻本塁打").ToString & Chr(13) & Chr(10) & lbl3B & Chr(13) & Chr(10) & lbl2B & dtSokuhou.Rows(i).Item("先攻二塁打").ToString
             ElseIf String.IsNullOrEmpty(dtSokuhou.Rows(i).Item("先攻本塁打").ToString) And Not String.IsNullOrEmpty(dtSokuhou.Rows(i).Item("先攻三塁打").ToString) Then
-                dtSokuhou.Rows(i).Item("先攻本塁打") = "（本塁打）" & Chr(13) & Chr(10) & "（三塁打）" & dtSokuhou.Rows(i).Item("先攻三塁打").ToString & Chr(13) & Chr(10) & "（二塁打）" & dtSokuhou.Rows(i).Item("先攻二塁打").ToString
+                dtSokuhou.Rows(i).Item("先攻本塁打") = lblHR & Chr(13) & Chr(10) & lbl3B & dtSokuhou.Rows(i).Item("先攻三塁打").ToString & Chr(13) & Chr(10) & lbl2B & dtSokuhou.Rows(i).Item("先攻二塁打").ToString
             Else
-                dtSokuhou.Rows(i).Item("先攻本塁打") = "（本塁打）" & Chr(13) & Chr(10) & "（三塁打）" & Chr(13) & Chr(10) & "（二塁打）" & dtSokuhou.Rows(i).Item("先攻二塁打").ToString
+                dtSokuhou.Rows(i).Item("先攻本塁打") = lblHR & Chr(13) & Chr(10) & lbl3B & Chr(13) & Chr(10) & lbl2B & dtSokuhou.Rows(i).Item("先攻二塁打").ToString
             End If
 
             If Not String.IsNullOrEmpty(dtSokuhou.Rows(i).Item("後攻本塁打").ToString) And Not String.IsNullOrEmpty(dtSokuhou.Rows(i).Item("後攻三塁打").ToString) Then
-                dtSokuhou.Rows(i).Item("後攻本塁打") = "（本塁打）" & dtSokuhou.Rows(i).Item("後攻本塁打").ToString & Chr(13) & Chr(10) & "（三塁打）" & dtSokuhou.Rows(i).Item("後攻三塁打").ToString & Chr(13) & Chr(10) & "（二塁打）" & dtSokuhou.Rows(i).Item("後攻二塁打").ToString
+                dtSokuhou.Rows(i).Item("後攻本塁打") = lblHR & dtSokuhou.Rows(i).Item("後攻本塁打").ToString & Chr(13) & Chr(10) & lbl3B & dtSokuhou.Rows(i).Item("後攻三塁打").ToString & Chr(13) & Chr(10) & lbl2B & dtSokuhou.Rows(i).Item("後攻二塁打").ToString
             ElseIf Not String.IsNullOrEmpty(dtSokuhou.Rows(i).Item("後攻本塁打").ToString) And String.IsNullOrEmpty(dtSokuhou.Rows(i).Item("後攻三塁打").ToString) Then
-                dtSokuhou.Rows(i).Item("後攻本塁打") = "（本塁打）" & dtSokuhou.Rows(i).Item("後攻本塁打").ToString & Chr(13) & Chr(10) & "（三塁打）" & Chr(13) & Chr(10) & "（二塁打）" & dtSokuhou.Rows(i).Item("後攻二塁打").ToString
+                dtSokuhou.Rows(i).Item("後攻本塁打") = lblHR & dtSokuhou.Rows(i).Item("後攻本塁打").ToString & Chr(13) & Chr(10) & lbl3B & Chr(13) & Chr(10) & lbl2B & dtSokuhou.Rows(i).Item("後攻二塁打").ToString
             ElseIf String.IsNullOrEmpty(dtSokuhou.Rows(i).Item("後攻本塁打").ToString) And Not String.IsNullOrEmpty(dtSokuhou.Rows(i).Item("後攻三塁打").ToString) Then
-                dtSokuhou.Rows(i).Item("後攻本塁打") = "（本塁打）" & Chr(13) & Chr(10) & "（三塁打）" & dtSokuhou.Rows(i).Item("後攻三塁打").ToString & Chr(13) & Chr(10) & "（二塁打）" & dtSokuhou.Rows(i).Item("後攻二塁打").ToString
+                dtSokuhou.Rows(i).Item("後攻本塁打") = lblHR & Chr(13) & Chr(10) & lbl3B & dtSokuhou.Rows(i).Item("後攻三塁打").ToString & Chr(13) & Chr(10) & lbl2B & dtSokuhou.Rows(i).Item("後攻二塁打").ToString
             Else
-                dtSokuhou.Rows(i).Item("後攻本塁打") = "（本塁打）" & Chr(13) & Chr(10) & "（三塁打）" & Chr(13) & Chr(10) & "（二塁打）" & dtSokuhou.Rows(i).Item("後攻二塁打").ToString
+                dtSokuhou.Rows(i).Item("後攻本塁打") = lblHR & Chr(13) & Chr(10) & lbl3B & Chr(13) & Chr(10) & lbl2B & dtSokuhou.Rows(i).Item("後攻二塁打").ToString
             End If
         Next
 
@@ -2849,6 +2885,10 @@ Public Class SBR010Service
         If dtSokuhou.Rows.Count = 0 Then
             _MessageProvider("E0042").Show()
             printing = False
+            crR0103.Dispose()
+            crR0101SUB.Dispose()
+            crR0131SUB.Dispose()
+            crR0111SUB.Dispose()
             Return False
         End If
         For i As Integer = 0 To dtSokuhou.Rows.Count - 1
@@ -2914,14 +2954,18 @@ Public Class SBR010Service
         prvR010 = New NCCommonLib.AbsReportPreview
         With prvR010
             .Text = "記録４号（投打情報）"
-            ' Only crR0103 is previewed and disposed. The sub-report objects share dsListWork.
+            ' Only crR0103 is previewed. The sub-report objects share dsListWork.
             ._cr = crR0103
             ._pdfFileName = "記録４号（投打情報）"
             printing = True
             .ShowDialog()
         End With
 
+        prvR010.Dispose()
         crR0103.Dispose()
+        crR0101SUB.Dispose()
+        crR0131SUB.Dispose()
+        crR0111SUB.Dispose()
 
         Return True
 

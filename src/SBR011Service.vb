@@ -33,6 +33,7 @@ Public Class SBR011Service : Implements IDisposable
         If dt_SBR011.Rows.Count = 0 Then
             _MessageProvider("E0042").Show()
             printing = False
+            cr.Dispose()
             Return False
         End If
 
@@ -61,6 +62,7 @@ Public Class SBR011Service : Implements IDisposable
                 printing = True
                 .ShowDialog()
             End With
+            f.Dispose()
         End If
         ' ShowDialog blocks until the preview closes, so the report is disposed only after viewing
         ' ends.

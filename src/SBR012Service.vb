@@ -40,6 +40,7 @@ Public Class SBR012Service : Implements IDisposable
         If dt_SBR012.Rows.Count = 0 Then
             _MessageProvider("E0042").Show()
             printing = False
+            cr.Dispose()
             Return False
         End If
         ' This holds the previous row's 防御率. Starting at 0 is harmless: a first row of 0 skips the
@@ -92,6 +93,7 @@ Public Class SBR012Service : Implements IDisposable
                 printing = True
                 .ShowDialog()
             End With
+            f.Dispose()
         End If
         cr.Dispose()
         Return True

@@ -38,6 +38,7 @@ Public Class SBR013Service : Implements IDisposable
         If SBR013_PLAY_tbl.Rows.Count = 0 Then
             _MessageProvider("E0042").Show()
             printcomplete = False
+            cr.Dispose()
             Return False
         End If
         ' The name is fetched once before the loop. An empty tournament table gives an empty 大会名
@@ -95,6 +96,7 @@ Public Class SBR013Service : Implements IDisposable
                 printcomplete = True
                 .ShowDialog()
             End With
+            f.Dispose()
         End If
         cr.Dispose()
         Return True

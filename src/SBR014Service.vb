@@ -23,6 +23,7 @@ Public Class SBR014Service : Implements IDisposable
     ''' </summary>
     Friend Function PrintReport(ByRef printcomplete As Boolean) As Boolean
         Dim cr As ReportClass = New SoftBallScore.SBR014Report
+        Try
         Dim dsListWork As New dsListWork
         Dim dt_SBR014_PLAY As DataTable = Nothing
         Dim dt_game_count As DataTable
@@ -135,10 +136,10 @@ Public Class SBR014Service : Implements IDisposable
 
         'Set output param
         NCCommonLib.NCCommon.SetFormulaFieldsText(cr, "規定打席", kiteidaseki)
-        ' printcomplete is set True once the preview opens. The report is disposed only after the
-        ' modal dialog closes.
+        ' printcomplete is set True once the preview opens. On success the report is disposed only
+        ' after the modal dialog closes.
         If True Then
-            Dim f As New NCCommonLib.AbsReportPreview
+            Using f As New NCCommonLib.AbsReportPreview
             With f
                 .Text = "記録６号順位別"
                 ._cr = cr
@@ -146,9 +147,12 @@ Public Class SBR014Service : Implements IDisposable
                 printcomplete = True
                 .ShowDialog()
             End With
+            End Using
         End If
-        cr.Dispose()
         Return True
+        Finally
+            cr.Dispose()
+        End Try
     End Function
 #End Region
 

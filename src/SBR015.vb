@@ -49,6 +49,7 @@ Public Class SBR015
         Call setteam()             ' チームデータ  
         Call SetGameInfoList()     ' ゲーム情報
         Call GetTaikaiJyoho()
+        spd01.AutoRedraw = True
 
         Me.chk01.Visible = False
         Me.grp02.Visible = False
@@ -729,6 +730,7 @@ Public Class SBR015
         Me.chk01.Visible = False
         Me.grp02.Visible = False
         Me.spd01.Visible = False
+        Me.lbl01.Visible = False
         Me.grp03.Visible = True
         Me.spd02.Visible = True
         Me.btnALL.Visible = True
@@ -752,6 +754,7 @@ Public Class SBR015
         Me.chk01.Visible = False
         Me.grp02.Visible = False
         Me.spd01.Visible = False
+        Me.lbl01.Visible = False
         Me.grp03.Visible = True
         Me.spd02.Visible = True
         Me.btnALL.Visible = True
@@ -841,7 +844,7 @@ Public Class SBR015
 
         '試合情報がない場合
         Dim tbl As DataTable = spd02.MappingProvider("GameInfoList").ExportDataTable()
-        If IsNothing(tbl) Then
+        If IsNothing(tbl) OrElse tbl.Rows.Count = 0 Then
             Exit Sub
         End If
 
@@ -850,11 +853,11 @@ Public Class SBR015
         spd02.AutoRedraw = False
         If Me.spd02.Cells(1, 0).Value.ToString = "True" Then
             For i = 1 To Me.spd02.Rows.Count - 1
-                spd02.Cells(i, 0).Value = "0"
+                spd02.Cells(i, 0).Value = False
             Next
         Else
             For i = 1 To Me.spd02.Rows.Count - 1
-                spd02.Cells(i, 0).Value = "1"
+                spd02.Cells(i, 0).Value = True
             Next
         End If
         spd02.AutoRedraw = True

@@ -65,6 +65,7 @@ Public Class SBR015Service : Implements IDisposable
         ' cancelled result.
         If tqwd.Rows.Count = 0 Then
             Me._MessageProvider("E0042").Show()
+            cr.Dispose()
             Return False
         End If
         '大会名取得
@@ -73,6 +74,7 @@ Public Class SBR015Service : Implements IDisposable
         ' 大会明細 master has no rows.
         If String.IsNullOrEmpty(strTaikai.ToString) Then
             Me._MessageProvider("E0042").Show()
+            cr.Dispose()
             Return False
         End If
         Dim taikaiData As DataTable = GetTaikaimeiData()
@@ -178,16 +180,20 @@ Public Class SBR015Service : Implements IDisposable
         cr.SetDataSource(ws)
         '帳票タイトル設定
         NCCommon.SetFormulaFieldsText(cr, "タイトル", "（チーム全試合）")
-        Dim frm As New AbsReportPreview
-        With frm
-            .Text = "打撃・守備の記録（チーム全試合）"
-            ._cr = cr
-            ._pdfFileName = "打撃・守備の記録（チーム全試合）"
-            ' ShowDialog blocks until the preview closes, and only then is the report
-            ' disposed. The method returns True whether or not the user actually printed.
-            .ShowDialog()
-        End With
-        cr.Dispose()
+        Try
+            Using frm As New AbsReportPreview
+                With frm
+                    .Text = "打撃・守備の記録（チーム全試合）"
+                    ._cr = cr
+                    ._pdfFileName = "打撃・守備の記録（チーム全試合）"
+                    ' ShowDialog blocks until the preview closes, and only then is the report
+                    ' disposed. The method returns True whether or not the user actually printed.
+                    .ShowDialog()
+                End With
+            End Using
+        Finally
+            cr.Dispose()
+        End Try
         Return True
 
     End Function
@@ -212,6 +218,7 @@ Public Class SBR015Service : Implements IDisposable
         tbl = GetTousyu_Kiroku_Team(teamNo)
         If tbl.Rows.Count = 0 Then
             Me._MessageProvider("E0042").Show()
+            cr.Dispose()
             Return False
         End If
         '規定投球イニング数(大会明細から取得)
@@ -275,13 +282,14 @@ Public Class SBR015Service : Implements IDisposable
         cr.SetDataSource(ws)
         '帳票タイトル設定
         NCCommon.SetFormulaFieldsText(cr, "タイトル", "（チーム全試合）")
-        Dim frm As New AbsReportPreview
-        With frm
-            .Text = "投手の記録（チーム全試合）"
-            ._cr = cr
-            ._pdfFileName = "投手の記録（チーム全試合）"
-            .ShowDialog()
-        End With
+        Using frm As New AbsReportPreview
+            With frm
+                .Text = "投手の記録（チーム全試合）"
+                ._cr = cr
+                ._pdfFileName = "投手の記録（チーム全試合）"
+                .ShowDialog()
+            End With
+        End Using
         cr.Dispose()
         Return True
     End Function
@@ -313,12 +321,18 @@ Public Class SBR015Service : Implements IDisposable
         tqwd = GetDagekiSyubi_Team(TeamNo)
         If tqwd.Rows.Count = 0 Then
             Me._MessageProvider("E0042").Show()
+            cr.Dispose()
+            cr1.Dispose()
+            cr2.Dispose()
             Return False
         End If
         '大会名取得
         Dim strTaikai As String = GetTaikaimei()
         If String.IsNullOrEmpty(strTaikai.ToString) Then
             Me._MessageProvider("E0042").Show()
+            cr.Dispose()
+            cr1.Dispose()
+            cr2.Dispose()
             Return False
         End If
         Dim taikaiData As DataTable = GetTaikaimeiData()
@@ -400,6 +414,9 @@ Public Class SBR015Service : Implements IDisposable
         tqwd = GetTousyu_Kiroku_Team(TeamNo)
         If tqwd.Rows.Count = 0 Then
             Me._MessageProvider("E0042").Show()
+            cr.Dispose()
+            cr1.Dispose()
+            cr2.Dispose()
             Return False
         End If
         '透手情報取得（チーム別)
@@ -469,14 +486,17 @@ Public Class SBR015Service : Implements IDisposable
         ws.dtSBR015_03.Merge(tqwd)
         cr.SetDataSource(ws)
 
-        Dim frm As New AbsReportPreview
-        With frm
-            .Text = "打撃・守備・投手の記録（チーム全試合）"
-            ._cr = cr
-            ._pdfFileName = "打撃・守備・投手の記録（チーム全試合）"
-            .ShowDialog()
-        End With
+        Using frm As New AbsReportPreview
+            With frm
+                .Text = "打撃・守備・投手の記録（チーム全試合）"
+                ._cr = cr
+                ._pdfFileName = "打撃・守備・投手の記録（チーム全試合）"
+                .ShowDialog()
+            End With
+        End Using
         cr.Dispose()
+        cr1.Dispose()
+        cr2.Dispose()
         Return True
     End Function
     ''' <summary>
@@ -502,12 +522,14 @@ Public Class SBR015Service : Implements IDisposable
         tbl = GetDagekiSyubi_Game(TeamNo, gameNo, teamNo_GameNo)
         If tbl.Rows.Count = 0 Then
             Me._MessageProvider("E0042").Show()
+            cr.Dispose()
             Return False
         End If
         '大会名取得
         Dim strTaikai As String = GetTaikaimei()
         If String.IsNullOrEmpty(strTaikai.ToString) Then
             Me._MessageProvider("E0042").Show()
+            cr.Dispose()
             Return False
         End If
         Dim taikaiData As DataTable = GetTaikaimeiData()
@@ -521,6 +543,7 @@ Public Class SBR015Service : Implements IDisposable
             ' report is abandoned with E0042, even if earlier rows were already filled.
             If gd.Rows.Count = 0 Then
                 Me._MessageProvider("E0042").Show()
+                cr.Dispose()
                 Return False
             Else
                 ' The gameDay argument is overwritten from the database before any use, so the
@@ -599,13 +622,14 @@ Public Class SBR015Service : Implements IDisposable
         ws.dtSBR015_04.Merge(sortView.ToTable)
         cr.SetDataSource(ws)
         NCCommon.SetFormulaFieldsText(cr, "タイトル", "（１試合）")
-        Dim frm As New AbsReportPreview
-        With frm
-            .Text = "打撃・守備の記録（１試合）"
-            ._cr = cr
-            ._pdfFileName = "打撃・守備の記録（１試合）"
-            .ShowDialog()
-        End With
+        Using frm As New AbsReportPreview
+            With frm
+                .Text = "打撃・守備の記録（１試合）"
+                ._cr = cr
+                ._pdfFileName = "打撃・守備の記録（１試合）"
+                .ShowDialog()
+            End With
+        End Using
         cr.Dispose()
         Return True
     End Function
@@ -632,6 +656,7 @@ Public Class SBR015Service : Implements IDisposable
         tbl = GetTousyu_Kiroku_Game(teamNo, gameNo, teamNo_GameNo)
         If tbl.Rows.Count = 0 Then
             Me._MessageProvider("E0042").Show()
+            cr.Dispose()
             Return False
         End If
         Dim taikaiData As DataTable = GetTaikaimeiData()
@@ -646,6 +671,7 @@ Public Class SBR015Service : Implements IDisposable
             gd = GetGameDay(Integer.Parse(tbl.Rows(i).Item("試合番号").ToString))
             If gd.Rows.Count = 0 Then
                 Me._MessageProvider("E0042").Show()
+                cr.Dispose()
                 Return False
             Else
                 ' As in the batting game report, the gameDay argument is replaced from the
@@ -713,13 +739,14 @@ Public Class SBR015Service : Implements IDisposable
         cr.SetDataSource(ws)
 
         NCCommon.SetFormulaFieldsText(cr, "タイトル", "（１試合）")
-        Dim frm As New AbsReportPreview
-        With frm
-            .Text = "投手の記録（１試合）"
-            ._cr = cr
-            ._pdfFileName = "投手の記録（１試合）"
-            .ShowDialog()
-        End With
+        Using frm As New AbsReportPreview
+            With frm
+                .Text = "投手の記録（１試合）"
+                ._cr = cr
+                ._pdfFileName = "投手の記録（１試合）"
+                .ShowDialog()
+            End With
+        End Using
         cr.Dispose()
         Return True
     End Function
@@ -752,6 +779,9 @@ Public Class SBR015Service : Implements IDisposable
         tbl = GetDagekiSyubi_Game(TeamNo, gameNo, teamNo_GameNo)
         If tbl.Rows.Count = 0 Then
             Me._MessageProvider("E0042").Show()
+            cr.Dispose()
+            cr1.Dispose()
+            cr2.Dispose()
             Return False
         End If
         '大会名取得
@@ -759,6 +789,9 @@ Public Class SBR015Service : Implements IDisposable
 
         If String.IsNullOrEmpty(strTaikai.ToString) Then
             Me._MessageProvider("E0042").Show()
+            cr.Dispose()
+            cr1.Dispose()
+            cr2.Dispose()
             Return False
         End If
         Dim taikaiData As DataTable = GetTaikaimeiData()
@@ -771,6 +804,9 @@ Public Class SBR015Service : Implements IDisposable
             gd = GetGameDay(Integer.Parse(tbl.Rows(i).Item("試合番号").ToString))
             If gd.Rows.Count = 0 Then
                 Me._MessageProvider("E0042").Show()
+                cr.Dispose()
+                cr1.Dispose()
+                cr2.Dispose()
                 Return False
             Else
                 gameDay = gd.Rows(0).Item("試合日").ToString
@@ -845,6 +881,9 @@ Public Class SBR015Service : Implements IDisposable
         tbl = GetTousyu_Kiroku_Game(TeamNo, gameNo, teamNo_GameNo)
         If tbl.Rows.Count = 0 Then
             Me._MessageProvider("E0042").Show()
+            cr.Dispose()
+            cr1.Dispose()
+            cr2.Dispose()
             Return False
         End If
         For i As Integer = 0 To tbl.Rows.Count - 1
@@ -853,6 +892,9 @@ Public Class SBR015Service : Implements IDisposable
             gd = GetGameDay(Integer.Parse(tbl.Rows(i).Item("試合番号").ToString))
             If gd.Rows.Count = 0 Then
                 Me._MessageProvider("E0042").Show()
+                cr.Dispose()
+                cr1.Dispose()
+                cr2.Dispose()
                 Return False
             Else
                 gameDay = gd.Rows(0).Item("試合日").ToString
@@ -911,14 +953,17 @@ Public Class SBR015Service : Implements IDisposable
         ' The combined table receives the pitching rows in fetched order.
         ws.dtSBR015_06.Merge(tbl)
         cr.SetDataSource(ws)
-        Dim frm As New AbsReportPreview
-        With frm
-            .Text = "打撃・守備･投手の記録（１試合）"
-            ._cr = cr
-            ._pdfFileName = "打撃・守備･投手の記録（１試合）"
-            .ShowDialog()
-        End With
+        Using frm As New AbsReportPreview
+            With frm
+                .Text = "打撃・守備･投手の記録（１試合）"
+                ._cr = cr
+                ._pdfFileName = "打撃・守備･投手の記録（１試合）"
+                .ShowDialog()
+            End With
+        End Using
         cr.Dispose()
+        cr1.Dispose()
+        cr2.Dispose()
         Return True
     End Function
     ''' <summary>
@@ -941,6 +986,7 @@ Public Class SBR015Service : Implements IDisposable
         Dim strTaikai As String = GetTaikaimei()
         If String.IsNullOrEmpty(strTaikai.ToString) Then
             Me._MessageProvider("E0042").Show()
+            cr.Dispose()
             Return False
         End If
         Dim taikaiData As DataTable = GetTaikaimeiData()
@@ -948,6 +994,7 @@ Public Class SBR015Service : Implements IDisposable
         ' tournament name.
         If taikaiData.Rows.Count = 0 Then
             Me._MessageProvider("E0042").Show()
+            cr.Dispose()
             Return False
         End If
         '規定打席
@@ -964,6 +1011,7 @@ Public Class SBR015Service : Implements IDisposable
         '打率データがない場合終了する
         If tbl.Rows.Count = 0 Then
             Me._MessageProvider("E0042").Show()
+            cr.Dispose()
             Return False
         End If
         ' Starting Ritu at 0 is harmless. If the first rate is 0, the comparison is false, but
@@ -1047,13 +1095,14 @@ Public Class SBR015Service : Implements IDisposable
         ws.dtSBR014.Merge(sortView1.ToTable)
         cr.SetDataSource(ws)
         NCCommon.SetFormulaFieldsText(cr, "規定打席", KiteiDaseki)
-        Dim frm As New AbsReportPreview
-        With frm
-            .Text = "打撃・守備の記録（全試合の個人成績）"
-            ._cr = cr
-            ._pdfFileName = "打撃・守備の記録（全試合の個人成績）"
-            .ShowDialog()
-        End With
+        Using frm As New AbsReportPreview
+            With frm
+                .Text = "打撃・守備の記録（全試合の個人成績）"
+                ._cr = cr
+                ._pdfFileName = "打撃・守備の記録（全試合の個人成績）"
+                .ShowDialog()
+            End With
+        End Using
         cr.Dispose()
         Return True
     End Function
@@ -1086,6 +1135,7 @@ Public Class SBR015Service : Implements IDisposable
         tbl = sortView.ToTable
         If tbl.Rows.Count = 0 Then
             Me._MessageProvider("E0042").Show()
+            cr.Dispose()
             Return False
         End If
 
@@ -1122,13 +1172,14 @@ Public Class SBR015Service : Implements IDisposable
         cr.SetDataSource(ws)
         ' Prints the threshold exactly as the caller passed it in.
         NCCommon.SetFormulaFieldsText(cr, "規定投球イニング", kiteiTokyuInning.ToString)
-        Dim frm As New AbsReportPreview
-        With frm
-            .Text = "投手の記録（全選手の個人成績）"
-            ._cr = cr
-            ._pdfFileName = "投手の記録（全選手の個人成績）"
-            .ShowDialog()
-        End With
+        Using frm As New AbsReportPreview
+            With frm
+                .Text = "投手の記録（全選手の個人成績）"
+                ._cr = cr
+                ._pdfFileName = "投手の記録（全選手の個人成績）"
+                .ShowDialog()
+            End With
+        End Using
 
         cr.Dispose()
         Return True

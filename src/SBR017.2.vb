@@ -11,6 +11,14 @@ Imports SoftBallScore.SoftBallScoreCommonLib.Consts
 Partial Public Class SBR017
     Inherits AbsInputForm
 
+    Private _isExtracting As Boolean = False
+
+    Private Sub SBR017_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        If _isExtracting Then
+            e.Cancel = True
+        End If
+    End Sub
+
     ''' <summary>
     ''' Extracts every new-record item for this run into one table, stamps each row with the txt01
     ''' label and stores the set through deleteInsert inside a transaction. All the work runs on the
@@ -69,6 +77,8 @@ Partial Public Class SBR017
                     End If
                 End If
             End Using
+            Me.btn04.Enabled = False
+            _isExtracting = True
             ' DoEvents here and after each step pumps the message queue so the modeless dialog can
             ' paint while the work blocks the UI thread. It also lets other events of this form
             ' run in the middle of the extraction.
@@ -866,6 +876,9 @@ Partial Public Class SBR017
                 Transaction.Rollback()
             End If
             Me.Cursor = Cursors.Default
+        Finally
+            _isExtracting = False
+            Me.btn04.Enabled = True
         End Try
     End Sub
 

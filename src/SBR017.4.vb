@@ -26,9 +26,15 @@ Partial Public Class SBR017
         ' The trailing "True" marks this new row as editable; the loop below compares that text in
         ' EditItemFlgCol.
         dr.Add(New Object() {kbn, itemId, item, "", "", "", "", "", "", "", txt01.Value, "True"})
-        ' Empty 試合番号 becomes 0 and is typed Int16 so the sort is numeric: "10", "9" and "" order
-        ' as 10, 9, 0 under DESC, where text order would put "9" first.
-        dt.Columns.Add("試合番号_NUM", System.Type.GetType("System.Int16"), "IIf(LEN(試合番号) = 0, 0, 試合番号)")
+        ' Empty 試合番号, or text that is not a whole number, becomes 0; the key is numeric so the
+        ' sort is numeric: "10", "9" and "" order as 10, 9, 0 under DESC, where text order would
+        ' put "9" first.
+        dt.Columns.Add("試合番号_NUM", GetType(System.Int32))
+        For Each row As DataRow In dt.Rows
+            Dim num As Integer = 0
+            Integer.TryParse(row("試合番号").ToString, num)
+            row("試合番号_NUM") = num
+        Next
 
         Dim dv As DataView = dt.DefaultView
         dv.Sort = "項目ID, 試合番号_NUM DESC"

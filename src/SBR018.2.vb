@@ -440,10 +440,15 @@ Partial Public Class SBR018
             .Add(kbn, itemId, item, "", "", "", "", "", "", "", "")
         End With
 
-        ' This builds a numeric sort key from the game number. Empty text becomes 0; other text is
-        ' converted to Int16, so 試合番号 must be digits within Int16 range, up to 32767. A numeric
+        ' This builds a numeric sort key from the game number. Empty text, or text that is not a
+        ' whole number, becomes 0; other text is converted to Integer. A numeric
         ' key orders 10 before 9, which a text sort would not.
-        dt.Columns.Add("試合番号_NUM", GetType(System.Int16), "IIf(LEN(試合番号) = 0, 0, 試合番号)")
+        dt.Columns.Add("試合番号_NUM", GetType(System.Int32))
+        For Each row As DataRow In dt.Rows
+            Dim num As Integer = 0
+            Integer.TryParse(row("試合番号").ToString, num)
+            row("試合番号_NUM") = num
+        Next
 
         Dim view As DataView = dt.DefaultView
         ' Rows are grouped by 項目ID, and within an item they run from the highest game number down.

@@ -145,6 +145,9 @@ Partial Public Class SBR018
                                     intTrucking3 += 1
                                 End If
                             Catch ex As Exception
+                                If dtGame.Rows.Count > intTrucking Then dtGame.Rows.RemoveAt(intTrucking)
+                                If dtRecord.Rows.Count > intTrucking2 Then dtRecord.Rows.RemoveAt(intTrucking2)
+                                If dtEND.Rows.Count > intTrucking3 Then dtEND.Rows.RemoveAt(intTrucking3)
                                 MsgBox((i + 2).ToString & "行目：" & ex.Message.ToString, MsgBoxStyle.Exclamation)
                             End Try
                         Next

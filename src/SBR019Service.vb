@@ -67,6 +67,7 @@ Public Class SBR019Service
         If dtTotalRecord.Rows.Count = 0 Then
             Dim msg = _MessageProvider("E0042")
             msg.Show()
+            cr.Dispose()
             Return False
         Else
             ' 成績取得前の初期処理
@@ -172,6 +173,7 @@ Public Class SBR019Service
             ' then.
             .ShowDialog()
         End With
+        frm.Dispose()
 
         ' The report is disposed only after the preview closes, because the preview holds it until
         ' that point.
@@ -226,6 +228,7 @@ Public Class SBR019Service
         If dtTotalRecord.Rows.Count = 0 Then
             Dim msg = _MessageProvider("E0042")
             msg.Show()
+            cr.Dispose()
             Return False
         Else
             ' 成績取得前の初期処理
@@ -308,6 +311,7 @@ Public Class SBR019Service
             ._pdfFileName = "投手の記録（個人の通算成績）"
             .ShowDialog()
         End With
+        frm.Dispose()
 
         cr.Dispose()
         Return True

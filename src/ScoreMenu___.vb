@@ -16,8 +16,8 @@ Public Class ScoreMenu_初期
 
     Public Const SMTO_NORMAL As Integer = &H0&
 
-    Private HWND_BROADCAST As IntPtr
-    Private WM_SETTINGCHANGE As Integer
+    Private HWND_BROADCAST As IntPtr = New IntPtr(&HFFFF)
+    Private WM_SETTINGCHANGE As Integer = &H1A
     Public dwReturnValue As Integer
 
     ''' <summary>
@@ -309,6 +309,7 @@ Public Class ScoreMenu_初期
     Private Sub bgWorker_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles bgWorker.DoWork
 
         Dim rpt As ReportClass = New SBR004Report
+        rpt.Dispose()
 
     End Sub
 
@@ -320,7 +321,7 @@ Public Class ScoreMenu_初期
         ' For example, SystemDrive "C:" gives "C:\TEMP".
         Dim Temp_Path As String = TempPath & "\" & tmpRootName
 
-        Dim regkey As RegistryKey
+        Dim regkey As RegistryKey = Nothing
         ' TEMP and TMP each get their own Try, so a failure on one still lets the other be
         ' changed. If a value is missing, ToString on Nothing throws and that variable is left as
         ' it was.
@@ -329,7 +330,7 @@ Public Class ScoreMenu_初期
             regkey = Registry.CurrentUser.OpenSubKey(Regkey_Name, True)
 
             ' バックアップ
-            _originalTemp_Path = regkey.GetValue("TEMP").ToString
+            _originalTemp_Path = regkey.GetValue("TEMP", Nothing, RegistryValueOptions.DoNotExpandEnvironmentNames).ToString
 
             '' ディレクトリ
             If Directory.Exists(Temp_Path) Then
@@ -341,18 +342,19 @@ Public Class ScoreMenu_初期
             ' 設定
             regkey.SetValue("TEMP", Temp_Path)
 
-            regkey.Close()
         Catch ex As Exception
 
+        Finally
+            If regkey IsNot Nothing Then regkey.Close()
         End Try
 
-        Dim regkey2 As RegistryKey
+        Dim regkey2 As RegistryKey = Nothing
         Try
             ' 環境変数TMPの変更
             regkey2 = Registry.CurrentUser.OpenSubKey(Regkey_Name, True)
 
             ' バックアップ
-            _originalTmp_Path = regkey2.GetValue("TMP").ToString
+            _originalTmp_Path = regkey2.GetValue("TMP", Nothing, RegistryValueOptions.DoNotExpandEnvironmentNames).ToString
 
             '' ディレクトリ
             If Directory.Exists(Temp_Path) Then
@@ -364,9 +366,10 @@ Public Class ScoreMenu_初期
             ' 設定
             regkey2.SetValue("TMP", Temp_Path)
 
-            regkey2.Close()
         Catch ex As Exception
 
+        Finally
+            If regkey2 IsNot Nothing Then regkey2.Close()
         End Try
 
         ' 変更をシステムに通知
@@ -379,21 +382,22 @@ Public Class ScoreMenu_初期
 
     Private Sub RestoreTemporary_Folder()
 
-        Dim regkey As RegistryKey
-        ' SetValue throws on a Nothing value, so if a backup was never taken the restore is
-        ' dropped by the catch.
+        Dim regkey As RegistryKey = Nothing
+        ' SetValue throws on a Nothing value, so a variable whose backup was never taken is
+        ' skipped.
         Try
 
             ' 環境変数の変更
             regkey = Registry.CurrentUser.OpenSubKey(Regkey_Name, True)
 
             ' 環境変数へバックアップからの復旧処理
-            regkey.SetValue("TEMP", _originalTemp_Path)
-            regkey.SetValue("TMP", _originalTmp_Path)
+            If _originalTemp_Path IsNot Nothing Then regkey.SetValue("TEMP", _originalTemp_Path, RegistryValueKind.ExpandString)
+            If _originalTmp_Path IsNot Nothing Then regkey.SetValue("TMP", _originalTmp_Path, RegistryValueKind.ExpandString)
 
-            regkey.Close()
         Catch ex As Exception
 
+        Finally
+            If regkey IsNot Nothing Then regkey.Close()
         End Try
 
         ' 変更をシステムに通知

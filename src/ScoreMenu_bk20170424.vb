@@ -45,8 +45,8 @@ Public Class ScoreMenu_bk20170424
     ByVal lParam As System.String) As System.IntPtr
 
     '変数宣言 2016/10/19
-    Dim HWND_BROADCAST As IntPtr
-    Dim WM_SETTINGCHANGE As Integer
+    Dim HWND_BROADCAST As IntPtr = New IntPtr(&HFFFF)
+    Dim WM_SETTINGCHANGE As Integer = &H1A
     Public dwReturnValue As Integer
 
 
@@ -272,6 +272,7 @@ Public Class ScoreMenu_bk20170424
 
     Private Sub bgWorker_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles bgWorker.DoWork
         Dim report As ReportClass = New SBR004Report
+        report.Dispose()
     End Sub
 
     ''' <summary>
@@ -292,12 +293,13 @@ Public Class ScoreMenu_bk20170424
         Dim tmpPath As String = drive & "\" & "TEMP"
 
         'システム環境変数TEMP取得/セット処理
+        Dim rKey As RegistryKey = Nothing
         Try
             'Registry Keyを取得し変更処理を可能にする
-            Dim rKey As RegistryKey = Registry.CurrentUser.OpenSubKey(Regkey_Name, True)
+            rKey = Registry.CurrentUser.OpenSubKey(Regkey_Name, True)
 
             '現在値であるシステム環境変数TEMPを取得しておく
-            _originalTemp_Path = rKey.GetValue("TEMP").ToString()
+            _originalTemp_Path = rKey.GetValue("TEMP", Nothing, RegistryValueOptions.DoNotExpandEnvironmentNames).ToString()
 
             'システム環境変数TEMPのディレクトリーが存在しないのであればディレクトリー作成
             If Directory.Exists(tmpPath) Then
@@ -308,18 +310,19 @@ Public Class ScoreMenu_bk20170424
             'システム環境変数TEMPのパスを変更する
             rKey.SetValue("TEMP", tmpPath)
 
-            rKey.Close()
         Catch e As Exception
 
+        Finally
+            If rKey IsNot Nothing Then rKey.Close()
         End Try
 
         'システム環境変数TMP取得/セット処理
         Try
             'Registry Keyを取得し変更処理を可能にする
-            Dim rKey As RegistryKey = Registry.CurrentUser.OpenSubKey(Regkey_Name, True)
+            rKey = Registry.CurrentUser.OpenSubKey(Regkey_Name, True)
 
             '現在値であるシステム環境変数TMPを取得しておく
-            _originalTmp_Path = rKey.GetValue("TMP").ToString()
+            _originalTmp_Path = rKey.GetValue("TMP", Nothing, RegistryValueOptions.DoNotExpandEnvironmentNames).ToString()
 
             'システム環境変数TMPのディレクトリーが存在しないのであればディレクトリー作成
             If Directory.Exists(tmpPath) Then
@@ -330,9 +333,10 @@ Public Class ScoreMenu_bk20170424
             'システム環境変数TMPのパスを変更する
             rKey.SetValue("TMP", tmpPath)
 
-            rKey.Close()
         Catch e As Exception
 
+        Finally
+            If rKey IsNot Nothing Then rKey.Close()
         End Try
 
         'システム環境変数ブロードキャスト
@@ -344,27 +348,29 @@ Public Class ScoreMenu_bk20170424
     End Sub
 
     ''' <summary>
-    ''' Call this only after SetTemporary_Folder has stored both originals. Otherwise the saved
-    ''' fields hold whatever they had before, and any exception from the writes is swallowed.
+    ''' Call this only after SetTemporary_Folder. A variable whose original was never stored is
+    ''' left as it is, and any exception from the writes is swallowed.
     ''' </summary>
     Private Sub RestoreTemporary_Folder()
         '変数宣言 2016/10/20
         Dim lpdwResult As IntPtr
 
         '変更されたシステム環境変数TEMP/TMPを元に戻す-------------------------------------------------
+        Dim rKey As RegistryKey = Nothing
         Try
             'Registry Keyを取得し変更処理を可能にする
-            Dim rKey As RegistryKey = Registry.CurrentUser.OpenSubKey(Regkey_Name, True)
+            rKey = Registry.CurrentUser.OpenSubKey(Regkey_Name, True)
 
             'システム環境変数TEMPのパスを元に戻す
-            rKey.SetValue("TEMP", _originalTemp_Path)
+            If _originalTemp_Path IsNot Nothing Then rKey.SetValue("TEMP", _originalTemp_Path, RegistryValueKind.ExpandString)
 
             'システム環境変数TMPのパスを元に戻す
-            rKey.SetValue("TMP", _originalTmp_Path)
+            If _originalTmp_Path IsNot Nothing Then rKey.SetValue("TMP", _originalTmp_Path, RegistryValueKind.ExpandString)
 
-            rKey.Close()
         Catch e As Exception
 
+        Finally
+            If rKey IsNot Nothing Then rKey.Close()
         End Try
 
         'システム環境変数ブロードキャスト
@@ -500,16 +506,19 @@ Public Class ScoreMenu_bk20170424
             g.Dispose()
         End If
 
+        Dim oldImage As Image = SplitContainer1.Panel2.BackgroundImage
         SplitContainer1.Panel2.BackgroundImage = map 'ビットマップを背景にする
+        If oldImage IsNot Nothing Then oldImage.Dispose()
         Me.SetStyle(ControlStyles.ResizeRedraw, True)
         Me.SetStyle(ControlStyles.Opaque, True)
 
     End Sub
 
     ''' <summary>
-    ''' The base OnResize is not called, so this form never raises its Resize event.
+    ''' The base OnResize is called, so layout runs and the Resize event is raised.
     ''' </summary>
     Protected Overrides Sub OnResize(ByVal e As System.EventArgs)
+        MyBase.OnResize(e)
 
     End Sub
 

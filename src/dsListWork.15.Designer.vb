@@ -609,7 +609,7 @@ Partial Public Class dsListWork
             MyBase.Columns.Add(Me.columnDUMMY)
             Me.column見出1 = New Global.System.Data.DataColumn("見出1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.column見出1)
-            Me.column被犠牲打フライ.Caption = "非犠牲打(バント)"
+            Me.column被犠牲打フライ.Caption = "被犠牲打(フライ)"
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _

@@ -41,4 +41,10 @@ Public Class frmSplash
 		Me.Text = "Windmill 起動中・・・"
 	End Sub
 
+	Private Sub frmSplash_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+		Dim img As System.Drawing.Image = Me.PictureBox1.Image
+		Me.PictureBox1.Image = Nothing
+		If img IsNot Nothing Then img.Dispose()
+	End Sub
+
 End Class

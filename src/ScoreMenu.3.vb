@@ -559,6 +559,7 @@ Partial Public Class ScoreMenu
 
     Private Sub bgWorker_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles bgWorker.DoWork
         Dim report As CrystalDecisions.CrystalReports.Engine.ReportClass = New SBR004Report
+        report.Dispose()
     End Sub
 
     Private Sub btn105_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn105.Click

@@ -23,8 +23,8 @@ Public Class ScoreMenu_bk_checkバージョン
     End Function
 
     Public Const SMTO_NORMAL As Integer = &H0
-    Dim HWND_BROADCAST As IntPtr
-    Dim WM_SETTINGCHANGE As Int32
+    Dim HWND_BROADCAST As IntPtr = New IntPtr(&HFFFF)
+    Dim WM_SETTINGCHANGE As Int32 = &H1A
     Public dwReturnValue As Integer
 
     Private _originalTemp_Path As String
@@ -266,6 +266,7 @@ Public Class ScoreMenu_bk_checkバージョン
     Private Sub bgWorker_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles bgWorker.DoWork
         Dim report As CrystalDecisions.CrystalReports.Engine.ReportClass
         report = New SBR004Report
+        report.Dispose()
 
     End Sub
     ''' <summary>
@@ -280,10 +281,11 @@ Public Class ScoreMenu_bk_checkバージョン
         Dim strSystemDrive As String = Environment.GetEnvironmentVariable("SystemDrive")
         Dim strTempDirName As String = "TEMP"
         Dim path As String = strSystemDrive & "\" & strTempDirName
+        Dim regkey As RegistryKey = Nothing
 
         Try
-            Dim regkey As RegistryKey = Registry.CurrentUser.OpenSubKey(Regkey_Name, True)
-            Me._originalTemp_Path = regkey.GetValue("TEMP").ToString
+            regkey = Registry.CurrentUser.OpenSubKey(Regkey_Name, True)
+            Me._originalTemp_Path = regkey.GetValue("TEMP", Nothing, RegistryValueOptions.DoNotExpandEnvironmentNames).ToString
             If System.IO.Directory.Exists(path) Then
             Else
                 System.IO.Directory.CreateDirectory(path)
@@ -293,11 +295,13 @@ Public Class ScoreMenu_bk_checkバージョン
             regkey.Close()
             regkey = Nothing
         Catch e As Exception
+        Finally
+            If regkey IsNot Nothing Then regkey.Close()
         End Try
 
         Try
-            Dim regkey As RegistryKey = Registry.CurrentUser.OpenSubKey(Regkey_Name, True)
-            Me._originalTmp_Path = regkey.GetValue("TMP").ToString
+            regkey = Registry.CurrentUser.OpenSubKey(Regkey_Name, True)
+            Me._originalTmp_Path = regkey.GetValue("TMP", Nothing, RegistryValueOptions.DoNotExpandEnvironmentNames).ToString
 
             If System.IO.Directory.Exists(path) Then
             Else
@@ -307,6 +311,8 @@ Public Class ScoreMenu_bk_checkバージョン
             regkey.Close()
             regkey = Nothing
         Catch e As Exception
+        Finally
+            If regkey IsNot Nothing Then regkey.Close()
         End Try
 
         returnValue = SendMessage(HWND_BROADCAST, WM_SETTINGCHANGE, 0, Regkey_Name)
@@ -324,22 +330,24 @@ Public Class ScoreMenu_bk_checkバージョン
     End Sub
 
     ''' <summary>
-    ''' Writes back the values saved by SetTemporary_Folder, so it must run after it. A Nothing
-    ''' saved path makes SetValue throw, and the error is swallowed. When TEMP is the Nothing one,
-    ''' TMP is not restored either.
+    ''' Writes back the values saved by SetTemporary_Folder, so it must run after it. A variable
+    ''' whose saved path is Nothing is left as it is.
     ''' </summary>
     Private Sub RestoreTemporary_Folder()
 
         Dim returnValue As IntPtr
+        Dim regkey As RegistryKey = Nothing
 
         Try
-            Dim regkey As RegistryKey = Registry.CurrentUser.OpenSubKey(Regkey_Name, True)
-            regkey.SetValue("TEMP", Me._originalTemp_Path)
-            regkey.SetValue("TMP", Me._originalTmp_Path)
+            regkey = Registry.CurrentUser.OpenSubKey(Regkey_Name, True)
+            If Me._originalTemp_Path IsNot Nothing Then regkey.SetValue("TEMP", Me._originalTemp_Path, RegistryValueKind.ExpandString)
+            If Me._originalTmp_Path IsNot Nothing Then regkey.SetValue("TMP", Me._originalTmp_Path, RegistryValueKind.ExpandString)
 
             regkey.Close()
             regkey = Nothing
         Catch e As Exception
+        Finally
+            If regkey IsNot Nothing Then regkey.Close()
         End Try
 
         returnValue = SendMessage(HWND_BROADCAST, WM_SETTINGCHANGE, 0, Regkey_Name)
@@ -577,17 +585,19 @@ Public Class ScoreMenu_bk_checkバージョン
         End If
 
 
+        Dim oldImage As Image = Me.SplitContainer1.Panel2.BackgroundImage
         Me.SplitContainer1.Panel2.BackgroundImage = newImage
+        If oldImage IsNot Nothing Then oldImage.Dispose()
         Me.SetStyle(ControlStyles.ResizeRedraw, True)
         Me.SetStyle(ControlStyles.Opaque, True)
 
 
     End Sub
     ''' <summary>
-    ''' Base OnResize is not called, so the form's Resize event is not raised. The ResizeRedraw
-    ''' style set in COLOR_CREATE also does not trigger a repaint from here.
+    ''' Base OnResize is called, so layout runs and the Resize event is raised.
     ''' </summary>
     Protected Overrides Sub OnResize(ByVal e As EventArgs)
+        MyBase.OnResize(e)
     End Sub
 
 

@@ -117,6 +117,21 @@ Public Class RecordsTests
     End Sub
 
     <Fact>
+    Public Sub AValueTypedIntoAnAddedRowIsSavedByUpdate()
+        Using form As New SoftBallScore.SBR017()
+            form.Show()
+            Extract(form)
+            ' 最多打点数(個人・1試合)を追加: the new row follows the extracted 302 row; 5 is typed into it.
+            Dim spd03 As NC.Fx.Windows.Forms.FxSpread.FxSpread = Find(Of NC.Fx.Windows.Forms.FxSpread.FxSpread)(form, "spd03")
+            spd03.ContextMenuStrip.Items("ToolStripMenuItem22").PerformClick()
+            spd03.Cells(RecordOf(spd03, "302") + 1, "記録").Value = "5"
+            Find(Of FxButton)(form, "btnAdd").PerformClick()
+        End Using
+
+        Assert.Equal("3,5", Convert.ToString(Scalar("SELECT group_concat(記録表示) FROM (SELECT 記録表示 FROM Ｔ記録今回 WHERE 項目ＩＤ = 302 ORDER BY 記録表示)")))
+    End Sub
+
+    <Fact>
     Public Sub PrintHandsTheReportTheStoredRecords()
         Dim reportName As String = Nothing
         Dim tables As List(Of DataTable) = Nothing

@@ -180,4 +180,16 @@ Public Class RecordsTests
         Assert.Equal(3L, Convert.ToInt64(Scalar("SELECT COUNT(*) FROM Ｔ記録新")))
     End Sub
 
+    <Fact>
+    Public Sub ARowIsAddedAfterAGameNumberTypedInFullWidthDigits()
+        Scalar("INSERT INTO Ｔ記録新(区分, 項目ＩＤ, 項目, 記録表示, 試合番号, チーム名１, 年度) VALUES (3, 302, '最多打点数(個人・1試合)', '5', 5, '山田（Ａチーム）', '2023')")
+        Using form As New SoftBallScore.SBR018()
+            form.Show()
+            Dim spd03 As NC.Fx.Windows.Forms.FxSpread.FxSpread = Find(Of NC.Fx.Windows.Forms.FxSpread.FxSpread)(form, "spd03")
+            spd03.Cells(RecordOf(spd03, "302"), "試合番号").Value = "１２"
+            spd03.ContextMenuStrip.Items("ToolStripMenuItem22").PerformClick()
+            Assert.Equal(2, Enumerable.Range(0, spd03.Rows.Count - 1).Count(Function(i) spd03.Cells(i, "項目ID").Value.ToString = "302"))
+        End Using
+    End Sub
+
 End Class

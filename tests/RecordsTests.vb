@@ -90,6 +90,18 @@ Public Class RecordsTests
     End Sub
 
     <Fact>
+    Public Sub AClickOnTheButtonDuringTheExtractionStartsNoSecondRun()
+        Using form As New SoftBallScore.SBR017()
+            form.Show()
+            ' The second click waits in the message queue, which the extraction pumps.
+            form.BeginInvoke(New MethodInvoker(Sub() Find(Of FxButton)(form, "btn04").PerformClick()))
+            Extract(form)
+        End Using
+
+        Assert.Equal(1, FxMessage.ShownMessages.Cast(Of FxMessage)().Count(Function(m) m.Id = "Q1016"))
+    End Sub
+
+    <Fact>
     Public Sub RowsAddedAndDeletedInTheGridsAreSavedByUpdate()
         Using form As New SoftBallScore.SBR017()
             form.Show()

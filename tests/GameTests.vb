@@ -181,8 +181,11 @@ Public Class GameTests
 
     <Fact>
     Public Sub BattingOrderIsSavedAndReloadedForUpdate()
-        _db.Execute("INSERT INTO 試合情報(試合番号, 試合日, 先攻チーム番号, 後攻チーム番号) VALUES (6, '2024-05-01 00:00:00', 1, 2)")
+        _db.Execute("INSERT INTO 試合情報(試合番号, 試合日, 先攻チーム番号, 後攻チーム番号, 球審) VALUES (6, '2024-05-01 00:00:00', 1, 2, '佐々木')")
         _db.Execute("INSERT INTO 選手(チーム番号, 背番号, 選手名) VALUES (1, '7', '佐藤')")
+        ' Two umpires: the game's is not the last by name, and its reading goes with the order.
+        _db.Execute("INSERT INTO 審判記録員(区分, 審判・記録員名, 仮名) VALUES (1, '佐々木', 'ササキ')")
+        _db.Execute("INSERT INTO 審判記録員(区分, 審判・記録員名, 仮名) VALUES (1, '田中', 'タナカ')")
         Using form As New SoftBallScore.SBE006A(6)
             form.Show()
             Dim spd01 = Find(Of NC.Fx.Windows.Forms.FxSpread.FxSpread)(form, "spd01")
@@ -195,6 +198,7 @@ Public Class GameTests
         Assert.False(Shown("E9011"))
         Assert.Equal("山田", Convert.ToString(_db.Scalar("SELECT 先氏名１ FROM Ｔ打順表 WHERE 試合番号 = 6")))
         Assert.Equal("佐藤", Convert.ToString(_db.Scalar("SELECT 先氏名１１ FROM Ｔ打順表 WHERE 試合番号 = 6")))
+        Assert.Equal("ササキ", Convert.ToString(_db.Scalar("SELECT 球審仮名 FROM Ｔ打順表 WHERE 試合番号 = 6")))
 
         ' Opened again, the screen shows the stored order, and 更新 keeps it.
         Using form As New SoftBallScore.SBE006A(6)

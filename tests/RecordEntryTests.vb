@@ -106,6 +106,13 @@ Public Class RecordEntryTests
             Assert.NotNull(refusal)
             Assert.Contains("先攻チーム: 刺殺数", refusal.Text)
             Assert.Equal("Ｘ", Convert.ToString(_db.Scalar("SELECT チェック FROM 試合情報 WHERE 試合番号 = 1")))
+
+            ' With no win or loss entered either, the refusal still stands over the no-winner warning.
+            _db.Execute("UPDATE 選手成績 SET 三塁打 = 0, 二塁打 = 0")
+            FxMessage.ShownMessages.Clear()
+            Find(Of FxButton)(form, "btn13").PerformClick()
+            Assert.NotNull(Shown("E9101"))
+            Assert.Equal("Ｘ", Convert.ToString(_db.Scalar("SELECT チェック FROM 試合情報 WHERE 試合番号 = 1")))
         End Using
     End Sub
 

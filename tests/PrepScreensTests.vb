@@ -313,6 +313,44 @@ Public Class PrepScreensTests
     End Sub
 
     <Fact>
+    Public Sub EmptyGameCountIsRefusedWithItsMessageAndErrorColour()
+        Using f As New SoftBallScore.SBE001()
+            f.Show()
+            FillTournament(f, "春季大会")
+            SetText(f, "txt03", "")
+            Press(f, Keys.F9)
+            Dim txt03 As FxTextBox = Find(Of FxTextBox)(f, "txt03")
+            Assert.Equal(FxErrorMarker.ErrorBackColor, txt03.BackColor)
+            Assert.Equal("1以上の値を入力してください。", ToolTipOf(txt03))
+        End Using
+        Assert.Empty(Rows("SELECT * FROM 大会名"))
+    End Sub
+
+    <Fact>
+    Public Sub EmptiedRequiredAtBatsIsWorkedOutAgainFromGameCountAndBase()
+        Using f As New SoftBallScore.SBE001()
+            f.Show()
+            FillTournament(f, "春季大会")
+            SetText(f, "txt04", "")
+            Press(f, Keys.F9)
+        End Using
+        ' 9 games × the batting base 2.4, rounded.
+        Assert.Equal({"春季大会/9/22"}, Rows("SELECT 大会名, 試合数, 規定打席 FROM 大会名"))
+    End Sub
+
+    <Fact>
+    Public Sub FirstGameOfTheKindWithNoRowsIsAdded()
+        Using f As New SoftBallScore.SBE009()
+            f.Show()
+            Find(Of FxComboBox)(f, "cmb01").SelectedIndex = 1
+            SetText(f, "txt01", "1")
+            SetText(f, "txt02", "第１試合")
+            Press(f, Keys.F9)
+        End Using
+        Assert.Equal({"第１試合/1"}, Rows("SELECT ｎ回戦, 表示順 FROM Ｔｎ回戦 WHERE 区分 = '1'"))
+    End Sub
+
+    <Fact>
     Public Sub RoundKindNotChosenIsRefusedWithItsMessageAndErrorColour()
         Using f As New SoftBallScore.SBE009()
             f.Show()

@@ -118,4 +118,26 @@ Public Class TeamPlayerTests
         Assert.Equal("", Convert.ToString(Scalar("SELECT ifnull(仮名, '') FROM 選手 WHERE チーム番号 = 4 AND 背番号 = '11'")))
     End Sub
 
+    <Fact>
+    Public Sub RenamingPlayer0WritesHistoryForPlayer0Only()
+        Scalar("INSERT INTO チーム(チーム番号, チーム名) VALUES (4, 'Ｃチーム')")
+        Using players As New SoftBallScore.SBE005("4", "Ｃチーム")
+            players.Show()
+            AddPlayer(players, "0", "山田", "101")
+            AddPlayer(players, "00", "田中", "102")
+        End Using
+        Scalar("INSERT INTO 試合情報(試合番号, 先攻チーム番号) VALUES (1, 4)")
+        Scalar("INSERT INTO 選手成績(区分, チーム番号, 試合番号, 試合日, 背番号) VALUES (1, 4, 1, '2024/05/01', '0'), (1, 4, 1, '2024/05/01', '00')")
+
+        Using players As New SoftBallScore.SBE005("4", "Ｃチーム")
+            players.Show()
+            Find(Of NC.Fx.Windows.Forms.FxSpread.FxSpread)(players, "spd01").Select(1, 1)
+            Find(Of FxTextBox)(players, "txt01").Value = "0"
+            Find(Of FxTextBox)(players, "txt02").Value = "山田一郎"
+            Find(Of FxTextBox)(players, "txt04").Value = "101"
+            Find(Of FxButton)(players, "btnModify").PerformClick()
+        End Using
+        Assert.Equal("0:山田>山田一郎", Convert.ToString(Scalar("SELECT group_concat(前背番号 || ':' || 前選手名 || '>' || 後選手名, ' ; ') FROM 通算成績履歴")))
+    End Sub
+
 End Class

@@ -22,11 +22,13 @@ Public Class StartupTests
     Public Sub Login_RunsItsUpgradeStepsAndLoadsTheTeamList()
         _db.Execute("INSERT INTO チーム (チーム番号, チーム名) VALUES (1, '赤組'), (2, '白組');" &
                     "INSERT INTO 大会名 (大会名) VALUES ('春季大会');" &
-                    "DROP TABLE リアルタイム成績種別")
+                    "DROP TABLE リアルタイム成績種別;" &
+                    "ALTER TABLE 速報 DROP COLUMN 後失策")
         Using login As New Login()
             login.Show()
             Application.DoEvents()
             Assert.Equal(125L, _db.Scalar("SELECT COUNT(*) FROM リアルタイム成績種別"))
+            Assert.Equal(1L, _db.Scalar("SELECT COUNT(*) FROM pragma_table_info('速報') WHERE name = '後失策'"))
             Assert.Equal(2, login.cmb01.Items.Count)
             Assert.True(login.rbt02.Visible)
             Assert.Equal("春季大会", login.txt01.Value)

@@ -739,7 +739,7 @@ Partial Class SBE006
         acMappingCell_SP50.VisitedLinkColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(128, Byte), Integer))
         acMappingCell_SP51.BackColor = System.Drawing.Color.FromArgb(CType(CType(78, Byte), Integer), CType(CType(125, Byte), Integer), CType(CType(214, Byte), Integer))
         acMappingCell_SP51.Column = 2
-        acMappingCell_SP51.ColumnSpan = 13
+        acMappingCell_SP51.ColumnSpan = 14
         acMappingCell_SP51.ForeColor = System.Drawing.Color.White
         acMappingCell_SP51.LinkColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(255, Byte), Integer))
         acMappingCell_SP51.Row = 0

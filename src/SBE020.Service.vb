@@ -351,6 +351,7 @@ Public Class SBE020Service
                     ._pdfFileName = "リアルタイム試合結果"
                     .ShowDialog()
                 End With
+                rep.Dispose()
                 ' ShowDialog is modal, so cr is disposed only after the preview window closes.
                 cr.Dispose()
                 os.Dispose()

@@ -178,6 +178,7 @@ Public Class SBR016Service
             ._pdfFileName = "今回の記録"
             .ShowDialog()
         End With
+        frm.Dispose()
         ' The preview is modal, so the report is disposed only after the window closes.
         rptMatch.Dispose()
 
@@ -354,6 +355,7 @@ Public Class SBR016Service
                 ._pdfFileName = "新記録"
                 .ShowDialog()
             End With
+            frm.Dispose()
             rptMatch.Dispose()
         Else
             Try

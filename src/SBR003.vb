@@ -561,7 +561,7 @@ Public Class SBR003
         Dim dt As DataTable
 
         dt = spd02.MappingProvider("GameInfoList").ExportDataTable()
-        If IsNothing(dt) = False Then
+        If IsNothing(dt) = False AndAlso dt.Rows.Count > 0 Then
 
             ' Redraw is turned off while every row is rewritten, then turned back on.
             spd02.AutoRedraw = False
@@ -570,11 +570,11 @@ Public Class SBR003
             ' every row is cleared; otherwise every row is ticked.
             If spd02.Cells(1, 0).Value.ToString = "True" Then
                 For i As Integer = 1 To spd02.Rows.Count - 1
-                    spd02.Cells(i, 0).Value = "0"
+                    spd02.Cells(i, 0).Value = False
                 Next
             Else
                 For i As Integer = 1 To spd02.Rows.Count - 1
-                    spd02.Cells(i, 0).Value = "1"
+                    spd02.Cells(i, 0).Value = True
                 Next
             End If
 

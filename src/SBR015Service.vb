@@ -51,7 +51,7 @@ Public Class SBR015Service : Implements IDisposable
         ' tables.
         Dim cr As CrystalDecisions.CrystalReports.Engine.ReportClass
         Dim ws As New dsListWork
-        Dim tqwd As DataTable = Nothing
+        Dim tbl As DataTable = Nothing
         Dim _TEAM As DataTable = Nothing
         If (ENGLISH = True) Then
             cr = New SBR915_01Report()
@@ -60,10 +60,10 @@ Public Class SBR015Service : Implements IDisposable
         End If
 
         '打撃・守備情報取得（チーム別)
-        tqwd = GetDagekiSyubi_Team(TeamNo)
+        tbl = GetDagekiSyubi_Team(TeamNo)
         ' An empty stats result shows E0042 and returns False, which callers receive as the
         ' cancelled result.
-        If tqwd.Rows.Count = 0 Then
+        If tbl.Rows.Count = 0 Then
             Me._MessageProvider("E0042").Show()
             cr.Dispose()
             Return False
@@ -80,13 +80,13 @@ Public Class SBR015Service : Implements IDisposable
         Dim taikaiData As DataTable = GetTaikaimeiData()
         ' Numeric copy of 背番号, used only as a sort key. Columns.Add throws if the table
         ' already has a column with this name.
-        tqwd.Columns.Add("背番号数値", System.Type.GetType("System.Int16"))
+        tbl.Columns.Add("背番号数値", System.Type.GetType("System.Int16"))
         Dim teamCount As DataTable
         Dim personalCount As DataTable
         Dim positionList As DataTable
         Dim uchikata As DataTable
-        For i As Integer = 0 To tqwd.Rows.Count - 1
-            tqwd.Rows(i).Item("大会名") = strTaikai
+        For i As Integer = 0 To tbl.Rows.Count - 1
+            tbl.Rows(i).Item("大会名") = strTaikai
             '*************************************
             '*     英語追加 　　　　　　　       *
             '*************************************
@@ -94,27 +94,27 @@ Public Class SBR015Service : Implements IDisposable
                 ' Overwrites the Japanese tournament name set just above. Row 0 is read
                 ' without a count check; the tournament-name check above passes only when the
                 ' same master table returned a row.
-                tqwd.Rows(i).Item("大会名") = taikaiData.Rows(0).Item("大会名英語表記").ToString
+                tbl.Rows(i).Item("大会名") = taikaiData.Rows(0).Item("大会名英語表記").ToString
                 ' Any exception during the team lookup is swallowed, and the row keeps the
                 ' team name the query returned.
                 Try
                     Using dao As New Dao_TEAM
                         ' The lookup is by team name, not number, so it finds a row only if
                         ' the stats row's チーム名 matches the TEAM master exactly.
-                        _TEAM = dao.FillByTeamNM(tqwd.Rows(i).Item("チーム名").ToString)
+                        _TEAM = dao.FillByTeamNM(tbl.Rows(i).Item("チーム名").ToString)
                         If _TEAM Is Nothing OrElse _TEAM.Rows.Count = 0 Then
                             ' A full-width space replaces the Japanese name when no English
                             ' name exists, so the English report does not print Japanese text
                             ' in the team column.
-                            tqwd.Rows(i).Item("チーム名") = "　"
+                            tbl.Rows(i).Item("チーム名") = "　"
                             ' Exit Try jumps past End Try, and the Using block still disposes
                             ' the DAO.
                             Exit Try
                         Else
                             If (String.IsNullOrEmpty(_TEAM.Rows(0).Item("チーム名英語表記").ToString)) = False Then
-                                tqwd.Rows(i).Item("チーム名") = _TEAM.Rows(0).Item("チーム名英語表記").ToString
+                                tbl.Rows(i).Item("チーム名") = _TEAM.Rows(0).Item("チーム名英語表記").ToString
                             Else
-                                tqwd.Rows(i).Item("チーム名") = "　"
+                                tbl.Rows(i).Item("チーム名") = "　"
                             End If
                         End If
                     End Using
@@ -122,53 +122,53 @@ Public Class SBR015Service : Implements IDisposable
                 End Try
             End If
             ' A player with no SENSHU row keeps the 氏名 returned by the stats query.
-            Dim Senshu As DataTable = GetSensyu(Integer.Parse(tqwd.Rows(i).Item("チーム番号").ToString), tqwd.Rows(i).Item("背番号").ToString)
+            Dim Senshu As DataTable = GetSensyu(Integer.Parse(tbl.Rows(i).Item("チーム番号").ToString), tbl.Rows(i).Item("背番号").ToString)
             If Senshu IsNot Nothing AndAlso Senshu.Rows.Count <> 0 Then
                 If (ENGLISH = True) Then
                     ' English names print as FirstName, a space, then LastName, so a player
                     ' with neither prints as a single space.
-                    tqwd.Rows(i).Item("氏名") = Senshu.Rows(0).Item("FirstName").ToString + " " + Senshu.Rows(0).Item("LastName").ToString
+                    tbl.Rows(i).Item("氏名") = Senshu.Rows(0).Item("FirstName").ToString + " " + Senshu.Rows(0).Item("LastName").ToString
                 Else
-                    tqwd.Rows(i).Item("氏名") = Senshu.Rows(0).Item("選手名").ToString
+                    tbl.Rows(i).Item("氏名") = Senshu.Rows(0).Item("選手名").ToString
                 End If
             End If
             ' The team game count is queried once per row, so a team with n listed players
             ' costs n identical queries.
-            teamCount = GetGame_CountByTeam(Integer.Parse(tqwd.Rows(i).Item("チーム番号").ToString))
+            teamCount = GetGame_CountByTeam(Integer.Parse(tbl.Rows(i).Item("チーム番号").ToString))
             If teamCount IsNot Nothing AndAlso teamCount.Rows.Count <> 0 Then
-                tqwd.Rows(i).Item("登録試合数") = teamCount.Rows(0).Item("試合数計").ToString
+                tbl.Rows(i).Item("登録試合数") = teamCount.Rows(0).Item("試合数計").ToString
             End If
             ' 区分 from the row is passed as kbn, whereas the pitching reports always pass 2 for
             ' the same count.
-            personalCount = GetGame_CountByTeam_AND_Personal(Integer.Parse(tqwd.Rows(i).Item("チーム番号").ToString), tqwd.Rows(i).Item("背番号").ToString, Integer.Parse(tqwd.Rows(i).Item("区分").ToString))
+            personalCount = GetGame_CountByTeam_AND_Personal(Integer.Parse(tbl.Rows(i).Item("チーム番号").ToString), tbl.Rows(i).Item("背番号").ToString, Integer.Parse(tbl.Rows(i).Item("区分").ToString))
             If personalCount IsNot Nothing AndAlso personalCount.Rows.Count <> 0 Then
-                tqwd.Rows(i).Item("試合数計") = Integer.Parse(personalCount.Rows(0).Item("試合数").ToString)
+                tbl.Rows(i).Item("試合数計") = Integer.Parse(personalCount.Rows(0).Item("試合数").ToString)
             End If
             ' Cleared first so the appended text starts from empty rather than from the query
             ' value. Each position is appended after a space, then the leading space is
             ' trimmed: "" → " P" → " P 1B" → "P 1B". If no positions are found, the column
             ' stays empty.
-            tqwd.Rows(i).Item("位置") = String.Empty
+            tbl.Rows(i).Item("位置") = String.Empty
             ' getPosition passes 0 where getPosition_And_GameNo passes a real game number.
-            positionList = getPosition(Integer.Parse(tqwd.Rows(i).Item("チーム番号").ToString), tqwd.Rows(i).Item("背番号").ToString)
+            positionList = getPosition(Integer.Parse(tbl.Rows(i).Item("チーム番号").ToString), tbl.Rows(i).Item("背番号").ToString)
             If positionList IsNot Nothing AndAlso positionList.Rows.Count <> 0 Then
                 For kaisu As Integer = 0 To positionList.Rows.Count - 1
-                    tqwd.Rows(i).Item("位置") = tqwd.Rows(i).Item("位置").ToString + " " + positionList.Rows(kaisu).Item("位置").ToString
+                    tbl.Rows(i).Item("位置") = tbl.Rows(i).Item("位置").ToString + " " + positionList.Rows(kaisu).Item("位置").ToString
                 Next
-                tqwd.Rows(i).Item("位置") = Trim(tqwd.Rows(i).Item("位置").ToString)
+                tbl.Rows(i).Item("位置") = Trim(tbl.Rows(i).Item("位置").ToString)
             End If
-            uchikata = GetUchikata(Integer.Parse(tqwd.Rows(i).Item("チーム番号").ToString), tqwd.Rows(i).Item("背番号").ToString)
+            uchikata = GetUchikata(Integer.Parse(tbl.Rows(i).Item("チーム番号").ToString), tbl.Rows(i).Item("背番号").ToString)
             If uchikata IsNot Nothing AndAlso uchikata.Rows.Count > 0 Then
-                tqwd.Rows(i).Item("打方") = uchikata.Rows(0).Item("打方").ToString
+                tbl.Rows(i).Item("打方") = uchikata.Rows(0).Item("打方").ToString
             End If
             ' Sorting the string 背番号 would put "10" before "9"; this numeric copy makes the
             ' sort below give 9 before 10. Integer.Parse throws on an empty or non-numeric
             ' 背番号, and a value outside the Int16 column range fails on assignment; either one
             ' aborts the report.
-            tqwd.Rows(i).Item("背番号数値") = Integer.Parse(tqwd.Rows(i).Item("背番号").ToString)
+            tbl.Rows(i).Item("背番号数値") = Integer.Parse(tbl.Rows(i).Item("背番号").ToString)
         Next
 
-        Dim sortView As DataView = tqwd.DefaultView
+        Dim sortView As DataView = tbl.DefaultView
         ' Sort keys are team, then 成績コード, then numeric jersey number. Each key defaults to
         ' ascending, so stating ASC only on the last one changes nothing.
         sortView.Sort = "チーム番号,成績コード,背番号数値 ASC"
@@ -314,12 +314,12 @@ Public Class SBR015Service : Implements IDisposable
             cr2 = New SBR015_02SUBReport()
         End If
         Dim ws As New dsListWork
-        Dim tqwd As DataTable = Nothing
+        Dim tbl As DataTable = Nothing
         Dim _TEAM As DataTable = Nothing
 
         '打撃・守備情報取得（チーム別)
-        tqwd = GetDagekiSyubi_Team(TeamNo)
-        If tqwd.Rows.Count = 0 Then
+        tbl = GetDagekiSyubi_Team(TeamNo)
+        If tbl.Rows.Count = 0 Then
             Me._MessageProvider("E0042").Show()
             cr.Dispose()
             cr1.Dispose()
@@ -337,71 +337,71 @@ Public Class SBR015Service : Implements IDisposable
         End If
         Dim taikaiData As DataTable = GetTaikaimeiData()
 
-        tqwd.Columns.Add("背番号数値", System.Type.GetType("System.Int16"))
+        tbl.Columns.Add("背番号数値", System.Type.GetType("System.Int16"))
         Dim teamCount As DataTable
         Dim personalCount As DataTable
         Dim Senshu As DataTable = Nothing
         Dim positionList As DataTable
         Dim uchikata As DataTable
-        For i As Integer = 0 To tqwd.Rows.Count - 1
+        For i As Integer = 0 To tbl.Rows.Count - 1
             ' The combined report takes its title from this column, since no タイトル formula
             ' field is set in this method.
-            tqwd.Rows(i).Item("タイトル") = "（チーム全試合）"
-            tqwd.Rows(i).Item("大会名") = strTaikai
+            tbl.Rows(i).Item("タイトル") = "（チーム全試合）"
+            tbl.Rows(i).Item("大会名") = strTaikai
             '*************************************
             '*     英語追加 　　　　　　　       *
             '*************************************
             If (ENGLISH = True) Then
-                tqwd.Rows(i).Item("大会名") = taikaiData.Rows(0).Item("大会名英語表記").ToString
+                tbl.Rows(i).Item("大会名") = taikaiData.Rows(0).Item("大会名英語表記").ToString
                 Try
                     Using dao As New Dao_TEAM
-                        _TEAM = dao.FillByTeamNM(tqwd.Rows(i).Item("チーム名").ToString)
+                        _TEAM = dao.FillByTeamNM(tbl.Rows(i).Item("チーム名").ToString)
                         If _TEAM Is Nothing OrElse _TEAM.Rows.Count = 0 Then
-                            tqwd.Rows(i).Item("チーム名") = "　"
+                            tbl.Rows(i).Item("チーム名") = "　"
                             Exit Try
                         Else
                             If (String.IsNullOrEmpty(_TEAM.Rows(0).Item("チーム名英語表記").ToString)) = False Then
-                                tqwd.Rows(i).Item("チーム名") = _TEAM.Rows(0).Item("チーム名英語表記").ToString
+                                tbl.Rows(i).Item("チーム名") = _TEAM.Rows(0).Item("チーム名英語表記").ToString
                             Else
-                                tqwd.Rows(i).Item("チーム名") = "　"
+                                tbl.Rows(i).Item("チーム名") = "　"
                             End If
                         End If
                     End Using
                 Catch ex As Exception
                 End Try
             End If
-            Senshu = GetSensyu(Integer.Parse(tqwd.Rows(i).Item("チーム番号").ToString), tqwd.Rows(i).Item("背番号").ToString)
+            Senshu = GetSensyu(Integer.Parse(tbl.Rows(i).Item("チーム番号").ToString), tbl.Rows(i).Item("背番号").ToString)
             If Senshu IsNot Nothing AndAlso Senshu.Rows.Count <> 0 Then
                 If (ENGLISH = True) Then
-                    tqwd.Rows(i).Item("氏名") = Senshu.Rows(0).Item("FirstName").ToString + " " + Senshu.Rows(0).Item("LastName").ToString
+                    tbl.Rows(i).Item("氏名") = Senshu.Rows(0).Item("FirstName").ToString + " " + Senshu.Rows(0).Item("LastName").ToString
                 Else
-                    tqwd.Rows(i).Item("氏名") = Senshu.Rows(0).Item("選手名").ToString
+                    tbl.Rows(i).Item("氏名") = Senshu.Rows(0).Item("選手名").ToString
                 End If
             End If
-            teamCount = GetGame_CountByTeam(Integer.Parse(tqwd.Rows(i).Item("チーム番号").ToString))
+            teamCount = GetGame_CountByTeam(Integer.Parse(tbl.Rows(i).Item("チーム番号").ToString))
             If teamCount IsNot Nothing AndAlso teamCount.Rows.Count <> 0 Then
-                tqwd.Rows(i).Item("登録試合数") = teamCount.Rows(0).Item("試合数計").ToString
+                tbl.Rows(i).Item("登録試合数") = teamCount.Rows(0).Item("試合数計").ToString
             End If
-            personalCount = GetGame_CountByTeam_AND_Personal(Integer.Parse(tqwd.Rows(i).Item("チーム番号").ToString), tqwd.Rows(i).Item("背番号").ToString, Integer.Parse(tqwd.Rows(i).Item("区分").ToString))
+            personalCount = GetGame_CountByTeam_AND_Personal(Integer.Parse(tbl.Rows(i).Item("チーム番号").ToString), tbl.Rows(i).Item("背番号").ToString, Integer.Parse(tbl.Rows(i).Item("区分").ToString))
             If personalCount IsNot Nothing AndAlso personalCount.Rows.Count <> 0 Then
-                tqwd.Rows(i).Item("試合数計") = Integer.Parse(personalCount.Rows(0).Item("試合数").ToString)
+                tbl.Rows(i).Item("試合数計") = Integer.Parse(personalCount.Rows(0).Item("試合数").ToString)
             End If
-            tqwd.Rows(i).Item("位置") = String.Empty
-            positionList = getPosition(Integer.Parse(tqwd.Rows(i).Item("チーム番号").ToString), tqwd.Rows(i).Item("背番号").ToString)
+            tbl.Rows(i).Item("位置") = String.Empty
+            positionList = getPosition(Integer.Parse(tbl.Rows(i).Item("チーム番号").ToString), tbl.Rows(i).Item("背番号").ToString)
             If positionList IsNot Nothing AndAlso positionList.Rows.Count <> 0 Then
                 For kaisu As Integer = 0 To positionList.Rows.Count - 1
-                    tqwd.Rows(i).Item("位置") = tqwd.Rows(i).Item("位置").ToString + " " + positionList.Rows(kaisu).Item("位置").ToString
+                    tbl.Rows(i).Item("位置") = tbl.Rows(i).Item("位置").ToString + " " + positionList.Rows(kaisu).Item("位置").ToString
                 Next
-                tqwd.Rows(i).Item("位置") = Trim(tqwd.Rows(i).Item("位置").ToString)
+                tbl.Rows(i).Item("位置") = Trim(tbl.Rows(i).Item("位置").ToString)
             End If
-            uchikata = GetUchikata(Integer.Parse(tqwd.Rows(i).Item("チーム番号").ToString), tqwd.Rows(i).Item("背番号").ToString)
+            uchikata = GetUchikata(Integer.Parse(tbl.Rows(i).Item("チーム番号").ToString), tbl.Rows(i).Item("背番号").ToString)
             If uchikata IsNot Nothing AndAlso uchikata.Rows.Count > 0 Then
-                tqwd.Rows(i).Item("打方") = uchikata.Rows(0).Item("打方").ToString
+                tbl.Rows(i).Item("打方") = uchikata.Rows(0).Item("打方").ToString
             End If
-            tqwd.Rows(i).Item("背番号数値") = Integer.Parse(tqwd.Rows(i).Item("背番号").ToString)
+            tbl.Rows(i).Item("背番号数値") = Integer.Parse(tbl.Rows(i).Item("背番号").ToString)
         Next
 
-        Dim sortView As DataView = tqwd.DefaultView
+        Dim sortView As DataView = tbl.DefaultView
         sortView.Sort = "チーム番号,成績コード,背番号数値 ASC"
 
         ' Batting rows go to dtSBR013. The same ws later also receives the pitching rows and
@@ -409,10 +409,10 @@ Public Class SBR015Service : Implements IDisposable
         ws.dtSBR013.Merge(sortView.ToTable)
         cr1.SetDataSource(ws)
 
-        ' tqwd is reused for the pitching rows; the batting rows were already copied into ws
+        ' tbl is reused for the pitching rows; the batting rows were already copied into ws
         ' by the Merge above.
-        tqwd = GetTousyu_Kiroku_Team(TeamNo)
-        If tqwd.Rows.Count = 0 Then
+        tbl = GetTousyu_Kiroku_Team(TeamNo)
+        If tbl.Rows.Count = 0 Then
             Me._MessageProvider("E0042").Show()
             cr.Dispose()
             cr1.Dispose()
@@ -425,37 +425,37 @@ Public Class SBR015Service : Implements IDisposable
         Dim GameCount As DataTable
         Dim dt As DataTable
         Dim cs As DataTable
-        For i As Integer = 0 To tqwd.Rows.Count - 1
-            tqwd.Rows(i).Item("タイトル") = "（チーム全試合）"
-            GameCount = GetGame_CountByTeam(Integer.Parse(tqwd.Rows(i).Item("チーム番号").ToString))
+        For i As Integer = 0 To tbl.Rows.Count - 1
+            tbl.Rows(i).Item("タイトル") = "（チーム全試合）"
+            GameCount = GetGame_CountByTeam(Integer.Parse(tbl.Rows(i).Item("チーム番号").ToString))
             If GameCount IsNot Nothing AndAlso GameCount.Rows.Count <> 0 Then
-                tqwd.Rows(i).Item("登録試合数") = GameCount.Rows(0).Item("試合数計").ToString
+                tbl.Rows(i).Item("登録試合数") = GameCount.Rows(0).Item("試合数計").ToString
             End If
-            GameCount_And_Personal = GetGame_CountByTeam_AND_Personal(Integer.Parse(tqwd.Rows(i).Item("チーム番号").ToString), tqwd.Rows(i).Item("背番号").ToString, 2)
+            GameCount_And_Personal = GetGame_CountByTeam_AND_Personal(Integer.Parse(tbl.Rows(i).Item("チーム番号").ToString), tbl.Rows(i).Item("背番号").ToString, 2)
             If GameCount_And_Personal IsNot Nothing AndAlso GameCount_And_Personal.Rows.Count <> 0 Then
-                tqwd.Rows(i).Item("試合数") = Integer.Parse(GameCount_And_Personal.Rows(0).Item("試合数").ToString)
+                tbl.Rows(i).Item("試合数") = Integer.Parse(GameCount_And_Personal.Rows(0).Item("試合数").ToString)
             End If
-            dt = GetTeamOrder(Integer.Parse(tqwd.Rows(i).Item("チーム番号").ToString()))
-            cs = GetNagekata(Integer.Parse(tqwd.Rows(i).Item("チーム番号").ToString), tqwd.Rows(i).Item("背番号").ToString)
+            dt = GetTeamOrder(Integer.Parse(tbl.Rows(i).Item("チーム番号").ToString()))
+            cs = GetNagekata(Integer.Parse(tbl.Rows(i).Item("チーム番号").ToString), tbl.Rows(i).Item("背番号").ToString)
             If cs IsNot Nothing AndAlso cs.Rows.Count > 0 Then
-                tqwd.Rows(i).Item("投方") = cs.Rows(0).Item("投方").ToString
+                tbl.Rows(i).Item("投方") = cs.Rows(0).Item("投方").ToString
             End If
             '*************************************
             '*     英語追加 　　　　　　　       *
             '*************************************
             If (ENGLISH = True) Then
-                tqwd.Rows(i).Item("大会名") = taikaiData.Rows(0).Item("大会名英語表記").ToString
+                tbl.Rows(i).Item("大会名") = taikaiData.Rows(0).Item("大会名英語表記").ToString
                 Try
                     Using dao As New Dao_TEAM
-                        _TEAM = dao.FillByTeamNM(tqwd.Rows(i).Item("チーム名").ToString)
+                        _TEAM = dao.FillByTeamNM(tbl.Rows(i).Item("チーム名").ToString)
                         If _TEAM Is Nothing OrElse _TEAM.Rows.Count = 0 Then
-                            tqwd.Rows(i).Item("チーム名") = "　"
+                            tbl.Rows(i).Item("チーム名") = "　"
                             Exit Try
                         Else
                             If (String.IsNullOrEmpty(_TEAM.Rows(0).Item("チーム名英語表記").ToString)) = False Then
-                                tqwd.Rows(i).Item("チーム名") = _TEAM.Rows(0).Item("チーム名英語表記").ToString
+                                tbl.Rows(i).Item("チーム名") = _TEAM.Rows(0).Item("チーム名英語表記").ToString
                             Else
-                                tqwd.Rows(i).Item("チーム名") = "　"
+                                tbl.Rows(i).Item("チーム名") = "　"
                             End If
                         End If
                     End Using
@@ -466,14 +466,14 @@ Public Class SBR015Service : Implements IDisposable
             '*     英語追加 End   　　　　　　　   *
             '*************************************
             If (ENGLISH = True) Then
-                Senshu = GetSensyu(Integer.Parse(tqwd.Rows(i).Item("チーム番号").ToString), tqwd.Rows(i).Item("背番号").ToString)
+                Senshu = GetSensyu(Integer.Parse(tbl.Rows(i).Item("チーム番号").ToString), tbl.Rows(i).Item("背番号").ToString)
                 If Senshu IsNot Nothing AndAlso Senshu.Rows.Count <> 0 Then
-                    tqwd.Rows(i).Item("氏名") = Senshu.Rows(0).Item("FirstName").ToString + " " + Senshu.Rows(0).Item("LastName").ToString
+                    tbl.Rows(i).Item("氏名") = Senshu.Rows(0).Item("FirstName").ToString + " " + Senshu.Rows(0).Item("LastName").ToString
                 End If
             End If
         Next
         '投手の記録件数Up
-        Dim sortView1 As DataView = tqwd.DefaultView
+        Dim sortView1 As DataView = tbl.DefaultView
         sortView1.Sort = "SORT背番号 ASC"
         ws.dtSBR011.Merge(sortView1.ToTable)
         cr2.SetDataSource(ws)
@@ -483,7 +483,7 @@ Public Class SBR015Service : Implements IDisposable
         cr.PrintOptions.PaperOrientation = CrystalDecisions.Shared.PaperOrientation.Landscape
         ' The combined table receives the pitching rows in their fetched order, not in the
         ' sorted view order.
-        ws.dtSBR015_03.Merge(tqwd)
+        ws.dtSBR015_03.Merge(tbl)
         cr.SetDataSource(ws)
 
         Using frm As New AbsReportPreview

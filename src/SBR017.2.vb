@@ -264,7 +264,7 @@ Partial Public Class SBR017
                 Application.DoEvents()
 
                 ''「今回の最多連続奪三振（試合）＝手入力」を表示する
-                Dim dtMostConsecutiveStrikingOut As DataTable = tableSetService.GetSelfAddItem(204)
+                Dim dtMostConsecutiveStrikingOut As DataTable = tableSetService.GetSelfAddItem(_MostConsecutiveStrikingOutId)
                 ' Unlike the two blocks above, entered rows keep their own 項目 and 項目ID from the
                 ' source table. The constants are used only for the placeholder.
                 If Not dtMostConsecutiveStrikingOut Is Nothing AndAlso dtMostConsecutiveStrikingOut.Rows.Count <> 0 Then
@@ -416,7 +416,7 @@ Partial Public Class SBR017
                 Application.DoEvents()
                 ' Manual items in the batting part get 区分 "3", while rows added in the pitching
                 ' part get "2". A placeholder row is added when nothing was entered.
-                Dim dtMostInningRBIa As DataTable = tableSetService.GetSelfAddItem(304)
+                Dim dtMostInningRBIa As DataTable = tableSetService.GetSelfAddItem(_MostInningRBIId)
                 If Not dtMostInningRBIa Is Nothing AndAlso dtMostInningRBIa.Rows.Count <> 0 Then
                     For index As Integer = 0 To dtMostInningRBIa.Rows.Count - 1
                         dtResult.Rows.Add(dtResult.NewRow())
@@ -507,7 +507,7 @@ Partial Public Class SBR017
                 Application.DoEvents()
 
                 ''最多本塁打(1イニング)(手入力)を表示する
-                Dim dtMostHomeRunInput As DataTable = tableSetService.GetSelfAddItem(310)
+                Dim dtMostHomeRunInput As DataTable = tableSetService.GetSelfAddItem(_MostHomeRunId)
                 If Not dtMostHomeRunInput Is Nothing AndAlso dtMostHomeRunInput.Rows.Count <> 0 Then
                     For index As Integer = 0 To dtMostHomeRunInput.Rows.Count - 1
                         dtResult.Rows.Add(dtResult.NewRow())
@@ -555,7 +555,7 @@ Partial Public Class SBR017
                 dialogTableData.Refresh()
                 Application.DoEvents()
                 ''試合満塁ホームラン(手入力)を表示する
-                Dim dtGrandSlamHomerInput As DataTable = tableSetService.GetSelfAddItem(314)
+                Dim dtGrandSlamHomerInput As DataTable = tableSetService.GetSelfAddItem(_GrandSlamHomerId)
                 If Not dtGrandSlamHomerInput Is Nothing AndAlso dtGrandSlamHomerInput.Rows.Count <> 0 Then
                     For index As Integer = 0 To dtGrandSlamHomerInput.Rows.Count - 1
                         dtResult.Rows.Add(dtResult.NewRow())
@@ -594,7 +594,7 @@ Partial Public Class SBR017
                 dialogTableData.Refresh()
                 Application.DoEvents()
                 ''最多三塁打(1イニング)(手入力)を表示する
-                Dim dtMostThreeBaseHiterInput As DataTable = tableSetService.GetSelfAddItem(317)
+                Dim dtMostThreeBaseHiterInput As DataTable = tableSetService.GetSelfAddItem(_MostThreeBaseHitId)
                 If Not dtMostThreeBaseHiterInput Is Nothing AndAlso dtMostThreeBaseHiterInput.Rows.Count <> 0 Then
                     For index As Integer = 0 To dtMostThreeBaseHiterInput.Rows.Count - 1
                         dtResult.Rows.Add(dtResult.NewRow())
@@ -636,7 +636,7 @@ Partial Public Class SBR017
                 Application.DoEvents()
 
                 ''最多二塁打(1イニング)(手入力)を表示する
-                Dim dtMostTwoBaseHiterInput As DataTable = tableSetService.GetSelfAddItem(320)
+                Dim dtMostTwoBaseHiterInput As DataTable = tableSetService.GetSelfAddItem(_MostTwoBaseHitId)
                 If Not dtMostTwoBaseHiterInput Is Nothing AndAlso dtMostTwoBaseHiterInput.Rows.Count <> 0 Then
                     For index As Integer = 0 To dtMostTwoBaseHiterInput.Rows.Count - 1
                         dtResult.Rows.Add(dtResult.NewRow())
@@ -676,7 +676,7 @@ Partial Public Class SBR017
                 Application.DoEvents()
 
                 '最多安打数(1イニング)(手入力)を表示する
-                Dim dtMostHitInput As DataTable = tableSetService.GetSelfAddItem(323)
+                Dim dtMostHitInput As DataTable = tableSetService.GetSelfAddItem(_MostHitId)
                 If Not dtMostHitInput Is Nothing AndAlso dtMostHitInput.Rows.Count <> 0 Then
                     For index As Integer = 0 To dtMostHitInput.Rows.Count - 1
                         dtResult.Rows.Add(dtResult.NewRow())
@@ -705,7 +705,7 @@ Partial Public Class SBR017
                 End If
 
                 ''連続安打数(個人)(手入力)を表示する
-                Dim dtMostConsecutiveHitByPlayerInput As DataTable = tableSetService.GetSelfAddItem(324)
+                Dim dtMostConsecutiveHitByPlayerInput As DataTable = tableSetService.GetSelfAddItem(_MostConsecutiveHitByPlayerId)
                 If Not dtMostConsecutiveHitByPlayerInput Is Nothing AndAlso dtMostConsecutiveHitByPlayerInput.Rows.Count <> 0 Then
                     For index As Integer = 0 To dtMostConsecutiveHitByPlayerInput.Rows.Count - 1
                         dtResult.Rows.Add(dtResult.NewRow())
@@ -733,7 +733,7 @@ Partial Public Class SBR017
                     dtResult.Rows(dtResult.Rows.Count - 1).Item("区分") = "3"
                 End If
                 ''連続安打数(チーム)(手入力)を表示する
-                Dim dtMostConsecutiveHitByTeamInput As DataTable = tableSetService.GetSelfAddItem(325)
+                Dim dtMostConsecutiveHitByTeamInput As DataTable = tableSetService.GetSelfAddItem(_MostConsecutiveHitByTeamId)
                 If Not dtMostConsecutiveHitByTeamInput Is Nothing AndAlso dtMostConsecutiveHitByTeamInput.Rows.Count <> 0 Then
                     For index As Integer = 0 To dtMostConsecutiveHitByTeamInput.Rows.Count - 1
                         dtResult.Rows.Add(dtResult.NewRow())
@@ -763,7 +763,7 @@ Partial Public Class SBR017
                 End If
 
                 ''試合サイクルヒット(手入力)を表示する
-                Dim dtCycleHitInput As DataTable = tableSetService.GetSelfAddItem(326)
+                Dim dtCycleHitInput As DataTable = tableSetService.GetSelfAddItem(_CycleHitId)
                 If Not dtCycleHitInput Is Nothing AndAlso dtCycleHitInput.Rows.Count <> 0 Then
                     For index As Integer = 0 To dtCycleHitInput.Rows.Count - 1
                         dtResult.Rows.Add(dtResult.NewRow())
@@ -804,7 +804,7 @@ Partial Public Class SBR017
                 dialogTableData.Refresh()
                 Application.DoEvents()
                 ''最多盗塁数(1イニング)(手入力)を表示する
-                Dim dtMostStealInput As DataTable = tableSetService.GetSelfAddItem(329)
+                Dim dtMostStealInput As DataTable = tableSetService.GetSelfAddItem(_MostStealId)
                 If Not dtMostStealInput Is Nothing AndAlso dtMostStealInput.Rows.Count <> 0 Then
                     For index As Integer = 0 To dtMostStealInput.Rows.Count - 1
                         dtResult.Rows.Add(dtResult.NewRow())

@@ -377,12 +377,12 @@ Partial Public Class SBR017
 
 
     Private Sub ToolStripMenuItem12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem12.Click
-        Call AddRow(spd02, "2", "200", Me._PerfectGameNM, 9)
+        Call AddRow(spd02, "2", Me._PerfectGameid, Me._PerfectGameNM, 9)
     End Sub
 
 
     Private Sub ToolStripMenuItem13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem13.Click
-        Call AddRow(spd02, "2", "201", Me._NohitNorunNM, 9)
+        Call AddRow(spd02, "2", Me._NohitNorunid, Me._NohitNorunNM, 9)
     End Sub
 
 

@@ -341,9 +341,9 @@ Public Class ScoreMenu_bk20170424
 
         'システム環境変数ブロードキャスト
         lpdwResult = SendMessage(HWND_BROADCAST, WM_SETTINGCHANGE, 0, Regkey_Name)
-        ' The flags value 0 is SMTO_NORMAL. The 2000 ms limit stops a hung top-level window from
+        ' The flags are SMTO_NORMAL. The 2000 ms limit stops a hung top-level window from
         ' blocking the broadcast indefinitely.
-        SendMessageTimeout(HWND_BROADCAST, WM_SETTINGCHANGE, 0, Regkey_Name, 0, 2000, CType(dwReturnValue, IntPtr))
+        SendMessageTimeout(HWND_BROADCAST, WM_SETTINGCHANGE, 0, Regkey_Name, SMTO_NORMAL, 2000, CType(dwReturnValue, IntPtr))
 
     End Sub
 

@@ -54,8 +54,8 @@ Public Class SBB007
             Exit Sub
         End If
 
-        Dim syoriKbn As String = IIf(rdo01.Checked, "1", "0").ToString
-        Dim syoriNm As String = IIf(rdo01.Checked, "上書き", "追加").ToString
+        Dim syoriKbn As String = If(rdo01.Checked, "1", "0")
+        Dim syoriNm As String = If(rdo01.Checked, "上書き", "追加")
 
         If Me.MessageProvider("Q0015", "大会記録情報の更新（" & syoriNm & "）を開始します。").Show() <> DialogResult.OK Then
             Me.MessageProvider("I1009").Show()

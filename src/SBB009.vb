@@ -40,7 +40,7 @@ Public Class SBB009
 
     Private Sub cmd01_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd01.Click
 
-        Dim syoriNm As String = IIf(rdo01.Checked, "通算成績の作成", "通算成績履歴の反映").ToString
+        Dim syoriNm As String = If(rdo01.Checked, "通算成績の作成", "通算成績履歴の反映")
 
         If Me.MessageProvider("Q0015", syoriNm & "を開始します。").Show() <> DialogResult.OK Then
             Me.MessageProvider("I1009").Show()

@@ -96,7 +96,7 @@ Partial Public Class SBE006
 
         ' Column 0 of the list holds the game number. The body opens only if the header checks
         ' pass.
-        Me.txt01.Value = spd.Cells(e.Row, CInt(0)).Value().ToString
+        Me.txt01.Value = spd.Cells(e.Row, 0).Value().ToString
 
         ' ヘッダ情報の妥当性検証
         If Header.Verify(NC.Fx.Windows.Forms.FxBodyMoveEventArgs.Empty) Then

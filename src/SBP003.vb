@@ -124,7 +124,7 @@ Public Class SBP003
         ' limit of 7.
         For i As Integer = 0 To txt01.Lines.Length - 1    'lines.length　で行数の取得
             w_gyouCount = txt01.Lines(i).Length             '各行文字数計測
-            w_nextCount = Math.Ceiling(CDbl(w_gyouCount / w_charCountMax))  ' 列方向
+            w_nextCount = Math.Ceiling(w_gyouCount / w_charCountMax)  ' 列方向
 
             If w_gyouCount = 0 Then
                 w_lineCount = w_lineCount + w_nextCount + 1     '改行＋１行分計算　

@@ -105,7 +105,7 @@ Partial Public Class SBR017
         Me.spd02.AutoRedraw = False
         Me.spd03.AutoRedraw = False
 
-        Dim dtHeader, dt01, dt02, dt03, dtGame As New DataTable
+        Dim dtHeader, dt01, dt02, dt03, dtGame As DataTable
 
         Using biz As New SBR017Service
             dtGame = biz.GetGameInfo()

@@ -1,5 +1,5 @@
 ''' <summary>
-''' The Excel screens (J: Excel import/export) driven from their entry screens: a book is exported, edited
+''' The Excel import/export screens driven from their entry screens: a book is exported, edited
 ''' (one name changed, one row added) and imported back.
 ''' </summary>
 Public Class ExcelTests

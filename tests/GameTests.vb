@@ -1,4 +1,4 @@
-' J12 (試合情報, SBE006) and J15 (大会速報, SBE006C) driven through their screens as the program joins
+' 試合情報 (SBE006) and 大会速報 (SBE006C) driven through their screens as the program joins
 ' them: a game is looked up by its number, its inning scores typed into the score grid, and 登録 saves
 ' it with totals and win/loss; 先攻後攻入替え is refused once the game has records; the bulletin
 ' screen saves its rows of players and the commentary.

@@ -1,4 +1,4 @@
-''' <summary>The main menu ScoreMenu: its panels and counts (J4), the regulation numbers (J17) and the new-records update (J22).</summary>
+''' <summary>The main menu ScoreMenu: its panels and counts, the regulation numbers and the new-records update.</summary>
 Public Class MenuTests
     Implements IDisposable
 

@@ -1,5 +1,5 @@
-' J5 (tournament, SBE001), J6 (venues, SBE002), J7 (officials, SBE003), J10 (prefectures, SBE008) and
-' J11 (rounds, SBE009) driven through their screens as the program joins them, then the screens' refusals.
+' The tournament (SBE001), venues (SBE002), officials (SBE003), prefectures (SBE008) and rounds (SBE009)
+' screens driven through their screens as the program joins them, then the screens' refusals.
 Public Class PrepScreensTests
     Implements IDisposable
 

@@ -1,4 +1,4 @@
-' J16 (リアルタイム入力, SBE020) driven through its screen as SBE006 opens it (New SBE020(試合番号)):
+' リアルタイム入力 (SBE020) driven through its screen as SBE006 opens it (New SBE020(試合番号)):
 ' batters looked up by number and saved per team, at-bat results by inning, a pitcher's record
 ' counted with +/- and saved, pitcher rows deleted, and the preview of the results.
 Public Class RealtimeTests

@@ -1,4 +1,4 @@
-' J14 (記録の入力, SBE006B) driven through its screen as the program joins it: the team is chosen, the
+' 記録の入力 (SBE006B) driven through its screen as the program joins it: the team is chosen, the
 ' batting and pitching rows typed in and saved as 選手成績 rows; 総合チェック refuses records whose putouts
 ' don't match the innings pitched; 打順表の読込み copies the saved batting order into the batting grid.
 Public Class RecordEntryTests

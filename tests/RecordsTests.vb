@@ -1,4 +1,4 @@
-' J20 (this tournament's records, SBR017) driven through its screen as the program joins it: the
+' This tournament's records (SBR017) driven through its screen as the program joins it: the
 ' extraction computes the records from the games and stores them in Ｔ記録今回; the grids are edited
 ' (right-click add, 削除) and 更新 saves them.
 Public Class RecordsTests
@@ -170,7 +170,7 @@ Public Class RecordsTests
 
     <Fact>
     Public Sub NewRecordsAreLoadedAndAnEditedOneIsSavedByUpdate()
-        ' J21: Ｔ記録新 as the menu's 記録更新 leaves it (one row per section).
+        ' Ｔ記録新 as the menu's 記録更新 leaves it (one row per section).
         Scalar("INSERT INTO Ｔ記録新(区分, 項目ＩＤ, 項目, 記録表示, 試合番号, チーム名１, 年度) VALUES (1, 104, '最多得点(1試合)', '12', 3, 'Ａチーム', '2023')")
         Scalar("INSERT INTO Ｔ記録新(区分, 項目ＩＤ, 項目, 記録表示, 試合番号, チーム名１, 年度) VALUES (2, 202, '最多奪三振(1試合)', '9', 4, '田中（Ｂチーム）', '2023')")
         Scalar("INSERT INTO Ｔ記録新(区分, 項目ＩＤ, 項目, 記録表示, 試合番号, チーム名１, 年度) VALUES (3, 302, '最多打点数(個人・1試合)', '5', 5, '山田（Ａチーム）', '2023')")

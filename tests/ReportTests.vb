@@ -1,4 +1,4 @@
-' J7 print (the officials list, SBR005) driven through SBE003's 印刷(F1) button as the program joins it: the
+' The officials list print (SBR005) driven through SBE003's 印刷(F1) button as the program joins it: the
 ' preview is handed the report with the rows the service read from the database.
 Public Class ReportTests
     Implements IDisposable
@@ -66,7 +66,7 @@ Public Class ReportTests
         Assert.Equal(New String() {"青木/審判員", "鈴木/審判員", "佐藤/記録員"}, rows)
     End Sub
 
-    ' J8's print (the team list, SBR004) from SBE004's 印刷 button: the teams of the database, by team number.
+    ' The team list print (SBR004) from SBE004's 印刷 button: the teams of the database, by team number.
     <Fact>
     Public Sub TeamListPrintHandsTheReportTheTeamsByNumber()
         Using cn As New SqliteConnection("Data Source=" & _dataFile & ";Version=3;")

@@ -1,4 +1,4 @@
-''' <summary>The start: Login on a fresh data file, its upgrade steps and its mode choice (J1).</summary>
+''' <summary>The start: Login on a fresh data file, its upgrade steps and its mode choice.</summary>
 Public Class StartupTests
     Implements IDisposable
 

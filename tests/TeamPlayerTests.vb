@@ -1,4 +1,4 @@
-' J8 (teams, SBE004) and J9 (players, SBE005) driven through their screens as the program joins them.
+' The team (SBE004) and player (SBE005) screens driven through their screens as the program joins them.
 Public Class TeamPlayerTests
     Implements IDisposable
 

@@ -171,25 +171,25 @@ Public Class SBB007Service
 
             For Each rowIMPORT As DataRow In importDt.Rows
 
-                    '空やから数値にする
-                    If Not IsNumeric(rowIMPORT("区分コード").ToString) Then
-                        ' A blank or non-numeric category becomes "1" before matching, so such
-                        ' rows are compared and inserted as category 1.
-                        rowIMPORT("区分コード") = "1"
-                    End If
-                    Dim tempInt As Integer = 0
-                    If Not IsNumeric(rowIMPORT("表示順").ToString) Then
+                '空やから数値にする
+                If Not IsNumeric(rowIMPORT("区分コード").ToString) Then
+                    ' A blank or non-numeric category becomes "1" before matching, so such
+                    ' rows are compared and inserted as category 1.
+                    rowIMPORT("区分コード") = "1"
+                End If
+                Dim tempInt As Integer = 0
+                If Not IsNumeric(rowIMPORT("表示順").ToString) Then
 
-                        If Integer.TryParse(rowIMPORT("表示順").ToString, tempInt) = False Then
-                            rowIMPORT("表示順") = "0"
-                        End If
-
-                    End If
-
-                    '数値じゃない時は０にする ちゃんと数値かチェックする　エクセルは小数点が入っている
                     If Integer.TryParse(rowIMPORT("表示順").ToString, tempInt) = False Then
                         rowIMPORT("表示順") = "0"
                     End If
+
+                End If
+
+                '数値じゃない時は０にする ちゃんと数値かチェックする　エクセルは小数点が入っている
+                If Integer.TryParse(rowIMPORT("表示順").ToString, tempInt) = False Then
+                    rowIMPORT("表示順") = "0"
+                End If
 
                 For Each row As DataRow In dt.Rows
                     'インポートしたレコードと一致するレコードがあったら
@@ -265,12 +265,12 @@ Public Class SBB007Service
 
             For Each rowIMPORT As DataRow In importDt.Rows
 
-                    '空やから数値にする
-                    If Not IsNumeric(rowIMPORT("チーム番号").ToString) Then
-                        ' A blank or non-numeric team number becomes "0" before matching. Such
-                        ' rows therefore match, or are inserted as, team 0.
-                        rowIMPORT("チーム番号") = "0"
-                    End If
+                '空やから数値にする
+                If Not IsNumeric(rowIMPORT("チーム番号").ToString) Then
+                    ' A blank or non-numeric team number becomes "0" before matching. Such
+                    ' rows therefore match, or are inserted as, team 0.
+                    rowIMPORT("チーム番号") = "0"
+                End If
                 For Each row As DataRow In dt.Rows
                     'インポートしたレコードと一致するレコードがあったら
                     If rowIMPORT("チーム番号").ToString = row("チーム番号").ToString Then
@@ -331,20 +331,20 @@ Public Class SBB007Service
         Using dao As New Dao_SENSHU(tran)
 
             For Each rowIMPORT As DataRow In importDt.Rows
-                    ' A trimmed blank becomes DBNull. A non-numeric value also becomes DBNull,
-                    ' since DBNull.ToString gives "" and IsNumeric("") is False.
-                    rowIMPORT("通算成績番号") = Trim(rowIMPORT("通算成績番号").ToString)
-                    If rowIMPORT("通算成績番号").ToString = "" Then
-                        rowIMPORT("通算成績番号") = DBNull.Value
-                    End If
-                    '空やから数値にする
-                    If Not IsNumeric(rowIMPORT("チーム番号").ToString) Then
-                        rowIMPORT("チーム番号") = "0"
-                    End If
+                ' A trimmed blank becomes DBNull. A non-numeric value also becomes DBNull,
+                ' since DBNull.ToString gives "" and IsNumeric("") is False.
+                rowIMPORT("通算成績番号") = Trim(rowIMPORT("通算成績番号").ToString)
+                If rowIMPORT("通算成績番号").ToString = "" Then
+                    rowIMPORT("通算成績番号") = DBNull.Value
+                End If
+                '空やから数値にする
+                If Not IsNumeric(rowIMPORT("チーム番号").ToString) Then
+                    rowIMPORT("チーム番号") = "0"
+                End If
 
-                    If Not IsNumeric(rowIMPORT("通算成績番号").ToString) Then
-                        rowIMPORT("通算成績番号") = DBNull.Value
-                    End If
+                If Not IsNumeric(rowIMPORT("通算成績番号").ToString) Then
+                    rowIMPORT("通算成績番号") = DBNull.Value
+                End If
 
 
                 For Each row As DataRow In dt.Rows
@@ -427,17 +427,17 @@ Public Class SBB007Service
 
             For Each rowIMPORT As DataRow In importDt.Rows
 
-                    ' A non-numeric team number or tie-breaker becomes DBNull, so the DAO gets a
-                    ' null instead of text it cannot store.
-                    If Not IsNumeric(rowIMPORT("先攻チーム番号").ToString) Then
-                        rowIMPORT("先攻チーム番号") = DBNull.Value
-                    End If
-                    If Not IsNumeric(rowIMPORT("後攻チーム番号").ToString) Then
-                        rowIMPORT("後攻チーム番号") = DBNull.Value
-                    End If
-                    If Not IsNumeric(rowIMPORT("試合タイブレーカー").ToString) Then
-                        rowIMPORT("試合タイブレーカー") = DBNull.Value
-                    End If
+                ' A non-numeric team number or tie-breaker becomes DBNull, so the DAO gets a
+                ' null instead of text it cannot store.
+                If Not IsNumeric(rowIMPORT("先攻チーム番号").ToString) Then
+                    rowIMPORT("先攻チーム番号") = DBNull.Value
+                End If
+                If Not IsNumeric(rowIMPORT("後攻チーム番号").ToString) Then
+                    rowIMPORT("後攻チーム番号") = DBNull.Value
+                End If
+                If Not IsNumeric(rowIMPORT("試合タイブレーカー").ToString) Then
+                    rowIMPORT("試合タイブレーカー") = DBNull.Value
+                End If
                 For Each row As DataRow In dt.Rows
                     'インポートしたレコードと一致するレコードがあったら
                     If rowIMPORT("試合番号").ToString = row("試合番号").ToString Then

@@ -629,7 +629,7 @@ Partial Public Class SBE001
 
     End Sub
 
-    Private Sub cmb201_Verifing(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txt23.Verifing
+    Private Sub txt23_Verifing(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txt23.Verifing
 
         ' The same 16-byte limit applies to txt23.
         If System.Text.Encoding.GetEncoding("Shift_JIS").GetByteCount(txt23.Text) > 16 Then

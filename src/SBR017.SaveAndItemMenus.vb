@@ -313,7 +313,7 @@ Partial Public Class SBR017
     End Sub
 
 
-    Private Sub SBR001_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub SBR017_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Call functionKey_ButtonClick(e, Nothing, Nothing, btnPrint, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, btnAdd, Nothing, btnClose)
     End Sub
 

@@ -237,7 +237,7 @@ Partial Public Class SBR018
         ToolStripMenuItem_Click(Me.GetType(), e)
     End Sub
 
-    Private Sub SBR001_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub SBR018_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         ' Buttons are passed by position, and the blank arguments keep their slots. Moving a
         ' button to another position changes which slot it fills.
         functionKey_ButtonClick(e, , , Me.btnPrint, , , , Me.btnxlsIN, Me.btnxls, , Me.btnAdd, , Me.btnClose)

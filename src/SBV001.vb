@@ -56,7 +56,7 @@ Public Class SBV001
     End Sub
 
 
-    Private Sub SBV010_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
+    Private Sub SBV001_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
 
         ' btnClose sits in the twelfth button slot, matching its caption 終了(F12); the other slots
         ' are left unassigned.

@@ -315,7 +315,7 @@ Partial Public Class ScoreMenu
         End If
     End Sub
 
-    Private Sub btn1009_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn1003.Click
+    Private Sub btn1003_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn1003.Click
 
         ' Any answer other than OK shows I1011 and leaves before any data is touched.
         If Me.MessageProvider.Instance("Q1017").Show <> Windows.Forms.DialogResult.OK Then

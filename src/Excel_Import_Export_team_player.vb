@@ -296,14 +296,15 @@ Partial Public Class Excel_Import_Export_team_player
                     '値の重複をチェック
                     Dim view As DataView = importdt.DefaultView
                     view.RowFilter = "チーム番号 IS NOT  NULL"
-                    ' Distinct team numbers are compared with the total row count. For example,
-                    ' numbers 1, 1, 2 give 2 distinct values against 3 rows, so the sheet is
+                    ' Each row is one player, so a team number repeats once per player. Distinct
+                    ' team numbers are compared with distinct number and name pairs. For example,
+                    ' (1, 赤組), (1, 赤組), (1, 白組) give 1 number against 2 pairs, so the sheet is
                     ' rejected. Null numbers were already rejected above, so the filter drops
                     ' nothing here.
                     Dim dt2 As DataTable = view.ToTable("DistinctTable", True, "チーム番号")
                     '件数がある場合エラー
                     If dt2.Rows.Count <> 0 Then
-                        If dt2.Rows.Count <> importdt.Rows.Count Then
+                        If dt2.Rows.Count <> view.ToTable(True, "チーム番号", "チーム名").Rows.Count Then
                             Me.lbl02.Visible = False
                             Me.MessageProvider("E9101", "チーム番号が重複しているデータは読み込めません").Show()
                             Exit Sub
@@ -311,6 +312,11 @@ Partial Public Class Excel_Import_Export_team_player
                     End If
                     view.RowFilter = Nothing
 
+                    ' The transaction is begun here, before the team rows are written, so that a
+                    ' failed player check or write below also rolls back the team rows.
+                    If Not Me.Transaction Is Nothing Then
+                        Me.Transaction.BeginTransaction()
+                    End If
                     Dim Template1 As New Excel_Import_ExportService()
                     Try
                         For i As Integer = 0 To importdt.Rows.Count - 1
@@ -495,11 +501,6 @@ Partial Public Class Excel_Import_Export_team_player
                     Next
 
 
-                    ' The transaction is begun only here, right before the player rows are
-                    ' written.
-                    If Not Me.Transaction Is Nothing Then
-                        Me.Transaction.BeginTransaction()
-                    End If
                     Dim Template2 As New Excel_Import_ExportService()
                     Try
                         For i As Integer = 0 To importdt.Rows.Count - 1

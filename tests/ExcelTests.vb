@@ -209,7 +209,8 @@ Public Class ExcelTests
         Assert.Equal("103:最多得点:赤組改,310:最多安打:青組,311:最多二塁打:青組", _db.Scalar("SELECT group_concat(項目ＩＤ || ':' || 項目 || ':' || チーム名１) FROM (SELECT * FROM Ｔ記録新 ORDER BY 項目ＩＤ)"))
     End Sub
 
-    ' The team screen (SBE004) exports the teams; its import removes columns named "" and cannot run as written.
+    ' The team screen (SBE004) exports the teams; its import, one row a player, takes a team number repeated with
+    ' the same name as one team, then removes columns named "" and cannot run as written.
     <Fact>
     Public Sub TeamsExportThroughSBE004()
         _db.Execute("INSERT INTO チーム(チーム番号, チーム名, 都道府県) VALUES (1, '赤組', '東京都'), (2, '白組', '大阪府')")
@@ -221,6 +222,12 @@ Public Class ExcelTests
                 Dim ws As IXLWorksheet = book.Worksheet("チーム")
                 Assert.Equal({"赤組", "白組"}, ws.Column(ws.Row(1).CellsUsed().First(Function(c) c.GetText() = "チーム名").Address.ColumnNumber).CellsUsed().Skip(1).Select(Function(c) c.GetText()).ToArray())
             End Using
+
+            EditBook(file, "チーム", "チーム名", "赤組", New Dictionary(Of String, Object) From {{"チーム番号", 1}, {"チーム名", "赤組"}})
+            FxMessage.ShownMessages.Clear()
+            Import(Of Excel_Import_Export_team_player)(form.btnCSVInput, file)
+            Assert.Equal("Q2002", Ids().First())
+            Assert.DoesNotContain("E9101", Ids())
         End Using
     End Sub
 End Class

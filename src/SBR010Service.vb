@@ -52,20 +52,24 @@ Public Class SBR010Service
         Dim ENGLISH As Boolean = False
 
         ' English data is produced only together with SBR910Report. With SBR0101, ENGLISH
-        ' stays False, so the 英語 choice gets Japanese data on that layout.
+        ' stays False, so the 英語 choice gets Japanese data on that layout. SBR0102 has no
+        ' layout of its own and gets the full report, as in PrintReport_Rev02.
         If iGengo = "英語" Then
             If iPrintType = "SBR0101" Then
                 crR010 = New SBR0101Report
             ElseIf iPrintType = "SBR0102" Then
+                crR010 = New SBR910Report
+                ENGLISH = True
             Else
                 crR010 = New SBR910Report
                 ENGLISH = True
             End If
         Else
-            ' Any print type other than SBR0101 and SBR0102 gets the full SBR010Report.
+            ' Any print type other than SBR0101 gets the full SBR010Report.
             If iPrintType = "SBR0101" Then
                 crR010 = New SBR0101Report
             ElseIf iPrintType = "SBR0102" Then
+                crR010 = New SBR010Report
             Else
                 crR010 = New SBR010Report
             End If
